@@ -1,0 +1,49 @@
+Partial Class UCPOS
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents colDeleted As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colInvDetail_Desc As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnMinusQty As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnPlusQty As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSubTotalSecondBaseTitle As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSubTotalFirstBaseTitle As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSubTotalSecondBase As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSubTotalFirstBase As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblTotalItems As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents colInvBarcode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemMemoEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit
+    Friend WithEvents txtBarcode As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblTotalTAX As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblTotalFirstBase As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents grpInvoiceRemark As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtInvoiceRemark As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents btnHide As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lblRoundValue As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblRound As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents grpBarcode As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents btnCloseHold As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lblTotalInvoiceHold As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents grdHold As DevExpress.XtraGrid.GridControl
+    Friend WithEvents RepositoryItemCheckEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents RepositoryItemLookUpEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents RepositoryItemMemoEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit
+    Friend WithEvents GridSplitContainer1 As DevExpress.XtraGrid.GridSplitContainer
+    Friend WithEvents btnSelectInvoiceHold As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PanelHold As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents grdViewHold As DevExpress.XtraGrid.Views.Tile.TileView
+    Friend WithEvents TileViewColumn4 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn6 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents ColInvHold_id As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn1 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents LayoutViewHold As DevExpress.XtraGrid.Views.Layout.LayoutView
+    Friend WithEvents ColInvHoldSysref As DevExpress.XtraGrid.Columns.LayoutViewColumn
+    Friend WithEvents GridColumn2 As DevExpress.XtraGrid.Columns.LayoutViewColumn
+    Friend WithEvents GridColumn3 As DevExpress.XtraGrid.Columns.LayoutViewColumn
+    Friend WithEvents GridColumn4 As DevExpress.XtraGrid.Columns.LayoutViewColumn
+    Friend WithEvents btnUp As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnDown As DevExpress.XtraEditors.SimpleButton
+End Class

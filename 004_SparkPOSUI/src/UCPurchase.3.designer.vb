@@ -1,0 +1,54 @@
+Partial Class UCPurchase
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents colCreatedDate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colEditedBy As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colEditedDate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDeleted As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colInvDetail_Desc As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnMinusQty As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnPlusQty As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSubTotalSecondBaseTitle As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSubTotalFirstBaseTitle As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSubTotalSecondBase As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSubTotalFirstBase As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblTotalItems As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents colInvBarcode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemMemoEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit
+    Friend WithEvents lblTotalTAX As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblTotalFirstBase As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents grpInvoiceRemark As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtInvoiceRemark As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents btnHide As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lblRoundValue As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblRound As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents grpBarcode As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GridSplitContainer1 As DevExpress.XtraGrid.GridSplitContainer
+    Friend WithEvents PanelQty As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnSetQty As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnDeleteQty As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnClearQty As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents txtQty As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents btnCancelQty As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn0 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnPoint As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn9 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn8 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn7 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn6 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn5 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn4 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ColUOM As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemLookUpEditUOM As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents RepositoryItemMemoEdit3 As DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit
+    Friend WithEvents layoutViewField_colstkbar_name1 As DevExpress.XtraGrid.Views.Layout.LayoutViewField
+    Friend WithEvents layoutViewField_colScreenMenuCategoryId As DevExpress.XtraGrid.Views.Layout.LayoutViewField
+    Friend WithEvents layoutViewField_colstkbar_id1 As DevExpress.XtraGrid.Views.Layout.LayoutViewField
+    Friend WithEvents layoutViewField_colShortcutID1 As DevExpress.XtraGrid.Views.Layout.LayoutViewField
+End Class

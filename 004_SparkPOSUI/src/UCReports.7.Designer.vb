@@ -1,0 +1,67 @@
+Partial Class UCReports
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents PrintPreviewStaticItem2 As DevExpress.XtraPrinting.Preview.PrintPreviewStaticItem
+    Friend WithEvents ZoomTrackBarEditItem1 As DevExpress.XtraPrinting.Preview.ZoomTrackBarEditItem
+    Friend WithEvents RepositoryItemZoomTrackBar1 As DevExpress.XtraEditors.Repository.RepositoryItemZoomTrackBar
+    Friend WithEvents miFile As DevExpress.XtraPrinting.Preview.PrintPreviewSubItem
+    Friend WithEvents miView As DevExpress.XtraPrinting.Preview.PrintPreviewSubItem
+    Friend WithEvents miPageLayout As DevExpress.XtraPrinting.Preview.PrintPreviewSubItem
+    Friend WithEvents miPageLayoutFacing As DevExpress.XtraPrinting.Preview.PrintPreviewBarItem
+    Friend WithEvents miPageLayoutContinuous As DevExpress.XtraPrinting.Preview.PrintPreviewBarItem
+    Friend WithEvents miToolbars As DevExpress.XtraBars.BarToolbarsListItem
+    Friend WithEvents miBackground As DevExpress.XtraPrinting.Preview.PrintPreviewSubItem
+    Friend WithEvents PrintPreviewBarCheckItem1 As DevExpress.XtraPrinting.Preview.PrintPreviewBarCheckItem
+    Friend WithEvents PrintPreviewBarCheckItem2 As DevExpress.XtraPrinting.Preview.PrintPreviewBarCheckItem
+    Friend WithEvents PrintPreviewBarCheckItem3 As DevExpress.XtraPrinting.Preview.PrintPreviewBarCheckItem
+    Friend WithEvents PrintPreviewBarCheckItem4 As DevExpress.XtraPrinting.Preview.PrintPreviewBarCheckItem
+    Friend WithEvents PrintPreviewBarCheckItem5 As DevExpress.XtraPrinting.Preview.PrintPreviewBarCheckItem
+    Friend WithEvents PrintPreviewBarCheckItem6 As DevExpress.XtraPrinting.Preview.PrintPreviewBarCheckItem
+    Friend WithEvents PrintPreviewBarCheckItem7 As DevExpress.XtraPrinting.Preview.PrintPreviewBarCheckItem
+    Friend WithEvents PrintPreviewBarCheckItem8 As DevExpress.XtraPrinting.Preview.PrintPreviewBarCheckItem
+    Friend WithEvents PrintPreviewBarCheckItem9 As DevExpress.XtraPrinting.Preview.PrintPreviewBarCheckItem
+    Friend WithEvents PrintPreviewBarCheckItem10 As DevExpress.XtraPrinting.Preview.PrintPreviewBarCheckItem
+    Friend WithEvents PrintPreviewBarCheckItem11 As DevExpress.XtraPrinting.Preview.PrintPreviewBarCheckItem
+    Friend WithEvents PrintPreviewBarCheckItem12 As DevExpress.XtraPrinting.Preview.PrintPreviewBarCheckItem
+    Friend WithEvents PrintPreviewBarCheckItem13 As DevExpress.XtraPrinting.Preview.PrintPreviewBarCheckItem
+    Friend WithEvents PrintPreviewBarCheckItem14 As DevExpress.XtraPrinting.Preview.PrintPreviewBarCheckItem
+    Friend WithEvents PrintPreviewBarCheckItem15 As DevExpress.XtraPrinting.Preview.PrintPreviewBarCheckItem
+    Friend WithEvents PrintPreviewBarCheckItem16 As DevExpress.XtraPrinting.Preview.PrintPreviewBarCheckItem
+    Friend WithEvents PrintPreviewBarCheckItem17 As DevExpress.XtraPrinting.Preview.PrintPreviewBarCheckItem
+    Friend WithEvents PrintPreviewBarCheckItem18 As DevExpress.XtraPrinting.Preview.PrintPreviewBarCheckItem
+    Friend WithEvents PrintPreviewBarCheckItem19 As DevExpress.XtraPrinting.Preview.PrintPreviewBarCheckItem
+    Friend WithEvents pgCostReport As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents DocumentViewerCostReport As DevExpress.XtraPrinting.Preview.DocumentViewer
+    Friend WithEvents BarDockControl1 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarDockControl2 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarDockControl3 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarDockControl4 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents PanelControl8 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnCloseCostReport As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnPrintCostReport As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl21 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LookupTransactionType As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents btnRefreshCostReport As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LookUpCategory As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents rgIsServiceCostRpt As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents btnItemStatistics As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents pgItemStatistics As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents DocumentViewerItemStatistics As DevExpress.XtraPrinting.Preview.DocumentViewer
+    Friend WithEvents BarDockControl5 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarDockControl6 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarDockControl7 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarDockControl8 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents PanelControl9 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dteFromItemStatistics As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dteTillItemStatistics As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents rgIsServiceItemStatistics As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents btnRefreshItemStatistics As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnCloseItemStatistics As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnPrintItemStatistics As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+
+End Class
