@@ -43,9 +43,9 @@ Public Class frmSelectServer
     Private Sub WriteSqlAuthenticationXML(ByVal servername As String, ByVal DatabaseName As String, ByVal UserName As String, ByVal Password As String)
         XMLobj.WriteElementString("ConnectionType", "SqlAuthentication")
         XMLobj.WriteElementString("Name", servername)
+        XMLobj.WriteElementString("DbName", DatabaseName)
         XMLobj.WriteElementString("UserName", UserName)
         XMLobj.WriteElementString("Password", Password)
-        XMLobj.WriteElementString("DbName", DatabaseName)
     End Sub
     Private Sub WriteWindowAuthenticationXML(ByVal servername As String, ByVal DatabaseName As String)
         XMLobj.WriteElementString("ConnectionType", "WinAuthentication")
