@@ -128,6 +128,15 @@ Public Class Settings
         End Try
     End Function
 
+    Public Shared Function LoadDatatable(ByVal i_SQLStatement As String, ByVal Parameters() As SqlParameter) As DataTable
+        Dim myAdapter As New SqlDataAdapter(i_SQLStatement, conn.ConnectionString)
+        Dim myDataTable As New DataTable
+        myAdapter.SelectCommand.Parameters.AddRange(Parameters)
+        myAdapter.Fill(myDataTable)
+        myAdapter.SelectCommand.Parameters.Clear()
+        Return myDataTable
+    End Function
+
     Public Shared Function GetDatabaseList() As DataTable
         Try
             Dim MyCon As New SqlConnection(conn.ConnectionString)
@@ -212,6 +221,15 @@ Public Class Settings
         Finally
             myCmd.Connection.Close()
         End Try
+    End Sub
+
+    Public Shared Sub RunCommand(ByVal i_SQLStatement As String, ByVal ParamArray Parameters() As SqlParameter)
+        Using myCon As New SqlConnection(conn.ConnectionString), myCmd As New SqlCommand(i_SQLStatement, myCon)
+            myCmd.Parameters.AddRange(Parameters)
+            myCon.Open()
+            myCmd.ExecuteNonQuery()
+            myCmd.Parameters.Clear()
+        End Using
     End Sub
 
     Public Shared Function ExecuteInsertQuery(ByVal i_SQLStatement As String) As Integer

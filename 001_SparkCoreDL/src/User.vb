@@ -3,8 +3,12 @@ Public Class User
     Public Shared Function CheckUserLogin(ByVal UserName As String, ByVal Password As String) As String
         Try
             Dim strsql As String = "SELECT User_id from tblUsers Where Deleted = 0 And UserName='" + Replace(UserName, "'", "''") + "' AND Password= '" + Replace(Password, "'", "''") + "'"
-            Dim _Returnvalue As String = Settings.LoadScalarObj(strsql).ToString
-            Return _Returnvalue
+            Dim _Returnvalue As Object = Settings.LoadScalarObj(strsql)
+            If IsNothing(_Returnvalue) Then
+                Return Nothing
+            Else
+                Return _Returnvalue.ToString
+            End If
         Catch ex As Exception
             Throw
         End Try

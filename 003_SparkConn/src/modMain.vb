@@ -45,7 +45,7 @@ Public Module modMain
                 conSql.ConnectionString = "Data Source = " & gStrServerName & _
                     " ; User id = " & gStrUserName & _
                     " ; initial Catalog = " & gStrDataBaseName & _
-                    " ; password = " & gStrPassWord
+                    " ; password = " & gStrPassWord & " ; persist security info = True"
             End If
 
             ' Try Open Connection , If Fail None Execution 
@@ -81,7 +81,7 @@ Public Module modMain
             conSql.ConnectionString = "Data Source = " & pServerName & _
                 " ; initial Catalog = " & pDatabaseName & _
                 " ; User id = " & pUserName & _
-                " ; password = " & pPassword
+                " ; password = " & pPassword & " ; persist security info = True"
         Else
             conSql.ConnectionString = "data source= " & pServerName & _
                 " ;initial catalog= " & pDatabaseName & _

@@ -36,7 +36,7 @@ Public Class GeneralHelp
     Function GetDataTable(ByVal StrDatabase As String, ByVal StrSQL As String) As DataTable
         Dim DA As New DAHelper(StrDatabase, 20, False, False)
         Try
-            Return Spark.Core.BL.Settings.LoadDatatable(StrSQL, 0)
+            Return Spark.Core.DL.Settings.LoadDatatable(StrSQL, 0)
         Catch ex As Exception
             Throw
         End Try
@@ -199,7 +199,7 @@ Public Class GeneralHelp
         Try
             StrSQL = "Select DISTINCT " & StrField & " From " & StrTable & " Where " & StrField & " <> ''" & _
                      " Order by " & StrField
-            DT = Spark.Core.BL.Settings.LoadDatatable(StrSQL, 0)
+            DT = Spark.Core.DL.Settings.LoadDatatable(StrSQL, 0)
             cbo.Properties.Items.Clear()
             For Each DR In DT.Rows
                 cbo.Properties.Items.Add(DR(StrField))

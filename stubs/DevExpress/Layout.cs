@@ -68,3 +68,23 @@ namespace DevExpress.XtraLayout
         internal override void SetVisible(bool visible) { foreach (var p in TabPages) p.SetVisible(visible && p == selected); }
     }
 }
+
+namespace DevExpress.XtraLayout
+{
+    public enum SizeConstraintsType { Default, SupportHorzAlignment, Custom }
+    public enum TextAlignModeItem { UseParentOptions, AutoSize, CustomSize, AlignInGroups }
+}
+
+namespace DevExpress.XtraLayout.Utils
+{
+    /// <summary>Spacing around a layout item (stored).</summary>
+    public struct Padding
+    {
+        public Padding(int all) : this(all, all, all, all) { }
+        public Padding(int left, int right, int top, int bottom) { Left = left; Right = right; Top = top; Bottom = bottom; }
+        public int Left { get; set; }
+        public int Right { get; set; }
+        public int Top { get; set; }
+        public int Bottom { get; set; }
+    }
+}

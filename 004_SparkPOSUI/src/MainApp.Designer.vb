@@ -1,0 +1,98 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class MainApp
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.pnlTop = New DevExpress.XtraEditors.PanelControl()
+        Me.lblUser = New DevExpress.XtraEditors.LabelControl()
+        Me.btnSignOut = New DevExpress.XtraEditors.SimpleButton()
+        Me.btnExit = New DevExpress.XtraEditors.SimpleButton()
+        Me.DocumentManager1 = New DevExpress.XtraBars.Docking2010.DocumentManager(Me.components)
+        Me.WindowsUIView1 = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.WindowsUIView(Me.components)
+        Me.TileContainer1 = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.TileContainer(Me.components)
+        CType(Me.DocumentManager1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.WindowsUIView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TileContainer1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.pnlTop.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'pnlTop
+        '
+        Me.pnlTop.Controls.Add(Me.lblUser)
+        Me.pnlTop.Controls.Add(Me.btnSignOut)
+        Me.pnlTop.Controls.Add(Me.btnExit)
+        Me.pnlTop.Dock = System.Windows.Forms.DockStyle.Top
+        Me.pnlTop.Name = "pnlTop"
+        Me.pnlTop.Size = New System.Drawing.Size(1024, 40)
+        '
+        'lblUser
+        '
+        Me.lblUser.Appearance.Font = New System.Drawing.Font("Tahoma", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.lblUser.Location = New System.Drawing.Point(12, 12)
+        Me.lblUser.Name = "lblUser"
+        '
+        'btnSignOut
+        '
+        Me.btnSignOut.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnSignOut.Location = New System.Drawing.Point(836, 6)
+        Me.btnSignOut.Name = "btnSignOut"
+        Me.btnSignOut.Size = New System.Drawing.Size(85, 28)
+        Me.btnSignOut.Text = "Sign out"
+        '
+        'btnExit
+        '
+        Me.btnExit.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnExit.Location = New System.Drawing.Point(927, 6)
+        Me.btnExit.Name = "btnExit"
+        Me.btnExit.Size = New System.Drawing.Size(85, 28)
+        Me.btnExit.Text = "Exit"
+        '
+        'DocumentManager1
+        '
+        Me.DocumentManager1.ContainerControl = Me
+        Me.DocumentManager1.View = Me.WindowsUIView1
+        '
+        'WindowsUIView1
+        '
+        Me.WindowsUIView1.ContentContainers.Add(Me.TileContainer1)
+        '
+        'TileContainer1
+        '
+        Me.TileContainer1.Name = "TileContainer1"
+        '
+        'MainApp
+        '
+        Me.ClientSize = New System.Drawing.Size(1024, 700)
+        Me.Controls.Add(Me.pnlTop)
+        Me.Name = "MainApp"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Spark POS"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        CType(Me.DocumentManager1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.WindowsUIView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TileContainer1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.pnlTop.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents pnlTop As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents lblUser As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnSignOut As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnExit As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents DocumentManager1 As DevExpress.XtraBars.Docking2010.DocumentManager
+    Friend WithEvents WindowsUIView1 As DevExpress.XtraBars.Docking2010.Views.WindowsUI.WindowsUIView
+    Friend WithEvents TileContainer1 As DevExpress.XtraBars.Docking2010.Views.WindowsUI.TileContainer
+End Class

@@ -1,0 +1,78 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmMsgQ
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.picImage = New System.Windows.Forms.PictureBox()
+        Me.lblMessage = New DevExpress.XtraEditors.LabelControl()
+        Me.btnYes = New DevExpress.XtraEditors.SimpleButton()
+        Me.btnNo = New DevExpress.XtraEditors.SimpleButton()
+        CType(Me.picImage, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'picImage
+        '
+        Me.picImage.Location = New System.Drawing.Point(12, 12)
+        Me.picImage.Name = "picImage"
+        Me.picImage.Size = New System.Drawing.Size(32, 32)
+        Me.picImage.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        '
+        'lblMessage
+        '
+        Me.lblMessage.Appearance.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.lblMessage.AutoSize = False
+        Me.lblMessage.Location = New System.Drawing.Point(56, 12)
+        Me.lblMessage.Name = "lblMessage"
+        Me.lblMessage.Size = New System.Drawing.Size(316, 60)
+        '
+        'btnYes
+        '
+        Me.btnYes.DialogResult = System.Windows.Forms.DialogResult.Yes
+        Me.btnYes.Location = New System.Drawing.Point(216, 80)
+        Me.btnYes.Name = "btnYes"
+        Me.btnYes.Size = New System.Drawing.Size(75, 26)
+        Me.btnYes.Text = "Yes"
+        '
+        'btnNo
+        '
+        Me.btnNo.DialogResult = System.Windows.Forms.DialogResult.No
+        Me.btnNo.Location = New System.Drawing.Point(297, 80)
+        Me.btnNo.Name = "btnNo"
+        Me.btnNo.Size = New System.Drawing.Size(75, 26)
+        Me.btnNo.Text = "No"
+        '
+        'frmMsgQ
+        '
+        Me.CancelButton = Me.btnNo
+        Me.ClientSize = New System.Drawing.Size(384, 116)
+        Me.Controls.Add(Me.picImage)
+        Me.Controls.Add(Me.lblMessage)
+        Me.Controls.Add(Me.btnYes)
+        Me.Controls.Add(Me.btnNo)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmMsgQ"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Question"
+        CType(Me.picImage, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents picImage As System.Windows.Forms.PictureBox
+    Friend WithEvents lblMessage As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnYes As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnNo As DevExpress.XtraEditors.SimpleButton
+End Class
