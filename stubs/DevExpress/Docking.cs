@@ -260,10 +260,11 @@ namespace DevExpress.XtraBars.Docking2010.Views.WindowsUI
             if (ActiveDocument != null && ActiveDocument != document && ActiveDocument.Control != null) ActiveDocument.Control.Visible = false;
             var c = document.Control;
             c.Dock = DockStyle.Fill;
-            if (c.Parent != host) host.Controls.Add(c);
             ActiveDocument = document;
             tilesPanel.Visible = false;
+            if (c.Parent != host) host.Controls.Add(c);
             c.Visible = true;
+            if (ActiveDocument != document) return false; // the screen went back while it loaded
             c.BringToFront();
             c.Focus();
             DocumentActivated?.Invoke(this, new DocumentEventArgs(document));
@@ -273,8 +274,20 @@ namespace DevExpress.XtraBars.Docking2010.Views.WindowsUI
         internal void ShowTiles(TileContainer container)
         {
             if (container != null) shownContainer = container;
-            if (ActiveDocument?.Control != null) ActiveDocument.Control.Visible = false;
-            bool wasDocument = ActiveDocument != null;
+            var document = ActiveDocument;
+            if (document?.Control != null)
+            {
+                document.Control.Visible = false;
+                if (document.ControlName != null)
+                {
+                    // A screen made by QueryControl is released, so the next visit makes (and loads) it anew.
+                    var old = document.Control;
+                    document.Control = null;
+                    host.Controls.Remove(old);
+                    if (host.IsHandleCreated) host.BeginInvoke((Action)old.Dispose);
+                }
+            }
+            bool wasDocument = document != null;
             ActiveDocument = null;
             BuildTiles();
             tilesPanel.Visible = true;
