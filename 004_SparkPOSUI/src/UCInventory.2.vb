@@ -1,5 +1,4 @@
 Imports Spark.Library
-Imports SparkConn = Spark.Library.Connector
 Imports Spark.Library.Enumerations
 Imports Spark.Library.Formula
 Imports DevExpress.XtraEditors.Controls

@@ -298,9 +298,9 @@ NextRow:
             ' String.Contains is case-sensitive, so a name matches only with the same letter case.
             ' Filtering binds a new list of the same menu objects; an empty box rebinds the full
             ' list.
-            grdMenuList.DataSource = ScreenMenuList.Where(Function(x) x.Name.Contains(txtMenuListSearch.Text)).Select(Function(x) x).ToList
+            bsScreenMenulist.DataSource = ScreenMenuList.Where(Function(x) x.Name.Contains(txtMenuListSearch.Text)).Select(Function(x) x).ToList
         Else
-            grdMenuList.DataSource = ScreenMenuList
+            bsScreenMenulist.DataSource = ScreenMenuList
         End If
     End Sub
 
@@ -372,15 +372,15 @@ NextRow:
     Private Sub btnCancelPriceEditor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancelPriceEditor.Click
         ' Reloads every detail from the store, dropping unsaved edits shown in the grid.
         StockDetails = ListRespond.ProductDetailList("")
-        grdPriceEditor.DataSource = StockDetails
+        bsPriceEditorList.DataSource = StockDetails
     End Sub
 
     Private Sub txtPriceEditorSearch_EditValueChanging(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ChangingEventArgs) Handles txtPriceEditorSearch.EditValueChanging
         If txtPriceEditorSearch.Text <> "" Then
             ' Matches on barcode only, with the same case-sensitive rule as the menu search.
-            grdPriceEditor.DataSource = StockDetails.Where(Function(x) x.Barcode.Contains(txtPriceEditorSearch.Text)).Select(Function(x) x).ToList
+            bsPriceEditorList.DataSource = StockDetails.Where(Function(x) x.Barcode.Contains(txtPriceEditorSearch.Text)).Select(Function(x) x).ToList
         Else
-            grdPriceEditor.DataSource = StockDetails
+            bsPriceEditorList.DataSource = StockDetails
         End If
     End Sub
 
@@ -394,7 +394,7 @@ NextRow:
     Private Sub btnUpdatePrice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdatePrice.Click
 
         Try
-            Helper.MsgBox.Display("Update Price Will Overrides Old Price Are You Sure you Want To Continue?", frmMsg.ImagesType.Warning)
+            Helper.MsgBoxQ.Display("Update Price Will Overrides Old Price Are You Sure you Want To Continue?", frmMsgQ.ImagesType.Warning)
             If Helper.MsgBoxQ.ShowDialog = Windows.Forms.DialogResult.Yes Then
 
                 ' Recalculates the price of every detail, not only the rows left by the search
@@ -403,7 +403,7 @@ NextRow:
                     CalculatePriceFormula(StockDetail)
                 Next
                 ' This marks every row as edited, so the next save sends the whole list.
-                PriceEditorList = StockDetails
+                PriceEditorList = StockDetails.ToList
                 grdPriceEditor.RefreshDataSource()
             End If
 

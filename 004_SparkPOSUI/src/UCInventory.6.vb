@@ -228,7 +228,7 @@ Partial Public Class UCInventory
             ' The reference check runs only after the user confirms. A category is blocked while
             ' any tblStock row uses its Cat_id.
             If Fuctions.IsExistWithinTable("tblStock", "Cat_id", Category.Cat_id.ToString, "") Then
-                Helper.MsgBox.Display("Can't delete because related to product", frmMsg.ImagesType.Forbidden)
+                Helper.MsgBox.Display("Can't delete because related to product", frmMsg.ImagesType.Forbidden) : Helper.MsgBox.ShowDialog()
                 Exit Sub
             End If
 
@@ -373,7 +373,7 @@ Partial Public Class UCInventory
             ' Units are checked against tblStockDetail, not tblStock, because the unit is
             ' referenced per stock detail row.
             If Fuctions.IsExistWithinTable("tblStockDetail", "uom_id", Me.UOM.uom_id.ToString, "") Then
-                Helper.MsgBox.Display("Can't delete because related to product", frmMsg.ImagesType.Forbidden)
+                Helper.MsgBox.Display("Can't delete because related to product", frmMsg.ImagesType.Forbidden) : Helper.MsgBox.ShowDialog()
                 Exit Sub
             End If
 

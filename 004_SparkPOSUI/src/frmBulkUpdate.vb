@@ -80,7 +80,7 @@ Public Class frmBulkUpdate
                         .Add("CreateDate", Spark.Core.Helper.SQLdateTime(Now()))
                         .Add("Deleted", 0)
                     End With
-                    Spark.Core.BL.Fuctions.UpdateInsert(htData, "tblUOM", "uom_id", strID.ToString)
+                    Fuctions.UpdateInsert(htData, "tblUOM", "uom_id", strID.ToString)
 
 
                 Case "Category"
@@ -93,7 +93,7 @@ Public Class frmBulkUpdate
                         .Add("CreateDate", Spark.Core.Helper.SQLdateTime(Now()))
                         .Add("Deleted", 0)
                     End With
-                    Spark.Core.BL.Fuctions.UpdateInsert(htData, "tblCategory", "Cat_id", strID.ToString)
+                    Fuctions.UpdateInsert(htData, "tblCategory", "Cat_id", strID.ToString)
 
                 Case "AccountType"
                     With htData
@@ -106,7 +106,7 @@ Public Class frmBulkUpdate
                         .Add("CreateDate", Spark.Core.Helper.SQLdateTime(Now()))
                         .Add("Deleted", 0)
                     End With
-                    Spark.Core.BL.Fuctions.UpdateInsert(htData, "tblAccountType", "AccountType_id", strID.ToString)
+                    Fuctions.UpdateInsert(htData, "tblAccountType", "AccountType_id", strID.ToString)
 
             End Select
         Catch ex As Exception

@@ -69,7 +69,7 @@ Public Class frmMenuEditor
                     ' Every save writes Deleted as 0.
                     .Add("Deleted", 0)
                 End With
-                Spark.Core.BL.Fuctions.UpdateInsert(myHashtable, "tblScreenMenuCategories", "Id", _obj.Id.ToString)
+                Fuctions.UpdateInsert(myHashtable, "tblScreenMenuCategories", "Id", _obj.Id.ToString)
 
                 ' Close the wait dialog before the message box so it does not stay on screen with
                 ' it.

@@ -60,7 +60,9 @@ Public Class frmMenuItemEditor
             .StockDetail_id = CType(lstProducts.SelectedValue, Guid?).Value
         End With
         MenuItemList.Add(MenuItem)
+        Dim Current As vwStock = bsProducts.Current
         bsProducts.RemoveCurrent()
+        ProductList.Remove(Current)
         bsProducts.ResetBindings(True)
         bsMenuItem.ResetBindings(True)
     End Sub
@@ -77,7 +79,7 @@ Public Class frmMenuItemEditor
 
         Try
             'Delete old mneu items first before resetting
-            Spark.Core.BL.Fuctions.DeletePermanently(_obj.Id.ToString, "tblScreenMenuItems", "ScreenMenuCategoryId")
+            Fuctions.DeletePermanently(_obj.Id.ToString, "tblScreenMenuItems", "ScreenMenuCategoryId")
             ' With an empty list only the delete runs, leaving the category with no items.
             If MenuItemList.Count > 0 Then
                 ScreenMenuItem.SaveList(MenuItemList)
@@ -115,6 +117,7 @@ Public Class frmMenuItemEditor
                                                 .Select(Function(x) x).ToList()
             Me.lstProducts.DataSource = Me.bsProducts
         Else
+            Me.bsProducts.DataSource = ProductList
             Me.lstProducts.DataSource = Me.bsProducts
         End If
 

@@ -1166,10 +1166,11 @@ namespace DevExpress.XtraEditors
         private readonly PictureBox box = new PictureBox { SizeMode = PictureBoxSizeMode.Zoom };
         public PictureEdit() { SetInner(box); }
         public RepositoryItemPictureEdit Properties { get; } = new RepositoryItemPictureEdit();
+        /// <summary>A picture set here (loaded by the user) goes to the bound field at once, as leaving the editor would.</summary>
         public Image Image
         {
             get { return box.Image; }
-            set { EditValue = value; }
+            set { EditValue = value; WriteBindings(); }
         }
         protected override void ShowValue(object value)
         {

@@ -940,6 +940,14 @@ namespace DevExpress.XtraGrid.Views.Grid
             };
             host.Controls.Add(dgv);
             host.Controls.Add(footer);
+            host.Controls.Add(groupList);
+            groupList.DoubleClick += (s, e) => ExpandAllGroups();
+            host.Controls.Add(newRow);
+            newRow.DataError += (s, e) => { e.ThrowException = false; e.Cancel = false; };
+            newRow.CellEnter += (s, e) => newRowCurrent = true;
+            newRow.Leave += (s, e) => PostNewRow();
+            newRow.KeyDown += (s, e) => { OnKeyDown(e); if (!e.Handled && e.KeyCode == Keys.Enter) { PostNewRow(); e.Handled = true; } };
+            dgv.CellEnter += (s, e) => { if (newRowCurrent) PostNewRow(); };
             dgv.DataError += (s, e) => { e.ThrowException = false; e.Cancel = false; };
             dgv.CellFormatting += CellFormatting;
             dgv.CurrentCellChanged += (s, e) => { if (!building) CheckFocusedRowChanged(); };
@@ -988,7 +996,7 @@ namespace DevExpress.XtraGrid.Views.Grid
         internal override void OnColumnsChanged() { if (!IsLocked) { building = true; try { BuildColumns(); } finally { building = false; } } }
         internal override void OnSortChanged() { if (!IsLocked) ApplySort(); }
         protected override void OnOptionsChanged() { ApplyOptions(); }
-        protected override void OnDataChanged() { UpdateFooter(); }
+        protected override void OnDataChanged() { UpdateFooter(); if (groupsCollapsed) ShowGroups(); }
         protected override void LayoutRestored() { OnColumnsChanged(); }
 
         private void BuildColumns()
@@ -1030,6 +1038,16 @@ namespace DevExpress.XtraGrid.Views.Grid
             if (Appearance.HeaderPanel.Font != null) dgv.ColumnHeadersDefaultCellStyle.Font = Appearance.HeaderPanel.Font;
             if (Appearance.FocusedRow.BackColor != Color.Empty) dgv.DefaultCellStyle.SelectionBackColor = Appearance.FocusedRow.BackColor;
             if (Appearance.FocusedRow.ForeColor != Color.Empty) dgv.DefaultCellStyle.SelectionForeColor = Appearance.FocusedRow.ForeColor;
+            // Rows as tall as their largest font (Mono draws no text in a row too short for it).
+            int rowHeight = dgv.Columns.Cast<DataGridViewColumn>().Select(dc => dc.DefaultCellStyle.Font).Concat(new[] { dgv.DefaultCellStyle.Font })
+                .Where(f => f != null).Select(f => f.Height + 6).DefaultIfEmpty(0).Max();
+            if (rowHeight > dgv.RowTemplate.Height) dgv.RowTemplate.Height = rowHeight;
+            newRow.CurrentCell = null;
+            newRow.Rows.Clear();
+            newRow.Columns.Clear();
+            foreach (DataGridViewColumn dc in dgv.Columns) newRow.Columns.Add((DataGridViewColumn)dc.Clone());
+            if (newRow.Columns.Count > 0) { newRow.RowTemplate.Height = dgv.RowTemplate.Height; newRow.Rows.Add(); newRow.AutoSizeColumnsMode = dgv.AutoSizeColumnsMode; }
+            newRow.Height = dgv.RowTemplate.Height + 4;
             UpdateFooter();
         }
 
@@ -1048,7 +1066,8 @@ namespace DevExpress.XtraGrid.Views.Grid
             bool editable = OptionsBehavior.Editable && !OptionsBehavior.ReadOnly;
             dgv.ReadOnly = !editable;
             bool allowNew = editable && OptionsView.NewItemRowPosition != NewItemRowPosition.None && OptionsBehavior.AllowAddRows != DefaultBoolean.False;
-            try { dgv.AllowUserToAddRows = allowNew; } catch (Exception) { }
+            newRow.Visible = allowNew;
+            newRow.Dock = OptionsView.NewItemRowPosition == NewItemRowPosition.Top ? DockStyle.Top : DockStyle.Bottom;
             dgv.AllowUserToDeleteRows = editable && OptionsBehavior.AllowDeleteRows == DefaultBoolean.True;
             dgv.ColumnHeadersVisible = OptionsView.ShowColumnHeaders;
             dgv.RowHeadersVisible = OptionsView.ShowIndicator;
@@ -1104,18 +1123,20 @@ namespace DevExpress.XtraGrid.Views.Grid
         {
             get
             {
-                if (dgv.CurrentRow != null && dgv.CurrentRow.IsNewRow) return GridControl.NewItemRowHandle;
+                if (newRowCurrent) return GridControl.NewItemRowHandle;
                 return base.FocusedRowHandle;
             }
             set
             {
-                if (value == GridControl.NewItemRowHandle && dgv.AllowUserToAddRows && dgv.Rows.Count > 0 && dgv.Columns.Count > 0)
+                if (value == GridControl.NewItemRowHandle)
                 {
-                    var first = dgv.Columns.Cast<DataGridViewColumn>().Where(c => c.Visible).OrderBy(c => c.DisplayIndex).FirstOrDefault();
-                    if (first != null) dgv.CurrentCell = dgv.Rows[dgv.Rows.Count - 1].Cells[first.Index];
+                    if (!newRow.Visible || newRow.Rows.Count == 0) return;
+                    newRowCurrent = true;
+                    newRow.Focus();
                     CheckFocusedRowChanged();
                     return;
                 }
+                if (newRowCurrent) PostNewRow();
                 if (value < 0 && value != GridControl.NewItemRowHandle) { dgv.ClearSelection(); return; }
                 base.FocusedRowHandle = value;
                 if (IsValidRowHandle(value) && value < dgv.Rows.Count && dgv.CurrentRow?.Index != value && dgv.Columns.Count > 0)
@@ -1126,15 +1147,14 @@ namespace DevExpress.XtraGrid.Views.Grid
             }
         }
 
-        public override bool IsValidRowHandle(int rowHandle) { return base.IsValidRowHandle(rowHandle) || (rowHandle == GridControl.NewItemRowHandle && dgv.AllowUserToAddRows); }
+        public override bool IsValidRowHandle(int rowHandle) { return base.IsValidRowHandle(rowHandle) || (rowHandle == GridControl.NewItemRowHandle && newRow.Visible); }
 
         public override object GetRowCellValue(int rowHandle, string fieldName)
         {
             if (rowHandle == GridControl.NewItemRowHandle)
             {
-                var row = dgv.CurrentRow != null && dgv.CurrentRow.IsNewRow ? dgv.CurrentRow : null;
                 var dc = map.FirstOrDefault(kv => string.Equals(kv.Value.FieldName, fieldName, StringComparison.OrdinalIgnoreCase)).Key;
-                return row != null && dc != null ? row.Cells[dc.Index].Value : null;
+                return newRow.Rows.Count > 0 && dc != null ? newRow.Rows[0].Cells[dc.Index].Value : null;
             }
             return base.GetRowCellValue(rowHandle, fieldName);
         }
@@ -1194,8 +1214,69 @@ namespace DevExpress.XtraGrid.Views.Grid
             if (RowCount > 0) FocusedRowHandle = Math.Max(0, FocusedRowHandle - page);
         }
 
-        public void ExpandAllGroups() { }
-        public void CollapseAllGroups() { }
+        // The new item row: a one-row grid of its own under (or over) the rows. Leaving it with values
+        // adds a row through the list's AddNew (so BindingSource.AddingNew supplies it), gives it the
+        // values, and raises RowUpdated with NewItemRowHandle.
+        private readonly DataGridView newRow = new DataGridView
+        {
+            Visible = false, AllowUserToAddRows = false, AllowUserToDeleteRows = false, AllowUserToResizeRows = false, AutoGenerateColumns = false,
+            ColumnHeadersVisible = false, RowHeadersVisible = false, ScrollBars = ScrollBars.None, EditMode = DataGridViewEditMode.EditOnEnter,
+            BackgroundColor = SystemColors.Window,
+        };
+        private bool newRowCurrent, posting;
+
+        public override bool UpdateCurrentRow() { if (newRowCurrent) PostNewRow(); return base.UpdateCurrentRow(); }
+
+        private void PostNewRow()
+        {
+            newRowCurrent = false;
+            if (posting || newRow.Rows.Count == 0) return;
+            newRow.EndEdit();
+            var cells = newRow.Rows[0].Cells.Cast<DataGridViewCell>().Where(c => c.Value != null && !(c.Value is DBNull) && !"".Equals(c.Value)).ToList();
+            var m = Manager;
+            if (cells.Count == 0 || m == null) return;
+            posting = true;
+            try
+            {
+                object item;
+                if (DataSource is BindingSource bs) item = bs.AddNew(); else { m.AddNew(); item = m.Current; }
+                var props = TypeDescriptor.GetProperties(item);
+                foreach (var c in cells)
+                {
+                    var p = props.Find(c.OwningColumn.DataPropertyName, true);
+                    if (p == null || p.IsReadOnly) continue;
+                    var t = Nullable.GetUnderlyingType(p.PropertyType) ?? p.PropertyType;
+                    object v = c.Value;
+                    try { if (!t.IsInstanceOfType(v)) v = t == typeof(Guid) ? new Guid(v.ToString()) : Convert.ChangeType(v, t); } catch (Exception) { continue; }
+                    p.SetValue(item, v);
+                }
+                m.EndCurrentEdit();
+                foreach (DataGridViewCell c in newRow.Rows[0].Cells) c.Value = null;
+                dgv.Invalidate();
+                RaiseRowUpdated(GridControl.NewItemRowHandle);
+            }
+            finally { posting = false; }
+        }
+
+        // Grouping: rows are shown ungrouped; with all groups collapsed a list of the group rows
+        // (the grouped column's text and its row count) takes the grid's place.
+        private readonly ListBox groupList = new ListBox { Dock = DockStyle.Fill, Visible = false, IntegralHeight = false };
+        private bool groupsCollapsed;
+        public void ExpandAllGroups() { groupsCollapsed = false; ShowGroups(); }
+        public void CollapseAllGroups() { groupsCollapsed = GroupCount > 0; ShowGroups(); }
+        /// <summary>Whether a group row (a negative handle) shows its rows.</summary>
+        public bool GetRowExpanded(int rowHandle) { return rowHandle < 0 && GroupCount > 0 && !groupsCollapsed; }
+        private void ShowGroups()
+        {
+            groupList.Visible = groupsCollapsed;
+            dgv.Visible = !groupsCollapsed;
+            if (!groupsCollapsed) return;
+            var col = Columns.FirstOrDefault(c => c.GroupIndex >= 0) ?? SortInfo.Select(i => i.Column).FirstOrDefault(c => c != null);
+            groupList.Items.Clear();
+            if (col == null) return;
+            foreach (var g in Enumerable.Range(0, RowCount).GroupBy(h => GetRowCellDisplayText(h, col)))
+                groupList.Items.Add(col.Caption + ": " + g.Key + " (" + g.Count() + ")");
+        }
     }
 }
 
