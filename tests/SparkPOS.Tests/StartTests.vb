@@ -41,4 +41,17 @@ Public Class StartTests
         Assert.True(SparkPOSUI.Helper.EnablePOS)
     End Sub
 
+    <Fact>
+    Public Sub A_tile_shows_its_screen_and_Back_returns_to_the_tiles()
+        TestDb.SignedIn()
+        Using frm As New SparkPOSUI.MainApp
+            frm.Show()
+            SparkPOSUI.WinView.Controller.Activate(frm.btnInventory)
+            Assert.IsType(Of SparkPOSUI.UCInventory)(SparkPOSUI.WinView.ActiveDocument.Control)
+            Assert.True(SparkPOSUI.WinView.ActiveDocument.Control.Visible)
+            SparkPOSUI.WinView.Controller.Back()
+            Assert.Null(SparkPOSUI.WinView.ActiveDocument)
+        End Using
+    End Sub
+
 End Class
