@@ -24,6 +24,10 @@ Partial Class MainApp
         Me.TileContainer1 = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.TileContainer(Me.components)
         Me.docInventory = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
         Me.btnInventory = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
+        Me.docPurchase = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnPurchase = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
+        Me.docPurchaseList = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnPurchaseList = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         CType(Me.DocumentManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.WindowsUIView1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TileContainer1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -82,6 +86,22 @@ Partial Class MainApp
         Me.btnInventory.Name = "btnInventory"
         Me.TileContainer1.Items.Add(Me.btnInventory)
         '
+        'docPurchase / btnPurchase
+        '
+        Me.docPurchase.Caption = "Purchase"
+        Me.docPurchase.ControlName = "UCPurchase"
+        Me.btnPurchase.Document = Me.docPurchase
+        Me.btnPurchase.Name = "btnPurchase"
+        Me.TileContainer1.Items.Add(Me.btnPurchase)
+        '
+        'docPurchaseList / btnPurchaseList
+        '
+        Me.docPurchaseList.Caption = "Purchase List"
+        Me.docPurchaseList.ControlName = "UCPurchaseV1"
+        Me.btnPurchaseList.Document = Me.docPurchaseList
+        Me.btnPurchaseList.Name = "btnPurchaseList"
+        Me.TileContainer1.Items.Add(Me.btnPurchaseList)
+        '
         'MainApp
         '
         Me.ClientSize = New System.Drawing.Size(1024, 700)
@@ -107,4 +127,8 @@ Partial Class MainApp
     Friend WithEvents TileContainer1 As DevExpress.XtraBars.Docking2010.Views.WindowsUI.TileContainer
     Friend WithEvents docInventory As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
     Friend WithEvents btnInventory As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
+    Friend WithEvents docPurchase As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnPurchase As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
+    Friend WithEvents docPurchaseList As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnPurchaseList As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
 End Class

@@ -114,8 +114,6 @@ Partial Public Class UCPurchase
         bsStockDetail = New BindingSource
         bsStockDetail.DataSource = ScreenMenuItem
         grdItems.DataSource = bsStockDetail
-        ' Clears the category card focus once its items are loaded into the item grid.
-        grdViewCategory.FocusedRowHandle = -1
         txtBarcode.Focus()
     End Sub
 

@@ -274,7 +274,7 @@ Partial Public Class UCPurchase
                 ' IsPosted is set only after JV.Save returns without throwing. An invoice whose
                 ' voucher failed stays unposted.
                 Dim Query As String = "Update tblInvoice Set IsPosted = 1 Where Inv_id = '" & Inv.Inv_id.ToString & "' "
-                Spark.Core.BL.Settings.RunCommand(Query)
+                Spark.Core.DL.Settings.RunCommand(Query)
             End If
             DW.Close()
         Catch ex As Exception
@@ -383,7 +383,7 @@ Partial Public Class UCPurchase
                 ' Only a new invoice takes the next system reference. An edited invoice keeps the
                 ' number it already has.
                 If ScreenModeInvoice = ScreenType.AddNew Then
-                    .inv_sysref = GetMaxInvoiceSysref(InvoiceTypePU.Invoicetype_id.ToString, clsPOSStation.ID, InvoiceTypePU.Seed, "")
+                    .inv_sysref = Data.GetMaxInvoiceSysref(InvoiceTypePU.Invoicetype_id.ToString, clsPOSStation.ID, InvoiceTypePU.Seed, "")
                 End If
                 ' An invoice whose first-base total is zero is saved with status 4 instead of the
                 ' status passed in.
@@ -616,5 +616,8 @@ Partial Public Class UCPurchase
     Public Enum ScreenType As Integer
         AddNew = 0
         Edit = 1
+        ' The menu kind (tblScreenMenuCategories.MenuScreen 2, purchase) that LoadDataTable reads
+        ' the menus of; the till asks for the same kind.
+        POS = 2
     End Enum
 End Class

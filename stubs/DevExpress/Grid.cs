@@ -1352,6 +1352,7 @@ namespace DevExpress.XtraGrid.Views.Layout
         private readonly FlowLayoutPanel panel = new FlowLayoutPanel { AutoScroll = true, BackColor = SystemColors.Window };
         private int[] order = new int[0];
         private int focused = GridControl.InvalidRowHandle, pageStart;
+        private bool unfocused; // code set an invalid handle: no card is focused until a card or the data position is chosen again
         private readonly List<Button> cards = new List<Button>();
 
         public event CardClickEventHandler CardClick;
@@ -1401,8 +1402,8 @@ namespace DevExpress.XtraGrid.Views.Layout
             get { return focused; }
             set
             {
-                if (IsValidRowHandle(value)) { focused = value; base.FocusedRowHandle = value; }
-                else { focused = value < 0 ? value : focused; CheckFocusedRowChanged(); }
+                if (IsValidRowHandle(value)) { unfocused = false; focused = value; base.FocusedRowHandle = value; }
+                else { unfocused = value < 0; focused = value < 0 ? value : focused; CheckFocusedRowChanged(); }
                 HighlightFocused();
             }
         }
@@ -1410,20 +1411,21 @@ namespace DevExpress.XtraGrid.Views.Layout
         protected override void OnPositionChanged()
         {
             var m = Manager;
-            if (m != null && m.Count > 0 && m.Position >= 0) focused = RowHandleOf(m.Position);
+            if (!unfocused && m != null && m.Count > 0 && m.Position >= 0) focused = RowHandleOf(m.Position);
             base.OnPositionChanged();
             HighlightFocused();
         }
 
         protected override void BindControl(object value) { }
-        protected override void OnDataChanged() { Rebuild(); }
+        protected override void OnDataChanged() { unfocused = false; Rebuild(); }
         internal override void OnColumnsChanged() { if (!IsLocked) Rebuild(); }
         internal override void OnSortChanged() { if (!IsLocked) Rebuild(); }
 
         private IEnumerable<GridColumn> ShownColumns()
         {
             var hidden = new HashSet<object>(HiddenFields());
-            return Columns.Where(c => c.Visible && !(c is LayoutViewColumn lc && lc.LayoutViewField != null && hidden.Contains(lc.LayoutViewField)))
+            // A layout column with a field shows while its field is on the card (not hidden), as the designer leaves Visible unset.
+            return Columns.Where(c => c is LayoutViewColumn lc && lc.LayoutViewField != null ? !hidden.Contains(lc.LayoutViewField) : c.Visible)
                           .OrderBy(c => c.VisibleIndex < 0 ? int.MaxValue : c.VisibleIndex);
         }
 
@@ -1452,7 +1454,7 @@ namespace DevExpress.XtraGrid.Views.Layout
             }
             order = idx.ToArray();
             var m = Manager;
-            focused = m != null && m.Count > 0 && m.Position >= 0 ? RowHandleOf(m.Position) : (n > 0 && focused >= 0 && focused < n ? focused : (n > 0 ? 0 : GridControl.InvalidRowHandle));
+            if (!unfocused) focused = m != null && m.Count > 0 && m.Position >= 0 ? RowHandleOf(m.Position) : (n > 0 && focused >= 0 && focused < n ? focused : (n > 0 ? 0 : GridControl.InvalidRowHandle));
             int page = PageSize;
             if (pageStart >= n) pageStart = page > 0 ? Math.Max(0, (n - 1) / page * page) : 0;
             BuildCards(page > 0 ? Math.Min(n, pageStart + page) : n);
