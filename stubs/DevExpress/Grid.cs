@@ -615,12 +615,35 @@ namespace DevExpress.XtraGrid.Views.Base
         internal override void SetDataSource(object value)
         {
             DetachManager();
+            if (addingSource != null) { addingSource.AddingNew -= SourceAddingNew; addingSource.ListChanged -= SourceListChanged; addingSource.CurrencyManager.ListChanged -= ClampPosition; }
+            addingSource = value as BindingSource;
+            if (addingSource != null) { addingSource.AddingNew += SourceAddingNew; addingSource.ListChanged += SourceListChanged; addingSource.CurrencyManager.ListChanged += ClampPosition; }
             dataSource = value;
             rawList = DevExpress.XtraEditors.Repository.ListHelper.GetList(value);
             if (Columns.Count == 0 && value != null && OptionsBehavior.AutoPopulateColumns) PopulateColumns();
             BindControl(value);
             lastFocused = FocusedRowHandle;
             OnDataChanged();
+        }
+
+        // A BindingSource given a shorter list: Mono's CurrencyManager keeps the old position past the
+        // end while it tells its bindings and the grid (subscribed after this view) about the new list.
+        private static readonly System.Reflection.FieldInfo listPosition = typeof(CurrencyManager).GetField("listposition", System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.Instance);
+        private void ClampPosition(object sender, ListChangedEventArgs e)
+        {
+            var cm = (CurrencyManager)sender;
+            if (listPosition != null && cm.Position >= cm.Count) listPosition.SetValue(cm, cm.Count - 1);
+        }
+
+        // Mono's BindingSource.AddNew leaves Position where it was; on .NET it moves to the new row.
+        private BindingSource addingSource;
+        private bool addingNew;
+        private void SourceAddingNew(object sender, AddingNewEventArgs e) { addingNew = true; }
+        private void SourceListChanged(object sender, ListChangedEventArgs e)
+        {
+            if (!addingNew || e.ListChangedType != ListChangedType.ItemAdded) return;
+            addingNew = false;
+            addingSource.Position = e.NewIndex;
         }
 
         /// <summary>Adds a column per field of the data source.</summary>
@@ -915,6 +938,20 @@ namespace DevExpress.XtraGrid.Views.Grid
         {
             if (e.KeyData != offered && KeyHook != null && KeyHook(e)) return true;
             return base.ProcessDataGridViewKey(e);
+        }
+        // When the data source is swapped for a shorter list, Mono rebuilds the rows while its
+        // CurrencyManager still holds the old position: moving or leaving the current cell then
+        // reads past the list. The rows are rebuilt anyway, so such a move is skipped.
+        protected override void OnCellLeave(DataGridViewCellEventArgs e)
+        {
+            if (e.RowIndex < 0 || e.RowIndex >= Rows.Count || e.ColumnIndex < 0 || e.ColumnIndex >= Rows.SharedRow(e.RowIndex).Cells.Count) return;
+            base.OnCellLeave(e);
+        }
+        protected override bool SetCurrentCellAddressCore(int columnIndex, int rowIndex, bool setAnchorCellAddress, bool validateCurrentCell, bool throughMouseClick)
+        {
+            try { return base.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick); }
+            catch (IndexOutOfRangeException) { return false; }
+            catch (ArgumentOutOfRangeException) { return false; }
         }
     }
 
