@@ -973,7 +973,8 @@ namespace DevExpress.XtraGrid.Views.Grid
                 KeyHook = e => GridControl != null && GridControl.RaiseProcessGridKey(e),
                 Dock = DockStyle.Fill, AutoGenerateColumns = false, SelectionMode = DataGridViewSelectionMode.FullRowSelect,
                 MultiSelect = false, AllowUserToAddRows = false, AllowUserToDeleteRows = false, AllowUserToResizeRows = false,
-                BackgroundColor = SystemColors.Window, RowHeadersWidth = 24, EditMode = DataGridViewEditMode.EditOnEnter,
+                // As DevExpress: a click focuses a cell (the Delete key then reaches KeyDown), typing or F2 opens its editor.
+                BackgroundColor = SystemColors.Window, RowHeadersWidth = 24, EditMode = DataGridViewEditMode.EditOnKeystrokeOrF2,
             };
             host.Controls.Add(dgv);
             host.Controls.Add(footer);
@@ -983,7 +984,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             newRow.DataError += (s, e) => { e.ThrowException = false; e.Cancel = false; };
             newRow.CellEnter += (s, e) => newRowCurrent = true;
             newRow.Leave += (s, e) => PostNewRow();
-            newRow.KeyDown += (s, e) => { OnKeyDown(e); if (!e.Handled && e.KeyCode == Keys.Enter) { PostNewRow(); e.Handled = true; } };
+            newRow.KeyHook = e => { if (e.KeyData != Keys.Enter) return false; newRow.EndEdit(); PostNewRow(); newRowCurrent = true; return true; };
             dgv.CellEnter += (s, e) => { if (newRowCurrent) PostNewRow(); };
             dgv.DataError += (s, e) => { e.ThrowException = false; e.Cancel = false; };
             dgv.CellFormatting += CellFormatting;
@@ -1006,6 +1007,11 @@ namespace DevExpress.XtraGrid.Views.Grid
                 UpdateFooter();
             };
             dgv.CurrentCellDirtyStateChanged += (s, e) => { if (dgv.CurrentCell is DataGridViewCheckBoxCell) dgv.CommitEdit(DataGridViewDataErrorContexts.Commit); };
+            dgv.CellEndEdit += LookupValue;
+            newRow.CellEndEdit += LookupValue;
+            dgv.CellFormatting += LookupText;
+            newRow.CellFormatting += LookupText;
+            dgv.EditingControlShowing += (s, e) => { if (e.Control is ComboBox cb && dgv.CurrentCell?.Value != null) try { cb.SelectedValue = dgv.CurrentCell.Value; } catch (Exception) { } };
             dgv.RowValidated += (s, e) => { if (rowDirty) { rowDirty = false; RaiseRowUpdated(HandleOfRow(e.RowIndex)); } };
         }
 
@@ -1090,6 +1096,31 @@ namespace DevExpress.XtraGrid.Views.Grid
 
         private void LookupChanged(object sender, EventArgs e) { OnColumnsChanged(); }
 
+        // Mono's combo box cell shows its value as it is and keeps the chosen text as its value:
+        // show the lookup's text for the value, and give the cell the value of the chosen text.
+        private static void LookupValue(object sender, DataGridViewCellEventArgs e)
+        {
+            var g = (DataGridView)sender;
+            var cell = e.RowIndex < 0 ? null : g.Rows[e.RowIndex].Cells[e.ColumnIndex];
+            if (cell?.Value is string text && Lookup(g, e.ColumnIndex, text, false, out var value)) cell.Value = value;
+        }
+        private static void LookupText(object sender, DataGridViewCellFormattingEventArgs e)
+        {
+            if (e.Value != null && !(e.Value is string) && Lookup((DataGridView)sender, e.ColumnIndex, e.Value, true, out var text)) { e.Value = text; e.FormattingApplied = true; }
+        }
+        private static bool Lookup(DataGridView g, int column, object key, bool byValue, out object result)
+        {
+            result = null;
+            if (column < 0 || !(g.Columns[column] is DataGridViewComboBoxColumn col) || !(col.DataSource is IList entries)) return false;
+            foreach (var entry in entries)
+            {
+                var props = TypeDescriptor.GetProperties(entry);
+                object value = props[col.ValueMember]?.GetValue(entry), text = Convert.ToString(props[col.DisplayMember]?.GetValue(entry));
+                if (byValue ? Equals(value, key) : Equals(text, key)) { result = byValue ? text : value; return true; }
+            }
+            return false;
+        }
+
         private Type FieldType(string field)
         {
             var list = List;
@@ -1105,7 +1136,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             bool allowNew = editable && OptionsView.NewItemRowPosition != NewItemRowPosition.None && OptionsBehavior.AllowAddRows != DefaultBoolean.False;
             newRow.Visible = allowNew;
             newRow.Dock = OptionsView.NewItemRowPosition == NewItemRowPosition.Top ? DockStyle.Top : DockStyle.Bottom;
-            dgv.AllowUserToDeleteRows = editable && OptionsBehavior.AllowDeleteRows == DefaultBoolean.True;
+            dgv.AllowUserToDeleteRows = false; // the Delete key is the screens' own (DevExpress deletes a row on Ctrl+Del only)
             dgv.ColumnHeadersVisible = OptionsView.ShowColumnHeaders;
             dgv.RowHeadersVisible = OptionsView.ShowIndicator;
             dgv.AutoSizeRowsMode = OptionsView.RowAutoHeight ? DataGridViewAutoSizeRowsMode.AllCells : DataGridViewAutoSizeRowsMode.None;
@@ -1251,13 +1282,13 @@ namespace DevExpress.XtraGrid.Views.Grid
             if (RowCount > 0) FocusedRowHandle = Math.Max(0, FocusedRowHandle - page);
         }
 
-        // The new item row: a one-row grid of its own under (or over) the rows. Leaving it with values
-        // adds a row through the list's AddNew (so BindingSource.AddingNew supplies it), gives it the
-        // values, and raises RowUpdated with NewItemRowHandle.
-        private readonly DataGridView newRow = new DataGridView
+        // The new item row: a one-row grid of its own under (or over) the rows. Leaving it (or Enter)
+        // with values adds a row through the list's AddNew (so BindingSource.AddingNew supplies it),
+        // gives it the values, focuses it and raises RowUpdated with NewItemRowHandle.
+        private readonly GridDataGridView newRow = new GridDataGridView
         {
             Visible = false, AllowUserToAddRows = false, AllowUserToDeleteRows = false, AllowUserToResizeRows = false, AutoGenerateColumns = false,
-            ColumnHeadersVisible = false, RowHeadersVisible = false, ScrollBars = ScrollBars.None, EditMode = DataGridViewEditMode.EditOnEnter,
+            ColumnHeadersVisible = false, RowHeadersVisible = false, ScrollBars = ScrollBars.None, EditMode = DataGridViewEditMode.EditOnKeystrokeOrF2,
             BackgroundColor = SystemColors.Window,
         };
         private bool newRowCurrent, posting;
@@ -1289,6 +1320,8 @@ namespace DevExpress.XtraGrid.Views.Grid
                 }
                 m.EndCurrentEdit();
                 foreach (DataGridViewCell c in newRow.Rows[0].Cells) c.Value = null;
+                int index = m.List.IndexOf(item);
+                if (index >= 0) m.Position = index;
                 dgv.Invalidate();
                 RaiseRowUpdated(GridControl.NewItemRowHandle);
             }
