@@ -120,7 +120,7 @@ Public Class GeneralHelp
 #End Region
 
 #Region "Report Designer"
-    Sub OpenDesigner(ByRef StrCustomReportName As String, ByRef CurrentReport As XtraReport, ByRef btnSaveDefault As SimpleButton)
+    Sub OpenDesigner(ByRef StrCustomReportName As String, ByRef CurrentReport As XtraReport, Optional ByRef btnSaveDefault As SimpleButton = Nothing)
         Dim MyDialog As New DevExpress.Utils.WaitDialogForm("Loading Report Designer ..please wait")
         Try
             If StrCustomReportName <> "" Then CurrentReport.LoadLayout(StrCustomReportName)

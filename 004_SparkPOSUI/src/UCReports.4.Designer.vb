@@ -167,7 +167,7 @@ Partial Class UCReports
         Me.btnDesingerItemStatistics.AppearanceHovered.Options.UseBackColor = True
         Me.btnDesingerItemStatistics.AppearanceHovered.Options.UseBorderColor = True
         Me.btnDesingerItemStatistics.ButtonStyle = DevExpress.XtraEditors.Controls.BorderStyles.UltraFlat
-        Me.btnDesingerItemStatistics.ContextMenuStrip = Me.cmsZReport
+        Me.btnDesingerItemStatistics.ContextMenuStrip = Me.cmsItemStatisticsReport
         Me.btnDesingerItemStatistics.Location = New System.Drawing.Point(662, 81)
         Me.btnDesingerItemStatistics.Name = "btnDesingerItemStatistics"
         Me.btnDesingerItemStatistics.Size = New System.Drawing.Size(100, 33)

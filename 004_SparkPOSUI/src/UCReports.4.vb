@@ -42,7 +42,7 @@ Partial Public Class UCReports
                 tblitemSlsQtyAmnt = MyData.GetItemSalesQtyAmount(lookupItemSalesWP.EditValue.ToString, "")
                 tblitemSlsProduct = MyData.GetItemSales_Product(lookupItemSalesWP.EditValue.ToString, "")
                 tblitemSlsVoid = MyData.GetItemSales_Void(lookupItemSalesWP.EditValue.ToString, "")
-                ReportDateSales = lookupItemSalesWP.ToString()
+                ReportDateSales = lookupItemSalesWP.Text
             ElseIf Spark.Core.Helper.IsDBNullOrEmptyString(dteItemSalesFrom.EditValue) = False And Spark.Core.Helper.IsDBNullOrEmptyString(dteItemSalesTill.EditValue) = False Then
                 tblitemSlsQtyAmnt = MyData.GetItemSalesQtyAmount("", ItemSales)
                 tblitemSlsProduct = MyData.GetItemSales_Product("", ItemSales)
@@ -116,7 +116,7 @@ Partial Public Class UCReports
         If Spark.Core.Helper.IsDBNullOrEmptyString(dteItemSalesFrom.EditValue) = False AndAlso Spark.Core.Helper.IsDBNullOrEmptyString(dteItemSalesTill.EditValue) = False Then
             ' Lists only work periods that lie wholly inside the range, starting on or after From
             ' and ending on or before Till, newest first.
-            tblWPItemSales = Spark.Core.BL.Fuctions.GetAllWithoutDeleted("vwWorkPeriod", " Convert(VARCHAR(8), StartDate, 112) >= '" & MyHelper.SQLdate(dteItemSalesFrom.DateTime) & "' AND Convert(VARCHAR(8), EndDate, 112) <= '" & MyHelper.SQLdate(dteItemSalesTill.DateTime) & "' ", " StartDate DESC")
+            tblWPItemSales = Fuctions.GetAllWithoutDeleted("vwWorkPeriod", " Convert(VARCHAR(8), StartDate, 112) >= '" & MyHelper.SQLdate(dteItemSalesFrom.DateTime) & "' AND Convert(VARCHAR(8), EndDate, 112) <= '" & MyHelper.SQLdate(dteItemSalesTill.DateTime) & "' ", " StartDate DESC")
             lookupItemSalesWP.Properties.DataSource = tblWPItemSales
         End If
     End Sub

@@ -178,7 +178,7 @@ Partial Public Class UCReports
             StrCustomReportZ = GetSetting("SparkPOS", "Custom Reports", "ZReport", "")
             ' The wait dialog is sent behind so the designer window appears in front of it.
             loadingFrm.SendToBack()
-            MyHelper.OpenDesigner(StrCustomReportZ, XtraZReport, btnShowPrintPreviewZReport)
+            MyHelper.OpenDesigner(StrCustomReportZ, XtraZReport, btnPrintZrpt)
             ' Whatever StrCustomReportZ holds after the designer closes is stored as the default Z
             ' report layout.
             SaveSetting("SparkPOS", "Custom Reports", "ZReport", StrCustomReportZ)

@@ -1,0 +1,6 @@
+''' <summary>
+''' Item sales by quantity (GetItemSalesQtyAmount).
+''' </summary>
+Public Class SubrptItemSales_Qty
+
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' The accounts (UCReports, GetAcountList).
+''' </summary>
+Public Class rptAccountList
+
+End Class
