@@ -1017,7 +1017,7 @@ namespace DevExpress.XtraGrid.Views.Grid
                 dc.ReadOnly = !colEditable;
                 dc.SortMode = DataGridViewColumnSortMode.Automatic;
                 var a = c.AppearanceCell;
-                if (a.Font != null) dc.DefaultCellStyle.Font = a.Font;
+                if (a.Font != null) { dc.DefaultCellStyle.Font = a.Font; dgv.RowTemplate.Height = Math.Max(dgv.RowTemplate.Height, a.Font.Height + 8); }
                 if (a.ForeColor != Color.Empty) dc.DefaultCellStyle.ForeColor = a.ForeColor;
                 if (a.BackColor != Color.Empty) dc.DefaultCellStyle.BackColor = a.BackColor;
                 if (a.TextOptions.HAlignment == HorzAlignment.Far) dc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight;
@@ -1028,7 +1028,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             if (OptionsView.ColumnAutoWidth && dgv.Columns.Count > 0) dgv.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill;
             if (Appearance.Row.Font != null) dgv.DefaultCellStyle.Font = Appearance.Row.Font;
             if (Appearance.HeaderPanel.Font != null) dgv.ColumnHeadersDefaultCellStyle.Font = Appearance.HeaderPanel.Font;
-            if (Appearance.FocusedRow.BackColor != Color.Empty) dgv.DefaultCellStyle.SelectionBackColor = Appearance.FocusedRow.BackColor;
+            if (Appearance.FocusedRow.BackColor != Color.Empty) { dgv.DefaultCellStyle.SelectionBackColor = Appearance.FocusedRow.BackColor; dgv.DefaultCellStyle.SelectionForeColor = dgv.DefaultCellStyle.ForeColor; }
             if (Appearance.FocusedRow.ForeColor != Color.Empty) dgv.DefaultCellStyle.SelectionForeColor = Appearance.FocusedRow.ForeColor;
             UpdateFooter();
         }

@@ -259,7 +259,7 @@ Public Class ReportsTests
     End Sub
 
     ''' <summary>
-    ''' Answers the designer that GeneralHelp.OpenDesigner shows (the label gets Text, Save, close)
+    ''' Answers the designer that GeneralHelp.OpenDesigner shows (the label gets Text, Save and close)
     ''' and then its save dialog (the layout file File).
     ''' </summary>
     Private Shared Sub DesignAndSave(ByVal Label As String, ByVal Text As String, ByVal File As String)
@@ -268,8 +268,7 @@ Public Class ReportsTests
                                  Dim f As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Visible AndAlso x.Modal)
                                  If TypeOf f Is DevExpress.XtraReports.UserDesigner.XRDesignFormEx Then
                                      Controls(Of DataGridView)(f).Single.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells(0).Value = Label).Cells(1).Value = Text
-                                     Controls(Of Button)(f).Single(Function(b) b.Text = "Save").PerformClick()
-                                     f.Close()
+                                     Controls(Of Button)(f).Single(Function(b) b.Text = "Save and close").PerformClick()
                                  ElseIf f IsNot Nothing AndAlso f.Text = "Save As" Then
                                      tmr.Stop()
                                      Controls(Of ComboBox)(f).First(Function(c) c.Text = "").Text = File
