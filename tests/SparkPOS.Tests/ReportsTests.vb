@@ -199,7 +199,7 @@ Public Class ReportsTests
         Clear(uc.dteSearchZrpt)
         Assert.Equal(2, uc.grdViewWorkPeriodZrpt.RowCount)
         uc.grdViewWorkPeriodZrpt.FocusedRowHandle = 0
-        Raise(Controls(Of DataGridView)(uc.grdWorkPeriodZrpt).Single, "OnClick")
+        Raise(Controls(Of DataGridView)(uc.grdWorkPeriodZrpt).First, "OnClick")
         Dim Page As String = Shown(uc.DocumentViewerZrpt)
         Assert.StartsWith("My Company", Page)
         Assert.Matches("Drinks +Tea - pcs +3 +9\s+Food +Cake - pcs +1 +5\s", Page)
