@@ -12,8 +12,10 @@ Public Class StartTests
             frm.txtPassword.Text = "wrong"
             TestDb.Messages.Clear()
             frm.btnLogin.PerformClick()
+            frm.txtPassword.Text = "wrong again"
+            frm.btnLogin.PerformClick()
             Assert.Equal(DialogResult.None, frm.DialogResult)
-            Assert.Single(TestDb.Messages)
+            Assert.Equal(2, TestDb.Messages.Count)
             frm.txtPassword.Text = "admin"
             frm.btnLogin.PerformClick()
             Assert.Equal(DialogResult.OK, frm.DialogResult)

@@ -20,14 +20,14 @@ Public Module TestDb
     Public QuestionAnswer As DialogResult = DialogResult.Yes
 
     Sub New()
-        AddHandler SparkPOSUI.Helper.MsgBox.Shown, Sub()
-                                                       Messages.Add(SparkPOSUI.Helper.MsgBox.lblMessage.Text)
-                                                       SparkPOSUI.Helper.MsgBox.Close()
-                                                   End Sub
-        AddHandler SparkPOSUI.Helper.MsgBoxQ.Shown, Sub()
-                                                        Messages.Add(SparkPOSUI.Helper.MsgBoxQ.lblMessage.Text)
-                                                        SparkPOSUI.Helper.MsgBoxQ.DialogResult = QuestionAnswer
-                                                    End Sub
+        AddHandler SparkPOSUI.Helper.MsgBox.VisibleChanged, Sub() Answer(SparkPOSUI.Helper.MsgBox, SparkPOSUI.Helper.MsgBox.lblMessage.Text, DialogResult.OK)
+        AddHandler SparkPOSUI.Helper.MsgBoxQ.VisibleChanged, Sub() Answer(SparkPOSUI.Helper.MsgBoxQ, SparkPOSUI.Helper.MsgBoxQ.lblMessage.Text, QuestionAnswer)
+    End Sub
+
+    Private Sub Answer(ByVal frm As Form, ByVal Text As String, ByVal Result As DialogResult)
+        If Not frm.Visible Then Exit Sub
+        Messages.Add(Text)
+        frm.BeginInvoke(Sub() frm.DialogResult = Result)
     End Sub
 
     Public Function Connection(ByVal DatabaseName As String) As SqlConnection
