@@ -22,6 +22,8 @@ Partial Class MainApp
         Me.DocumentManager1 = New DevExpress.XtraBars.Docking2010.DocumentManager(Me.components)
         Me.WindowsUIView1 = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.WindowsUIView(Me.components)
         Me.TileContainer1 = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.TileContainer(Me.components)
+        Me.docVouchers = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnVouchers = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         CType(Me.DocumentManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.WindowsUIView1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TileContainer1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -72,6 +74,17 @@ Partial Class MainApp
         '
         Me.TileContainer1.Name = "TileContainer1"
         '
+        'docVouchers
+        '
+        Me.docVouchers.Caption = "Vouchers"
+        Me.docVouchers.ControlName = "UCVoucher"
+        '
+        'btnVouchers
+        '
+        Me.btnVouchers.Document = Me.docVouchers
+        Me.btnVouchers.Name = "btnVouchers"
+        Me.TileContainer1.Items.Add(Me.btnVouchers)
+        '
         'MainApp
         '
         Me.ClientSize = New System.Drawing.Size(1024, 700)
@@ -95,4 +108,6 @@ Partial Class MainApp
     Friend WithEvents DocumentManager1 As DevExpress.XtraBars.Docking2010.DocumentManager
     Friend WithEvents WindowsUIView1 As DevExpress.XtraBars.Docking2010.Views.WindowsUI.WindowsUIView
     Friend WithEvents TileContainer1 As DevExpress.XtraBars.Docking2010.Views.WindowsUI.TileContainer
+    Friend WithEvents docVouchers As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnVouchers As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
 End Class

@@ -27,8 +27,7 @@ Partial Public Class UCVoucher
 
         End If
         SetTexts()
-        ' LoadDataTable must run before SetDataBinding, because the binding source takes whatever
-        ' JVList holds at that moment.
+        ' The binding source takes the first list (today's or the work period's) in SetDataBinding.
         LoadDataTable()
         SetDataBinding()
         RepositoryItemLookUpEditAccount.DataSource = ThirdPartyList
@@ -71,7 +70,7 @@ Partial Public Class UCVoucher
     ''' AddingNew handler. It builds the new row through vwJV.NewJV and keeps Me.JV pointing at it,
     ''' so the button handlers can set JvType_id right after calling AddNew.
     ''' </summary>
-    Private Sub SetDefaults(sender As Object, e As AddingNewEventArgs)
+    Private Sub SetDefaults(sender As Object, e As System.ComponentModel.AddingNewEventArgs)
         JV = vwJV.NewJV
         e.NewObject = JV
     End Sub
@@ -159,7 +158,6 @@ Partial Public Class UCVoucher
     End Sub
 
     Private Sub LoadDataTable()
-        JVList = ListRespond.JVList("")
         JVTypeList = ListRespond.JvTypeList
         AcccountLists = ListRespond.vwAccountLists
         ThirdPartyList = ListRespond.ThirdPartyList
@@ -204,12 +202,12 @@ Partial Public Class UCVoucher
         End If
         If strFilter <> "" Then
             JVList = ListRespond.JVList(strFilter)
-            grdJV.DataSource = JVList
+            bsJV.DataSource = JVList
 
         Else
             ' For non-admins the filter is never empty, so only admins reach a full reload here.
             If (Helper.User.IsSysAdmin) Then JVList = ListRespond.JVList("")
-            grdJV.DataSource = JVList
+            bsJV.DataSource = JVList
 
         End If
         grdJV.Update()
@@ -231,23 +229,23 @@ Partial Public Class UCVoucher
     End Sub
 
     Private Sub dteFromDate_ButtonClick_1(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles dteFromDate.ButtonClick
-        ' The close button empties the date. An empty date turns the date filter off in
+        ' The delete button empties the date. An empty date turns the date filter off in
         ' btnFilter_Click.
-        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Close Then
+        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Delete Then
             dteFromDate.EditValue = Nothing
 
         End If
     End Sub
 
     Private Sub dteTillDate_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles dteTillDate.ButtonClick
-        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Close Then
+        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Delete Then
             dteTillDate.EditValue = Nothing
 
         End If
     End Sub
 
     Private Sub LookupJvType_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles LookupJvType.ButtonClick
-        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Close Then
+        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Delete Then
             LookupJvType.EditValue = Nothing
 
         End If
@@ -300,7 +298,7 @@ Partial Public Class UCVoucher
 
                 ' The row is deleted in the database first. Only then is it removed from the
                 ' binding source and the list reloaded.
-                Spark.Core.BL.Fuctions.Delete(JV.Jv_id.ToString(), "tblJV", "Jv_id")
+                Fuctions.Delete(JV.Jv_id.ToString(), "tblJV", "Jv_id")
                 bsJV.RemoveCurrent()
                 RefreshData()
                 wait.Close()
@@ -327,7 +325,6 @@ Partial Public Class UCVoucher
 
         JVList = ListRespond.JVList("")
         bsJV.DataSource = JVList
-        grdJV.DataSource = JVList
         ScreenMode = ScreenType.Edit
 
     End Sub
@@ -398,7 +395,7 @@ Partial Public Class UCVoucher
                 ' type. An edit keeps its existing number.
                 If ScreenMode = ScreenType.AddNew Then
 
-                    Dim I = Spark.Core.BL.Data.GetMaxJVSysref(JV.JvType_id.ToString, "")
+                    Dim I = Data.GetMaxJVSysref(JV.JvType_id.ToString, "")
                     Me.JV.SysRef = I
 
                     Me.JV.Save(True, JVDetaillst)
@@ -409,8 +406,8 @@ Partial Public Class UCVoucher
 
                 End If
                 wait.Close()
-                Spark.Core.BL.Helper.MsgBox.Display("Update done", frmMsg.ImagesType.Info)
-                Spark.Core.BL.Helper.MsgBox.ShowDialog()
+                Helper.MsgBox.Display("Update done", frmMsg.ImagesType.Info)
+                Helper.MsgBox.ShowDialog()
                 ' EndEdit commits the bound fields after the save. RefreshData then reloads the
                 ' full unfiltered list and returns the screen to Edit mode.
                 bsJV.EndEdit()
