@@ -618,6 +618,7 @@ namespace DevExpress.XtraGrid.Views.Base
             dataSource = value;
             rawList = DevExpress.XtraEditors.Repository.ListHelper.GetList(value);
             if (Columns.Count == 0 && value != null && OptionsBehavior.AutoPopulateColumns) PopulateColumns();
+            EnsureManager(); // before the control binds, so ManagerListChanged runs ahead of its handlers
             BindControl(value);
             lastFocused = FocusedRowHandle;
             OnDataChanged();
@@ -658,7 +659,14 @@ namespace DevExpress.XtraGrid.Views.Base
         }
 
         private void ManagerPositionChanged(object sender, EventArgs e) { OnPositionChanged(); }
-        private void ManagerListChanged(object sender, ListChangedEventArgs e) { if (updateLock == 0) OnDataChanged(); }
+        private void ManagerListChanged(object sender, ListChangedEventArgs e)
+        {
+            // Mono's CurrencyManager keeps its old position while a BindingSource's list is replaced
+            // by a shorter one, and the bound grid and editors then fail on it: bring it in range.
+            if (manager != null && manager.Position >= manager.Count) ListPosition.SetValue(manager, manager.Count - 1);
+            if (updateLock == 0) OnDataChanged();
+        }
+        private static readonly System.Reflection.FieldInfo ListPosition = typeof(CurrencyManager).GetField("listposition", System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.Instance);
 
         /// <summary>The rows in view order.</summary>
         protected IList List { get { var m = Manager; return m != null ? m.List : rawList; } }

@@ -261,8 +261,10 @@ Public Class VouchersTests
     Public Sub Delete_asks_first_and_marks_the_voucher_deleted()
         TestDb.SignedIn()
         AddVoucher(RV, 1, Now.Date)
+        AddVoucher(RV, 2, Now.Date)
         Using app As New SparkPOSUI.MainApp
             Dim uc = Open(app)
+            uc.grdViewJV.FocusedRowHandle = 1
             TestDb.QuestionAnswer = DialogResult.No
             Try
                 uc.btnDelete.PerformClick()
@@ -273,9 +275,9 @@ Public Class VouchersTests
             TestDb.Messages.Clear()
             uc.btnDelete.PerformClick()
             Assert.Equal({"Are You sure you want to delete the selected JV?", "Deleted done"}, TestDb.Messages)
-            Assert.Equal("", SysRefs(uc))
+            Assert.Equal("1RV", SysRefs(uc))
         End Using
-        Assert.Equal(1, Rows("SELECT * FROM tblJV WHERE Deleted = 1").Rows.Count)
+        Assert.Equal(2, Rows("SELECT SysRef FROM tblJV WHERE Deleted = 1").Rows(0)(0))
     End Sub
 
     <Fact>
@@ -283,12 +285,9 @@ Public Class VouchersTests
         TestDb.SignedIn()
         AddVoucher(PU, 1, Now.Date, Auto:=True)
         Using app As New SparkPOSUI.MainApp
-            IO.File.AppendAllText("/tmp/trace12", "open" & vbLf)
             Dim uc = Open(app)
-            IO.File.AppendAllText("/tmp/trace12", "opened " & uc.grdViewJV.RowCount & vbLf)
             TestDb.Messages.Clear()
             uc.btnEdit.PerformClick()
-            IO.File.AppendAllText("/tmp/trace12", "edit" & vbLf)
             uc.btnDelete.PerformClick()
             Assert.Equal({"Can't Edit because it's Auto Generated From POS.", "Can't delete because it's Auto Generated From POS."}, TestDb.Messages)
             Assert.Same(uc.pgList, uc.NavigationFrame1.SelectedPage)
