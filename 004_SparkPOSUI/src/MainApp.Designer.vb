@@ -26,6 +26,8 @@ Partial Class MainApp
         Me.btnInventory = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         Me.docReports = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
         Me.btnReports = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
+        Me.docVouchers = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnVouchers = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         CType(Me.DocumentManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.WindowsUIView1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TileContainer1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -92,6 +94,17 @@ Partial Class MainApp
         Me.btnReports.Name = "btnReports"
         Me.TileContainer1.Items.Add(Me.btnReports)
         '
+        'docVouchers
+        '
+        Me.docVouchers.Caption = "Vouchers"
+        Me.docVouchers.ControlName = "UCVoucher"
+        '
+        'btnVouchers
+        '
+        Me.btnVouchers.Document = Me.docVouchers
+        Me.btnVouchers.Name = "btnVouchers"
+        Me.TileContainer1.Items.Add(Me.btnVouchers)
+        '
         'MainApp
         '
         Me.ClientSize = New System.Drawing.Size(1024, 700)
@@ -119,4 +132,6 @@ Partial Class MainApp
     Friend WithEvents btnInventory As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
     Friend WithEvents docReports As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
     Friend WithEvents btnReports As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
+    Friend WithEvents docVouchers As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnVouchers As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
 End Class
