@@ -24,6 +24,10 @@ Partial Class MainApp
         Me.TileContainer1 = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.TileContainer(Me.components)
         Me.docInventory = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
         Me.btnInventory = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
+        Me.docReports = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnReports = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
+        Me.docVouchers = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnVouchers = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         CType(Me.DocumentManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.WindowsUIView1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TileContainer1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -82,6 +86,25 @@ Partial Class MainApp
         Me.btnInventory.Name = "btnInventory"
         Me.TileContainer1.Items.Add(Me.btnInventory)
         '
+        'docReports / btnReports
+        '
+        Me.docReports.Caption = "Reports"
+        Me.docReports.ControlName = "UCReports"
+        Me.btnReports.Document = Me.docReports
+        Me.btnReports.Name = "btnReports"
+        Me.TileContainer1.Items.Add(Me.btnReports)
+        '
+        'docVouchers
+        '
+        Me.docVouchers.Caption = "Vouchers"
+        Me.docVouchers.ControlName = "UCVoucher"
+        '
+        'btnVouchers
+        '
+        Me.btnVouchers.Document = Me.docVouchers
+        Me.btnVouchers.Name = "btnVouchers"
+        Me.TileContainer1.Items.Add(Me.btnVouchers)
+        '
         'MainApp
         '
         Me.ClientSize = New System.Drawing.Size(1024, 700)
@@ -107,4 +130,8 @@ Partial Class MainApp
     Friend WithEvents TileContainer1 As DevExpress.XtraBars.Docking2010.Views.WindowsUI.TileContainer
     Friend WithEvents docInventory As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
     Friend WithEvents btnInventory As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
+    Friend WithEvents docReports As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnReports As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
+    Friend WithEvents docVouchers As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnVouchers As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
 End Class

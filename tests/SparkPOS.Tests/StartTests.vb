@@ -12,8 +12,10 @@ Public Class StartTests
             frm.txtPassword.Text = "wrong"
             TestDb.Messages.Clear()
             frm.btnLogin.PerformClick()
+            frm.txtPassword.Text = "wrong again"
+            frm.btnLogin.PerformClick()
             Assert.Equal(DialogResult.None, frm.DialogResult)
-            Assert.Single(TestDb.Messages)
+            Assert.Equal(2, TestDb.Messages.Count)
             frm.txtPassword.Text = "admin"
             frm.btnLogin.PerformClick()
             Assert.Equal(DialogResult.OK, frm.DialogResult)
@@ -39,6 +41,19 @@ Public Class StartTests
         Assert.Equal(1, SparkPOSUI.Helper.dtSetting.Rows.Count)
         Assert.NotEqual("", SparkPOSUI.Helper.WorkPeriod_Id)
         Assert.True(SparkPOSUI.Helper.EnablePOS)
+    End Sub
+
+    <Fact>
+    Public Sub A_tile_shows_its_screen_and_Back_returns_to_the_tiles()
+        TestDb.SignedIn()
+        Using frm As New SparkPOSUI.MainApp
+            frm.Show()
+            SparkPOSUI.WinView.Controller.Activate(frm.btnInventory)
+            Assert.IsType(Of SparkPOSUI.UCInventory)(SparkPOSUI.WinView.ActiveDocument.Control)
+            Assert.True(SparkPOSUI.WinView.ActiveDocument.Control.Visible)
+            SparkPOSUI.WinView.Controller.Back()
+            Assert.Null(SparkPOSUI.WinView.ActiveDocument)
+        End Using
     End Sub
 
 End Class
