@@ -425,15 +425,6 @@ namespace DevExpress.XtraEditors
         public AppearanceObject Appearance { get; } = new AppearanceObject();
         public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
         public FormBorderEffect FormBorderEffect { get; set; }
-
-        // Shown on every ShowDialog, as on .NET (Mono raises it only the first time a form is shown).
-        private bool shownOnce;
-        protected override void OnShown(EventArgs e) { shownOnce = true; base.OnShown(e); }
-        protected override void OnVisibleChanged(EventArgs e)
-        {
-            base.OnVisibleChanged(e);
-            if (Visible && Modal && shownOnce && IsHandleCreated) BeginInvoke((Action)(() => { if (Visible) base.OnShown(EventArgs.Empty); }));
-        }
     }
 
     public class XtraUserControl : UserControl

@@ -615,9 +615,9 @@ namespace DevExpress.XtraGrid.Views.Base
         internal override void SetDataSource(object value)
         {
             DetachManager();
-            if (addingSource != null) { addingSource.AddingNew -= SourceAddingNew; addingSource.ListChanged -= SourceListChanged; addingSource.CurrencyManager.ListChanged -= ClampPosition; }
+            if (addingSource != null) { addingSource.AddingNew -= SourceAddingNew; addingSource.ListChanged -= SourceListChanged; }
             addingSource = value as BindingSource;
-            if (addingSource != null) { addingSource.AddingNew += SourceAddingNew; addingSource.ListChanged += SourceListChanged; addingSource.CurrencyManager.ListChanged += ClampPosition; }
+            if (addingSource != null) { addingSource.AddingNew += SourceAddingNew; addingSource.ListChanged += SourceListChanged; }
             dataSource = value;
             rawList = DevExpress.XtraEditors.Repository.ListHelper.GetList(value);
             if (Columns.Count == 0 && value != null && OptionsBehavior.AutoPopulateColumns) PopulateColumns();
@@ -625,15 +625,6 @@ namespace DevExpress.XtraGrid.Views.Base
             BindControl(value);
             lastFocused = FocusedRowHandle;
             OnDataChanged();
-        }
-
-        // A BindingSource given a shorter list: Mono's CurrencyManager keeps the old position past the
-        // end while it tells its bindings and the grid (subscribed after this view) about the new list.
-        private static readonly System.Reflection.FieldInfo listPosition = typeof(CurrencyManager).GetField("listposition", System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.Instance);
-        private void ClampPosition(object sender, ListChangedEventArgs e)
-        {
-            var cm = (CurrencyManager)sender;
-            if (listPosition != null && cm.Position >= cm.Count) listPosition.SetValue(cm, cm.Count - 1);
         }
 
         // Mono's BindingSource.AddNew leaves Position where it was; on .NET it moves to the new row.
