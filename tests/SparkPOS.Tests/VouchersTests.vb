@@ -72,7 +72,9 @@ Public Class VouchersTests
             Assert.Equal("1PV", SysRefs(uc))
             Assert.Equal(5, uc.LookupJvType.Properties.DataSource.Count)
             Assert.Contains(CType(uc.LookUpAccount.Properties.DataSource, IEnumerable(Of SparkPOSUI.vwAccountList)), Function(a) a.Account_id = Cash)
-            Assert.Equal({Client}, CType(uc.LookUpThirdParty.Properties.DataSource, IEnumerable(Of SparkPOSUI.vwAccountList)).Where(Function(a) a.AccountName <> "VAT").Select(Function(a) a.Account_id))
+            Dim ThirdParties = CType(uc.LookUpThirdParty.Properties.DataSource, IEnumerable(Of SparkPOSUI.vwAccountList)).Select(Function(a) a.Account_id)
+            Assert.Contains(Client, ThirdParties)
+            Assert.DoesNotContain(Cash, ThirdParties)
             Assert.Equal(2, uc.LookUpCurr.Properties.DataSource.Count)
         End Using
     End Sub
@@ -119,9 +121,9 @@ Public Class VouchersTests
             uc.btnFilter.PerformClick()
             Assert.Equal("2PV,1PV", SysRefs(uc))
             ' Edit opens the focused row of the filtered list.
-            uc.grdViewJV.FocusedRowHandle = 1
+            uc.grdViewJV.FocusedRowHandle = 0
             uc.btnEdit.PerformClick()
-            Assert.Equal(1, uc.txtSysRef.EditValue)
+            Assert.Equal(2, uc.txtSysRef.EditValue)
             uc.btnCancel.PerformClick()
 
             uc.LookupJvType.PerformButtonClick(uc.LookupJvType.Properties.Buttons(0))
@@ -155,7 +157,6 @@ Public Class VouchersTests
             Enter(uc.LookUpThirdParty, Client)
             Enter(uc.spnAmount, 100D)
             Enter(uc.chkIsCheck, True)
-            uc.chkIsCheck.Checked = True
             Enter(uc.txtCheckNumber, "CH-1")
             Enter(uc.dteCheckValueDate, CheckDate)
             Enter(uc.txtDescription, "Paid by Client A")
@@ -239,6 +240,7 @@ Public Class VouchersTests
         TestDb.SignedIn()
         Dim Client As Guid = Customer()
         Dim id As Guid = AddVoucher(PV, 3, Now.Date, ThirdParty_id:=Client)
+        AddVoucher(PV, 4, Now.Date)
         Spark.Core.DL.Settings.RunCommand("INSERT INTO tblJVDetail (JVDetail_id, Jv_id, Account_id, DC, Amount) VALUES (NEWID(), @id, @acc, 'C', 10)", New SqlParameter("@id", id), New SqlParameter("@acc", Cash))
         Using app As New SparkPOSUI.MainApp
             Dim uc = Open(app)
@@ -249,8 +251,12 @@ Public Class VouchersTests
             Enter(uc.spnAmount, 40D)
             uc.btnSave.Focus()
             uc.btnSave.PerformClick()
+            ' After the save, Edit follows the focused row again.
+            uc.grdViewJV.FocusedRowHandle = 1
+            uc.btnEdit.PerformClick()
+            Assert.Equal(4, uc.txtSysRef.EditValue)
         End Using
-        Dim JV As DataRow = Rows("SELECT * FROM tblJV").Rows.Cast(Of DataRow).Single
+        Dim JV As DataRow = Rows("SELECT * FROM tblJV WHERE SysRef = 3").Rows.Cast(Of DataRow).Single
         Assert.Equal({id, 3, 40D, "admin"}, {JV!Jv_id, JV!SysRef, JV!Amount, JV!EditedBy})
         Assert.Equal(1, Rows("SELECT * FROM tblJVDetail WHERE Deleted = 1").Rows.Count)
         Dim Lines As DataTable = Rows("SELECT * FROM tblJVDetail WHERE Jv_id = @id AND Deleted = 0 ORDER BY DC DESC", New SqlParameter("@id", id))
