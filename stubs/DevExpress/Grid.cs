@@ -615,7 +615,9 @@ namespace DevExpress.XtraGrid.Views.Base
         internal override void SetDataSource(object value)
         {
             DetachManager();
+            if (dataSource is BindingSource oldSource) { oldSource.AddingNew -= SourceAddingNew; oldSource.ListChanged -= SourceListChanged; }
             dataSource = value;
+            if (value is BindingSource source) { source.AddingNew += SourceAddingNew; source.ListChanged += SourceListChanged; }
             rawList = DevExpress.XtraEditors.Repository.ListHelper.GetList(value);
             if (Columns.Count == 0 && value != null && OptionsBehavior.AutoPopulateColumns) PopulateColumns();
             EnsureManager(); // before the control binds, so ManagerListChanged runs ahead of its handlers
@@ -665,6 +667,17 @@ namespace DevExpress.XtraGrid.Views.Base
             // by a shorter one, and the bound grid and editors then fail on it: bring it in range.
             if (manager != null && manager.Position >= manager.Count) ListPosition.SetValue(manager, manager.Count - 1);
             if (updateLock == 0) OnDataChanged();
+        }
+
+        // BindingSource.AddNew makes the new row current, as in .NET (Mono leaves the old row current);
+        // the BindingSource tells this after its CurrencyManager and the grid have the row.
+        private bool addingNew;
+        private void SourceAddingNew(object sender, AddingNewEventArgs e) { addingNew = true; }
+        private void SourceListChanged(object sender, ListChangedEventArgs e)
+        {
+            if (!addingNew || e.ListChangedType != ListChangedType.ItemAdded) return;
+            addingNew = false;
+            ((BindingSource)sender).Position = e.NewIndex;
         }
         private static readonly System.Reflection.FieldInfo ListPosition = typeof(CurrencyManager).GetField("listposition", System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.Instance);
 

@@ -147,10 +147,12 @@ Public Class VouchersTests
         TestDb.SignedIn()
         Dim Client As Guid = Customer()
         Dim CheckDate As Date = Now.Date.AddDays(30)
+        AddVoucher(PV, 1, Now.Date)
         Using app As New SparkPOSUI.MainApp
             Dim uc = Open(app)
             uc.btnRV.PerformClick()
             Assert.Same(uc.pgDetail, uc.NavigationFrame1.SelectedPage)
+            Assert.Equal({"0", ""}, {uc.txtSysRef.Text, uc.txtDescription.Text})
             Enter(uc.LookUpCurr, EUR)
             Enter(uc.spnRate, 1.5D)
             Enter(uc.LookUpAccount, Cash)
@@ -165,9 +167,10 @@ Public Class VouchersTests
             uc.btnSave.PerformClick()
             Assert.Equal({"Update done"}, TestDb.Messages)
             Assert.Same(uc.pgList, uc.NavigationFrame1.SelectedPage)
-            Assert.Equal("1RV", SysRefs(uc))
+            Assert.Equal("1PV,1RV", SysRefs(uc))
         End Using
-        Dim JV As DataRow = Rows("SELECT * FROM tblJV").Rows(0)
+        Assert.Equal(10D, CDec(Rows("SELECT Amount FROM tblJV WHERE JvType_id = @pv", New SqlParameter("@pv", PV)).Rows(0)(0)))
+        Dim JV As DataRow = Rows("SELECT * FROM tblJV WHERE JvType_id = @rv", New SqlParameter("@rv", RV)).Rows(0)
         Assert.Equal({RV, 1, EUR, 1.5D, 100D, Cash, Client, True, "CH-1", CheckDate, "Paid by Client A"},
                      {JV!JvType_id, JV!SysRef, JV!Curr_id, JV!Rate, JV!Amount, JV!Account_id, JV!ThirdParty_id, JV!IsCheck, JV!CheckNumber, JV!CheckValueDate, JV!Description})
         Dim Lines As DataTable = Rows("SELECT * FROM tblJVDetail WHERE Jv_id = @id ORDER BY DC DESC", New SqlParameter("@id", JV!Jv_id))
