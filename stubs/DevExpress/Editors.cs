@@ -629,7 +629,13 @@ namespace DevExpress.XtraEditors
         public event EventHandler EditValueChanged;
         public event ChangingEventHandler EditValueChanging;
 
-        protected BaseEdit() { Size = new Size(100, 20); }
+        protected BaseEdit()
+        {
+            Size = new Size(100, 20);
+            // An empty editor writes null to the bound field (Mono's Binding would write DBNull, which a
+            // String, Guid? or Date? field refuses, and the failed validation then keeps the focus).
+            DataBindings.CollectionChanged += (s, e) => { if (e.Action == CollectionChangeAction.Add && e.Element is Binding b) b.DataSourceNullValue = null; };
+        }
 
         protected void SetInner(Control inner)
         {
@@ -939,6 +945,7 @@ namespace DevExpress.XtraEditors
             string f = Properties.DisplayFormat.FormatString;
             if (string.IsNullOrEmpty(f) || f.Length == 1) f = f == "g" || f == "G" ? CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern + " " + CultureInfo.CurrentCulture.DateTimeFormat.ShortTimePattern : CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern;
             picker.CustomFormat = hasValue ? f : " ";
+            picker.Invalidate(); // Mono's DateTimePicker does not repaint for a new CustomFormat
         }
 
         protected override void ShowValue(object value)

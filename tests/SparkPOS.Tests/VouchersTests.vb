@@ -218,6 +218,8 @@ Public Class VouchersTests
         Using app As New SparkPOSUI.MainApp
             Dim uc = Open(app)
             uc.btnRV.PerformClick()
+            uc.LookUpAccount.Focus()
+            Assert.True(uc.btnSave.Focus()) ' an empty field can be left for Save
             uc.btnSave.PerformClick()
             Assert.Equal({"Required Field", "Required Field", "", "Required Field", ""},
                          {uc.DxErrorProvider1.GetError(uc.LookUpAccount), uc.DxErrorProvider1.GetError(uc.LookUpThirdParty), uc.DxErrorProvider1.GetError(uc.LookUpCurr),
