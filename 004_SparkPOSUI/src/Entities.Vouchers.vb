@@ -1,5 +1,5 @@
 ''' <summary>
-''' A row of vwJV (a journal voucher of tblJV with its type); Save writes it and its lines.
+''' A row of vwJV (a journal voucher of tblJV); Save writes it and its lines.
 ''' </summary>
 Public Class vwJV
     Public Property Jv_id As Guid
@@ -18,8 +18,6 @@ Public Class vwJV
     Public Property CheckValueDate As Date?
     Public Property Account_id As Guid?
     Public Property ThirdParty_id As Guid?
-    Public Property JvName As String
-    Public Property JvDescription As String
 
     ''' <summary>
     ''' A new voucher of today in the first base currency at the settings' rate, in the user's work period.
@@ -64,7 +62,6 @@ End Class
 ''' A line of tblJVDetail: one debit (D) or credit (C) of a voucher.
 ''' </summary>
 Public Class JVDetail
-    Public Property JVDetail_id As Guid
     Public Property Jv_id As Guid
     Public Property Account_id As Guid?
     Public Property DC As String
