@@ -24,6 +24,10 @@ Partial Class MainApp
         Me.TileContainer1 = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.TileContainer(Me.components)
         Me.docInventory = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
         Me.btnInventory = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
+        Me.docReports = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnReports = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
+        Me.docVouchers = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnVouchers = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         Me.docPurchase = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
         Me.btnPurchase = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         Me.docPurchaseList = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
@@ -86,6 +90,24 @@ Partial Class MainApp
         Me.btnInventory.Name = "btnInventory"
         Me.TileContainer1.Items.Add(Me.btnInventory)
         '
+        'docReports / btnReports
+        '
+        Me.docReports.Caption = "Reports"
+        Me.docReports.ControlName = "UCReports"
+        Me.btnReports.Document = Me.docReports
+        Me.btnReports.Name = "btnReports"
+        Me.TileContainer1.Items.Add(Me.btnReports)
+        '
+        'docVouchers
+        '
+        Me.docVouchers.Caption = "Vouchers"
+        Me.docVouchers.ControlName = "UCVoucher"
+        '
+        'btnVouchers
+        '
+        Me.btnVouchers.Document = Me.docVouchers
+        Me.btnVouchers.Name = "btnVouchers"
+        Me.TileContainer1.Items.Add(Me.btnVouchers)
         'docPurchase / btnPurchase
         '
         Me.docPurchase.Caption = "Purchase"
@@ -127,6 +149,10 @@ Partial Class MainApp
     Friend WithEvents TileContainer1 As DevExpress.XtraBars.Docking2010.Views.WindowsUI.TileContainer
     Friend WithEvents docInventory As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
     Friend WithEvents btnInventory As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
+    Friend WithEvents docReports As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnReports As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
+    Friend WithEvents docVouchers As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnVouchers As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
     Friend WithEvents docPurchase As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
     Friend WithEvents btnPurchase As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
     Friend WithEvents docPurchaseList As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
