@@ -5,8 +5,14 @@ Imports SparkPOSUI
 ''' The purchase screen (UCPurchase) and the purchase list (UCPurchaseV1) as the main window opens them.
 ''' </summary>
 Public Class PurchaseTests
+    Implements IDisposable
 
     Private Const Supplier As String = "A0000000-0000-0000-0000-000000000002"
+    Private Main As MainApp
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Main?.Dispose()
+    End Sub
 
     Private Shared Sub Run(ByVal Sql As String)
         Spark.Core.DL.Settings.RunCommand(Sql)
@@ -41,9 +47,14 @@ Public Class PurchaseTests
         TestDb.Messages.Clear()
     End Sub
 
-    Private Shared Function MainWindow() As MainApp
-        Dim Main As MainApp = SparkPOSUI.My.MyProject.Forms.MainApp
-        Main.Show()
+    ''' <summary>
+    ''' Shows the main window (its tiles) once per test.
+    ''' </summary>
+    Private Function MainWindow() As MainApp
+        If Main Is Nothing Then
+            Main = New MainApp
+            Main.Show()
+        End If
         WinView.Controller.Back()
         Return Main
     End Function
@@ -51,9 +62,9 @@ Public Class PurchaseTests
     ''' <summary>
     ''' Activates the Purchase tile, as a click on it does.
     ''' </summary>
-    Private Shared Function OpenPurchase() As UCPurchase
-        Dim Main As MainApp = MainWindow()
-        WinView.Controller.Activate(Main.btnPurchase)
+    Private Function OpenPurchase() As UCPurchase
+        Dim Tile = MainWindow().btnPurchase
+        WinView.Controller.Activate(Tile)
         Return TryCast(Main.docPurchase.Control, UCPurchase)
     End Function
 
@@ -266,7 +277,7 @@ Public Class PurchaseTests
             "INSERT INTO tblInvoice (Invoicetype_id, POSStation, inv_sysref, inv_gtotal, CreateDate) VALUES ('00000000-0000-0000-0000-000000000162', 1, 1, 10, GETDATE());" &
             "INSERT INTO tblInvoice (Invoicetype_id, POSStation, inv_sysref, inv_gtotal, CreateDate) VALUES ('00000000-0000-0000-0000-000000000162', 2, 2, 20, GETDATE());" &
             "INSERT INTO tblInvoice (Invoicetype_id, POSStation, inv_sysref, inv_gtotal, CreateDate) VALUES ('00000000-0000-0000-0000-000000000162', 1, 3, 40, DATEADD(day, -30, GETDATE()))")
-        Dim Main As MainApp = MainWindow()
+        MainWindow()
         WinView.Controller.Activate(Main.btnPurchaseList)
         Dim List As UCPurchaseV1 = CType(Main.docPurchaseList.Control, UCPurchaseV1)
         Dim Shown = Function() String.Join(",", Enumerable.Range(0, List.grdviewPurchase.RowCount).Select(Function(i) CInt(List.grdviewPurchase.GetRowCellValue(i, "inv_sysref"))).OrderBy(Function(n) n)) & " " &
