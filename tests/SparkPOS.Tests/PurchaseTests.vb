@@ -237,7 +237,7 @@ Public Class PurchaseTests
         Assert.Equal({New Guid("00000000-0000-0000-0000-000000000162"), New Guid(Supplier)}, {Inv("Invoicetype_id"), Inv("Account_id")})
         Dim Lines As DataRow() = Rows("SELECT * FROM tblInvoiceDetail").Cast(Of DataRow).ToArray
         Assert.Equal({1D, 4D, 10D}, {CDec(Lines.Single()("qty")), CDec(Lines(0)("Cost")), CDec(Lines(0)("VAT"))})
-        Assert.Single(IO.Directory.GetFiles(DevExpress.XtraReports.UI.ReportPrintTool.PrintFolder))
+        Assert.Contains("PU-1", IO.File.ReadAllText(IO.Directory.GetFiles(DevExpress.XtraReports.UI.ReportPrintTool.PrintFolder).Single))
         Dim JV As DataRow = Rows("SELECT * FROM tblJV").Cast(Of DataRow).Single
         Assert.Equal({New Guid("00000000-0000-0000-0000-000000000174"), 1}, {JV("JvType_id"), JV("SysRef")})
         ' Credit the supplier the gross, debit the purchase account the net and the tax account the VAT.
