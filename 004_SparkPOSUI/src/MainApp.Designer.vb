@@ -22,6 +22,8 @@ Partial Class MainApp
         Me.DocumentManager1 = New DevExpress.XtraBars.Docking2010.DocumentManager(Me.components)
         Me.WindowsUIView1 = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.WindowsUIView(Me.components)
         Me.TileContainer1 = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.TileContainer(Me.components)
+        Me.docAccounts = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnAccounts = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         CType(Me.DocumentManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.WindowsUIView1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TileContainer1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -72,6 +74,17 @@ Partial Class MainApp
         '
         Me.TileContainer1.Name = "TileContainer1"
         '
+        'docAccounts
+        '
+        Me.docAccounts.Caption = "Accounts"
+        Me.docAccounts.ControlName = "UCAccounts"
+        '
+        'btnAccounts
+        '
+        Me.btnAccounts.Document = Me.docAccounts
+        Me.btnAccounts.Name = "btnAccounts"
+        Me.TileContainer1.Items.Add(Me.btnAccounts)
+        '
         'MainApp
         '
         Me.ClientSize = New System.Drawing.Size(1024, 700)
@@ -95,4 +108,6 @@ Partial Class MainApp
     Friend WithEvents DocumentManager1 As DevExpress.XtraBars.Docking2010.DocumentManager
     Friend WithEvents WindowsUIView1 As DevExpress.XtraBars.Docking2010.Views.WindowsUI.WindowsUIView
     Friend WithEvents TileContainer1 As DevExpress.XtraBars.Docking2010.Views.WindowsUI.TileContainer
+    Friend WithEvents docAccounts As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnAccounts As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
 End Class

@@ -301,7 +301,7 @@ Partial Public Class UCAccounts
         If MsgBoxQ.ShowDialog() = DialogResult.Yes Then
             ' An account referenced by any invoice row is never deleted.
             If Fuctions.IsExistWithinTable("tblInvoice", "Account_id", Account.Account_id.ToString, "") = True Then
-                MsgBox.Display("Can't delete because related to Invoice", frmMsg.ImagesType.Forbidden)
+                MsgBox.Display("Can't delete because related to Invoice", frmMsg.ImagesType.Forbidden) : MsgBox.ShowDialog()
             Else
                 Dim dxWaitprog As New DevExpress.Utils.WaitDialogForm("Deleting Data ..please wait")
 
@@ -412,8 +412,7 @@ Partial Public Class UCAccounts
 
     Private Sub RefreshDataAccountAddress()
         AccountAddressList = ListRespond.AddressList("ID ='" & Account.Account_id.ToString & "'")
-        ' Expects bsAccountAddress to have been created already by an address dialog.
-        bsAccountAddress.DataSource = AccountAddressList
+        bsAccountAddress = New BindingSource With {.DataSource = AccountAddressList}
         grdAccountAddress.DataSource = bsAccountAddress
     End Sub
 

@@ -33,7 +33,7 @@ Partial Public Class UCAccounts
 
         If (MsgBoxQ.ShowDialog() = DialogResult.Yes) Then
             If Fuctions.IsExistWithinTable("tblAccount", "AccountType_id", AccountType.AccountType_id.ToString, "") Then
-                MsgBox.Display("Can't delete because related to Account", frmMsg.ImagesType.Forbidden)
+                MsgBox.Display("Can't delete because related to Account", frmMsg.ImagesType.Forbidden) : MsgBox.ShowDialog()
             Else
                 Dim wait As New WaitDialogForm("Deleting Data ..please wait")
                 Try
@@ -201,7 +201,7 @@ Partial Public Class UCAccounts
         If (MsgBoxQ.ShowDialog() = DialogResult.Yes) Then
             ' A tax category still referenced by any account in tblAccount is kept.
             If Fuctions.IsExistWithinTable("tblAccount", "TaxCategory_id", TaxCategory.TaxCategory_id.ToString, "") Then
-                MsgBox.Display("Can't delete because related to Account", frmMsg.ImagesType.Forbidden)
+                MsgBox.Display("Can't delete because related to Account", frmMsg.ImagesType.Forbidden) : MsgBox.ShowDialog()
             Else
                 Dim wait As New WaitDialogForm("Deleting Data ..please wait")
                 Try
@@ -342,7 +342,7 @@ Partial Public Class UCAccounts
             ' A contact that appears on any invoice is kept. Otherwise the contact row is deleted
             ' first, then every address whose ID is the Contact_id.
             If Fuctions.IsExistWithinTable("tblInvoice", "Contact_id", Contact.Contact_id.ToString, "") Then
-                MsgBox.Display("Can't delete because related to Invoice", frmMsg.ImagesType.Forbidden)
+                MsgBox.Display("Can't delete because related to Invoice", frmMsg.ImagesType.Forbidden) : MsgBox.ShowDialog()
             Else
                 Dim wait As New WaitDialogForm("Deleting Data ..please wait")
                 Try
@@ -442,7 +442,7 @@ Partial Public Class UCAccounts
         ' Reloading replaces ContactAddressList with the stored addresses only. Addresses added in
         ' the dialog but not yet saved are dropped from it.
         ContactAddressList = ListRespond.AddressList("ID ='" & Contact.Contact_id.ToString & "'")
-        bsContactAddress.DataSource = ContactAddressList
+        bsContactAddress = New BindingSource With {.DataSource = ContactAddressList}
         grdContactAddress.DataSource = bsContactAddress
     End Sub
 
@@ -591,8 +591,8 @@ Partial Public Class UCAccounts
 
             ' Single quotes are doubled so the search text fits inside the quoted LIKE literal of
             ' a DataTable expression.
-            dtSOA.Select("AccountName LIKE '%" & txtSearchAccountBalance.Text.Trim.Replace("'", "''") & "%' ")
-            grdAccountBalances.DataSource = dtSOA
+            Dim rows As DataRow() = dtSOA.Select("AccountName LIKE '%" & txtSearchAccountBalance.Text.Trim.Replace("'", "''") & "%' ")
+            grdAccountBalances.DataSource = If(rows.Length > 0, rows.CopyToDataTable(), dtSOA.Clone())
             grdAccountBalances.Update()
         Else
             LoadDataAccountBalances()
