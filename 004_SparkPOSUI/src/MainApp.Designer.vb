@@ -22,6 +22,12 @@ Partial Class MainApp
         Me.DocumentManager1 = New DevExpress.XtraBars.Docking2010.DocumentManager(Me.components)
         Me.WindowsUIView1 = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.WindowsUIView(Me.components)
         Me.TileContainer1 = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.TileContainer(Me.components)
+        Me.docInventory = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnInventory = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
+        Me.docReports = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnReports = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
+        Me.docVouchers = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnVouchers = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         Me.docAccounts = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
         Me.btnAccounts = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         CType(Me.DocumentManager1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -74,6 +80,33 @@ Partial Class MainApp
         '
         Me.TileContainer1.Name = "TileContainer1"
         '
+        'docInventory / btnInventory
+        '
+        Me.docInventory.Caption = "Inventory"
+        Me.docInventory.ControlName = "UCInventory"
+        Me.btnInventory.Document = Me.docInventory
+        Me.btnInventory.Name = "btnInventory"
+        Me.TileContainer1.Items.Add(Me.btnInventory)
+        '
+        'docReports / btnReports
+        '
+        Me.docReports.Caption = "Reports"
+        Me.docReports.ControlName = "UCReports"
+        Me.btnReports.Document = Me.docReports
+        Me.btnReports.Name = "btnReports"
+        Me.TileContainer1.Items.Add(Me.btnReports)
+        '
+        'docVouchers
+        '
+        Me.docVouchers.Caption = "Vouchers"
+        Me.docVouchers.ControlName = "UCVoucher"
+        '
+        'btnVouchers
+        '
+        Me.btnVouchers.Document = Me.docVouchers
+        Me.btnVouchers.Name = "btnVouchers"
+        Me.TileContainer1.Items.Add(Me.btnVouchers)
+        '
         'docAccounts
         '
         Me.docAccounts.Caption = "Accounts"
@@ -108,6 +141,12 @@ Partial Class MainApp
     Friend WithEvents DocumentManager1 As DevExpress.XtraBars.Docking2010.DocumentManager
     Friend WithEvents WindowsUIView1 As DevExpress.XtraBars.Docking2010.Views.WindowsUI.WindowsUIView
     Friend WithEvents TileContainer1 As DevExpress.XtraBars.Docking2010.Views.WindowsUI.TileContainer
+    Friend WithEvents docInventory As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnInventory As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
+    Friend WithEvents docReports As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnReports As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
+    Friend WithEvents docVouchers As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnVouchers As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
     Friend WithEvents docAccounts As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
     Friend WithEvents btnAccounts As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
 End Class

@@ -425,6 +425,15 @@ namespace DevExpress.XtraEditors
         public AppearanceObject Appearance { get; } = new AppearanceObject();
         public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
         public FormBorderEffect FormBorderEffect { get; set; }
+
+        // Shown on every ShowDialog, as on .NET (Mono raises it only the first time a form is shown).
+        private bool shownOnce;
+        protected override void OnShown(EventArgs e) { shownOnce = true; base.OnShown(e); }
+        protected override void OnVisibleChanged(EventArgs e)
+        {
+            base.OnVisibleChanged(e);
+            if (Visible && Modal && shownOnce && IsHandleCreated) BeginInvoke((Action)(() => { if (Visible) base.OnShown(EventArgs.Empty); }));
+        }
     }
 
     public class XtraUserControl : UserControl
@@ -1166,10 +1175,11 @@ namespace DevExpress.XtraEditors
         private readonly PictureBox box = new PictureBox { SizeMode = PictureBoxSizeMode.Zoom };
         public PictureEdit() { SetInner(box); }
         public RepositoryItemPictureEdit Properties { get; } = new RepositoryItemPictureEdit();
+        /// <summary>A picture set here (loaded by the user) goes to the bound field at once, as leaving the editor would.</summary>
         public Image Image
         {
             get { return box.Image; }
-            set { EditValue = value; }
+            set { EditValue = value; WriteBindings(); }
         }
         protected override void ShowValue(object value)
         {
