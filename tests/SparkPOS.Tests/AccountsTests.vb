@@ -38,18 +38,22 @@ Public Class AccountsTests
     End Function
 
     ''' <summary>
-    ''' Runs Action on the dialog of type T as soon as it is shown (modal dialogs block the test).
+    ''' Runs Action on the next window that Match accepts as soon as it is shown (modal dialogs block the test).
     ''' </summary>
-    Private Shared Sub WhenShown(Of T As Form)(ByVal Action As Action(Of T))
+    Private Shared Sub WhenShown(ByVal Match As Func(Of Form, Boolean), ByVal Action As Action(Of Form))
         Dim tmr As New Timer With {.Interval = 50}
         AddHandler tmr.Tick, Sub()
-                                 Dim f As T = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
+                                 Dim f As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso Match(x))
                                  If f Is Nothing Then Return
                                  tmr.Stop()
                                  tmr.Dispose()
                                  Action(f)
                              End Sub
         tmr.Start()
+    End Sub
+
+    Private Shared Sub WhenShown(Of T As Form)(ByVal Action As Action(Of T))
+        WhenShown(Function(f) TypeOf f Is T, Sub(f) Action(CType(f, T)))
     End Sub
 
     ''' <summary>
@@ -68,8 +72,8 @@ Public Class AccountsTests
         Button.PerformClick()
     End Sub
 
-    Private Shared Sub DoubleClick(ByVal Grid As DevExpress.XtraGrid.GridControl)
-        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Controls(Of DataGridView)(Grid).Single, {EventArgs.Empty})
+    Private Shared Sub DoubleClick(ByVal View As DevExpress.XtraGrid.Views.Grid.GridView)
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(View.ViewControl.Controls.OfType(Of DataGridView).First, {EventArgs.Empty})
     End Sub
 
     Private Shared Sub FocusRow(ByVal View As DevExpress.XtraGrid.Views.Grid.GridView, ByVal Field As String, ByVal Value As Object)
@@ -151,17 +155,249 @@ Public Class AccountsTests
 
         uc.txtSearchAccount.Text = "Acme"
         Assert.Equal(1, uc.grdViewAccountList.RowCount)
-        DoubleClick(uc.grdAccountList)
+        DoubleClick(uc.grdViewAccountList)
         Assert.Same(uc.pgAccountDetail, uc.NavigationFrameAccountList.SelectedPage)
         Assert.Equal("Acme Trading", uc.txtAccountName.Text)
         Assert.Equal(1, uc.grdViewAccountAddress.RowCount)
         Click(uc.btnDeleteAddressAccount)
         Assert.Equal(0, uc.grdViewAccountAddress.RowCount)
         Assert.Null(Scalar("SELECT City FROM tblAddress WHERE ID = @id", New SqlParameter("@id", id)))
+        uc.XtraTabControl1.SelectedTabPage = uc.XtraTabAccountContact
         Enter(uc.txtAccountPhone1, "555")
         Click(uc.btnSaveAccount)
         Assert.Equal("555", Scalar("SELECT Phone1 FROM tblAccount WHERE Account_id = @id", New SqlParameter("@id", id)))
         Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblAccount WHERE AccountName = 'Acme Trading'")))
+    End Sub
+
+    <Fact>
+    Public Sub Account_list_deletes_only_unused_accounts_with_their_addresses_and_collapses_the_groups()
+        Open()
+        For Each City In {"Tyre", "Jbeil"}
+            Spark.Core.DL.Settings.RunCommand("INSERT INTO tblAddress (ID, City) VALUES (@id, @c)", New SqlParameter("@id", New Guid(CashAccount)), New SqlParameter("@c", City))
+        Next
+        Spark.Core.DL.Settings.RunCommand("INSERT INTO tblInvoice (Account_id, inv_sysref) VALUES ('00000000-0000-0000-0000-000000000152', 1)")
+        Accordion("Account List")
+        FocusRow(uc.grdViewAccountList, "AccountName", "Cash")
+        DoubleClick(uc.grdViewAccountList)
+        uc.XtraTabControl1.SelectedTabPage = uc.XtraTabAccountAddress
+        Assert.Equal(2, uc.grdViewAccountAddress.RowCount)
+        Click(uc.btnDeleteAddressAccount)
+        Assert.Equal(1, uc.grdViewAccountAddress.RowCount)
+        Click(uc.btnCancelAccount)
+
+        TestDb.Messages.Clear()
+        FocusRow(uc.grdViewAccountList, "AccountName", "Visa")
+        Click(uc.btnDeleteAccount)
+        Assert.Equal({"Are You sure you want to delete the selected Account?", "Can't delete because related to Invoice"}, TestDb.Messages)
+        Assert.False(CBool(Scalar("SELECT Deleted FROM tblAccount WHERE AccountName = 'Visa'")))
+
+        TestDb.QuestionAnswer = DialogResult.No
+        FocusRow(uc.grdViewAccountList, "AccountName", "Cash")
+        Click(uc.btnDeleteAccount)
+        Assert.False(CBool(Scalar("SELECT Deleted FROM tblAccount WHERE AccountName = 'Cash'")))
+        TestDb.QuestionAnswer = DialogResult.Yes
+        Click(uc.btnDeleteAccount)
+        Assert.True(CBool(Scalar("SELECT Deleted FROM tblAccount WHERE AccountName = 'Cash'")))
+        Assert.Null(Scalar("SELECT City FROM tblAddress WHERE ID = @id", New SqlParameter("@id", New Guid(CashAccount))))
+        Assert.Equal(4, uc.grdViewAccountList.RowCount)
+
+        Click(uc.btnCollapseAccountList)
+        Assert.False(uc.grdViewAccountList.GetRowExpanded(-1))
+        Click(uc.btnExpandAccountList)
+        Assert.True(uc.grdViewAccountList.GetRowExpanded(-1))
+    End Sub
+
+    <Fact>
+    Public Sub Account_detail_requires_number_name_currency_type_and_tax_category_and_CtrlD_offers_the_nationalities_in_use()
+        Open()
+        Spark.Core.DL.Settings.RunCommand("UPDATE tblAccount SET Nationality = N'Lebanese' WHERE Account_id = @id", New SqlParameter("@id", New Guid(CashAccount)))
+        Accordion("Account List")
+        Click(uc.btnAddAccount)
+        Enter(uc.txtacnbr, "")
+        Click(uc.btnSaveAccount)
+        For Each Editor As Control In {uc.txtacnbr, uc.txtAccountName, uc.LookUpAccountCurr, uc.LookupAccountType, uc.LookUpTaxCategory}
+            Assert.Equal("Required Field", uc.DxErrorProviderAccount.GetError(Editor))
+        Next
+        Assert.Same(uc.pgAccountDetail, uc.NavigationFrameAccountList.SelectedPage)
+        Assert.Equal(5, CInt(Scalar("SELECT COUNT(*) FROM tblAccount")))
+
+        uc.cboNationality.Focus()
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(uc.cboNationality, {New KeyEventArgs(Keys.Control Or Keys.D)})
+        Assert.Equal({"Lebanese"}, uc.cboNationality.Properties.Items.Cast(Of Object).Select(Function(x) x.ToString))
+        Click(uc.btnCancelAccount)
+        Assert.Same(uc.pgAccountList, uc.NavigationFrameAccountList.SelectedPage)
+        Assert.Equal(5, uc.grdViewAccountList.RowCount)
+    End Sub
+
+    <Fact>
+    Public Sub Account_types_add_edit_delete_unused_ones_and_bulk_add()
+        Open("Account Type")
+        Click(uc.btnAddAccounType)
+        Click(uc.btnSaveAccountType)
+        Assert.Equal("Required Field", uc.DxErrorProviderAccountType.GetError(uc.txtAccountTypePrefix))
+        Enter(uc.txtAccountTypePrefix, "7")
+        Enter(uc.rgAccType, 8)
+        Click(uc.btnSaveAccountType)
+        Dim id As Object = Scalar("SELECT AccountType_id FROM tblAccountType WHERE AccountTypePrefix = '7' AND AccType = 8")
+        Assert.NotNull(id)
+
+        FocusRow(uc.grdViewAccountType, "AccountType_id", id)
+        Click(uc.btnEditAccounType)
+        Enter(uc.txtAccountTypePrefix, "8")
+        Click(uc.btnSaveAccountType)
+        Assert.Equal("8", Scalar("SELECT AccountTypePrefix FROM tblAccountType WHERE AccountType_id = @id", New SqlParameter("@id", id)))
+        Click(uc.btnEditAccounType)
+        Enter(uc.txtAccountTypePrefix, "9")
+        Click(uc.btnCancelAccountType)
+        Assert.Equal("8", Scalar("SELECT AccountTypePrefix FROM tblAccountType WHERE AccountType_id = @id", New SqlParameter("@id", id)))
+
+        FocusRow(uc.grdViewAccountType, "AccountType_id", New Guid(CashAndBanks))
+        Click(uc.btnDeleteAccounType)
+        Assert.Contains("Can't delete because related to Account", TestDb.Messages)
+        Assert.False(CBool(Scalar("SELECT Deleted FROM tblAccountType WHERE AccountType_id = @id", New SqlParameter("@id", New Guid(CashAndBanks)))))
+        FocusRow(uc.grdViewAccountType, "AccountType_id", id)
+        Click(uc.btnDeleteAccounType)
+        Assert.True(CBool(Scalar("SELECT Deleted FROM tblAccountType WHERE AccountType_id = @id", New SqlParameter("@id", id))))
+
+        WhenShown(Of frmBulkUpdate)(Sub(f)
+                                        f.memoBulkUpdate.Text = "Banks" & Environment.NewLine & "Loans"
+                                        f.btnSave.PerformClick()
+                                    End Sub)
+        Click(uc.btnBulkUpdateAccounType)
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM tblAccountType WHERE AccountTypeName IN ('Banks', 'Loans') AND AccType = 1")))
+        Assert.Equal(6, uc.grdViewAccountType.RowCount)
+    End Sub
+
+    <Fact>
+    Public Sub Tax_categories_add_edit_and_delete_unused_ones_with_a_name_and_a_rate_not_below_zero()
+        Dim Used As Guid
+        Open()
+        Used = NewTaxCategory("VAT 11")
+        Spark.Core.DL.Settings.RunCommand("UPDATE tblAccount SET TaxCategory_id = @t WHERE Account_id = @id", New SqlParameter("@t", Used), New SqlParameter("@id", New Guid(CashAccount)))
+        Accordion("Tax Category")
+        Click(uc.btnAddTaxCategory)
+        Enter(uc.spnTaxCategoryRate, -1D)
+        Click(uc.btnSaveTaxCategory)
+        Assert.Equal("Required Field", uc.DxErrorProviderTaxCategory.GetError(uc.txtTaxCategoryName))
+        Assert.Equal("Rate can't be less than zero", uc.DxErrorProviderTaxCategory.GetError(uc.spnTaxCategoryRate))
+        Enter(uc.txtTaxCategoryName, "Exempt")
+        Enter(uc.spnTaxCategoryRate, 0D)
+        Click(uc.btnSaveTaxCategory)
+        Dim id As Object = Scalar("SELECT TaxCategory_id FROM tblTaxCategory WHERE TaxCategoryName = 'Exempt' AND Rate = 0")
+        Assert.NotNull(id)
+
+        FocusRow(uc.grdViewTaxCategory, "TaxCategory_id", id)
+        DoubleClick(uc.grdViewTaxCategory)
+        Enter(uc.spnTaxCategoryRate, 5D)
+        Click(uc.btnSaveTaxCategory)
+        Assert.Equal(5D, CDec(Scalar("SELECT Rate FROM tblTaxCategory WHERE TaxCategory_id = @id", New SqlParameter("@id", id))))
+
+        FocusRow(uc.grdViewTaxCategory, "TaxCategory_id", Used)
+        Click(uc.btnDeleteTaxCategory)
+        Assert.Contains("Can't delete because related to Account", TestDb.Messages)
+        FocusRow(uc.grdViewTaxCategory, "TaxCategory_id", id)
+        Click(uc.btnDeleteTaxCategory)
+        Assert.Equal({"VAT 11"}, Enumerable.Range(0, uc.grdViewTaxCategory.RowCount).Select(Function(h) uc.grdViewTaxCategory.GetRowCellValue(h, "TaxCategoryName")))
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM tblTaxCategory WHERE Deleted = 0")))
+    End Sub
+
+    <Fact>
+    Public Sub Contacts_add_with_an_address_search_edit_and_delete_those_no_invoice_uses()
+        Open()
+        Dim Mona As Guid = Guid.NewGuid
+        Spark.Core.DL.Settings.RunCommand("INSERT INTO tblContacts (Contact_id, FirstName, LastName, FullName) VALUES (@id, N'Mona', N'Saad', N'Mona Saad')", New SqlParameter("@id", Mona))
+        Spark.Core.DL.Settings.RunCommand("INSERT INTO tblAddress (ID, City) VALUES (@id, N'Zahle')", New SqlParameter("@id", Mona))
+        Accordion("Contact List")
+        DoubleClick(uc.grdViewContactList)
+        uc.XtraTabControl2.SelectedTabPage = uc.XtraTabPage2
+        Click(uc.btnDeleteAddressContact)
+        Assert.Equal(0, uc.grdViewContactAddress.RowCount)
+        Assert.Null(Scalar("SELECT City FROM tblAddress WHERE ID = @id", New SqlParameter("@id", Mona)))
+        Click(uc.btnCancelContact)
+
+        Click(uc.btnAddContact)
+        Enter(uc.txtFirstName, "Rami")
+        Enter(uc.txtLastName, "Haddad")
+        Enter(uc.txtContactDocument, "P-123")
+        uc.XtraTabControl2.SelectedTabPage = uc.XtraTabPage2
+        WhenShown(Of frmAddress)(Sub(f)
+                                     f.txtCity.EditValue = "Sidon"
+                                     f.spnFloor.EditValue = 3D
+                                     f.btnSave.PerformClick()
+                                 End Sub)
+        Click(uc.btnAddAddressContact)
+        Click(uc.btnSaveContact)
+        Dim id As Object = Scalar("SELECT Contact_id FROM tblContacts WHERE FullName = 'Rami Haddad' AND DocumentNumber = 'P-123'")
+        Assert.NotNull(id)
+        Assert.Equal(3, CInt(Scalar("SELECT Floor FROM tblAddress WHERE ID = @id AND City = 'Sidon'", New SqlParameter("@id", id))))
+
+        uc.txtSearchContact.Text = "Rami"
+        Assert.Equal(1, uc.grdViewContactList.RowCount)
+        DoubleClick(uc.grdViewContactList)
+        Assert.Equal("Rami Haddad", uc.txtFullName.Text)
+        WhenShown(Of frmAddress)(Sub(f)
+                                     f.txtStreet.EditValue = "Port St"
+                                     f.btnSave.PerformClick()
+                                 End Sub)
+        uc.XtraTabControl2.SelectedTabPage = uc.XtraTabPage2
+        Click(uc.btnEditAddressContact)
+        uc.XtraTabControl2.SelectedTabPage = uc.XtraTabPage3
+        Enter(uc.txtContactNote, "VIP")
+        Click(uc.btnSaveContact)
+        Assert.Equal("VIP", Scalar("SELECT Note FROM tblContacts WHERE Contact_id = @id", New SqlParameter("@id", id)))
+        Assert.Equal("Port St", Scalar("SELECT Street FROM tblAddress WHERE ID = @id AND City = 'Sidon'", New SqlParameter("@id", id)))
+
+        Spark.Core.DL.Settings.RunCommand("INSERT INTO tblInvoice (Contact_id, inv_sysref) VALUES (@id, 1)", New SqlParameter("@id", id))
+        Click(uc.btnDeleteContact)
+        Assert.Contains("Can't delete because related to Invoice", TestDb.Messages)
+        Spark.Core.DL.Settings.RunCommand("DELETE FROM tblInvoice")
+        Click(uc.btnDeleteContact)
+        Assert.True(CBool(Scalar("SELECT Deleted FROM tblContacts WHERE Contact_id = @id", New SqlParameter("@id", id))))
+        Assert.Null(Scalar("SELECT City FROM tblAddress WHERE ID = @id", New SqlParameter("@id", id)))
+    End Sub
+
+    <Fact>
+    Public Sub Account_balances_add_the_journal_to_the_opening_and_the_statement_brings_the_balance_forward()
+        Open()
+        Spark.Core.DL.Settings.RunCommand("UPDATE tblAccount SET OpeningDB = 100 WHERE Account_id = @id", New SqlParameter("@id", New Guid(CashAccount)))
+        JournalLine(CashAccount, #1/10/2026#, "D", 50, "January sales")
+        JournalLine(CashAccount, #2/5/2026#, "D", 30, "February sales")
+        JournalLine(CashAccount, #2/20/2026#, "C", 200, "Bank deposit")
+        JournalLine("00000000-0000-0000-0000-000000000153", #2/20/2026#, "C", 12.5D, "VAT")
+        Accordion("Account Balances")
+        Dim v As DevExpress.XtraGrid.Views.Grid.GridView = uc.grdviewAccountBalances
+        FocusRow(v, "AccountName", "Cash")
+        Assert.Equal({180D, 200D, -20D}, {"Debit", "Credit", "Balance"}.Select(Function(f) CDec(v.GetFocusedRowCellValue(f))))
+        uc.txtSearchAccountBalance.Text = "VA"
+        Assert.Equal(1, v.RowCount)
+        Assert.Equal(-12.5D, CDec(v.GetRowCellValue(0, "Balance")))
+        uc.txtSearchAccountBalance.Text = ""
+        Assert.Equal(5, v.RowCount)
+
+        Dim Preview As String = Nothing
+        WhenShown(Function(f) f IsNot Main, Sub(f)
+                                                  Preview = f.Controls.OfType(Of TextBox).Single.Text
+                                                  f.Close()
+                                              End Sub)
+        Click(uc.btnPrint)
+        Assert.Contains("Cash", Preview)
+
+        FocusRow(v, "AccountName", "Cash")
+        DoubleClick(v)
+        Assert.Same(uc.pgAccountBalancesDetail, uc.NavigationFrameAccountBalances.SelectedPage)
+        Assert.Equal("Cash", uc.lblAccountName.Text)
+        uc.dteFromBalanceDetails.EditValue = #2/1/2026#
+        uc.dteTillAccountDetails.EditValue = #2/28/2026#
+        Click(uc.btnRefreshAccountBalances)
+        Dim d As DevExpress.XtraGrid.Views.Grid.GridView = uc.grdviewAccountDetails
+        Assert.Equal({"Balance Brought Forward", "February sales", "Bank deposit"}, Enumerable.Range(0, d.RowCount).Select(Function(h) d.GetRowCellValue(h, "Description")))
+        Assert.Equal({150D, 180D, 20D}, Enumerable.Range(0, d.RowCount).Select(Function(h) CDec(d.GetRowCellValue(h, "Balance"))))
+        Assert.Equal("20.00", uc.lblAccountBalance.Text)
+        uc.dteFromBalanceDetails.EditValue = #1/1/2026#
+        Click(uc.btnRefreshAccountBalances)
+        Assert.Equal({100D, 150D, 180D, 20D}, Enumerable.Range(0, d.RowCount).Select(Function(h) CDec(d.GetRowCellValue(h, "Balance"))))
+        Click(uc.btnCloseBalanceDetails)
+        Assert.Same(uc.pgAccountBalances, uc.NavigationFrameAccountBalances.SelectedPage)
     End Sub
 
 End Class
