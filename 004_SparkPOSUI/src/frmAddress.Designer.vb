@@ -107,14 +107,12 @@ Partial Class frmAddress
         '
         'spnFloor
         '
+        Me.spnFloor.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.spnFloor.Location = New System.Drawing.Point(110, 120)
         Me.spnFloor.Name = "spnFloor"
         Me.spnFloor.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 11.25!)
         Me.spnFloor.Properties.Appearance.Options.UseFont = True
-        Me.spnFloor.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.spnFloor.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.spnFloor.Properties.IsFloatValue = False
-        Me.spnFloor.Properties.Mask.EditMask = "N00"
         Me.spnFloor.Size = New System.Drawing.Size(100, 24)
         Me.spnFloor.TabIndex = 7
         '

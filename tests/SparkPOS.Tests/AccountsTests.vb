@@ -17,7 +17,7 @@ Public Class AccountsTests
     ''' <summary>
     ''' Signs in on a fresh database, opens the Accounts tile and opens the accordion's item.
     ''' </summary>
-    Private Function Open(Optional ByVal Item As String = "") As UCAccounts
+    Private Sub Open(Optional ByVal Item As String = "")
         TestDb.SignedIn()
         TestDb.Messages.Clear()
         TestDb.QuestionAnswer = DialogResult.Yes
@@ -26,8 +26,7 @@ Public Class AccountsTests
         WinView.Controller.Activate(Main.btnAccounts)
         uc = Controls(Of UCAccounts)(Main).Single
         If Item <> "" Then Accordion(Item)
-        Return uc
-    End Function
+    End Sub
 
     Private Sub Accordion(ByVal Item As String)
         Controls(Of Button)(uc.AccordionControl1).Single(Function(b) b.Text = Item).PerformClick()
