@@ -28,6 +28,8 @@ Partial Class MainApp
         Me.btnReports = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         Me.docVouchers = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
         Me.btnVouchers = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
+        Me.docAccounts = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnAccounts = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         Me.docPurchase = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
         Me.btnPurchase = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         Me.docPurchaseList = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
@@ -108,6 +110,7 @@ Partial Class MainApp
         Me.btnVouchers.Document = Me.docVouchers
         Me.btnVouchers.Name = "btnVouchers"
         Me.TileContainer1.Items.Add(Me.btnVouchers)
+        '
         'docPurchase / btnPurchase
         '
         Me.docPurchase.Caption = "Purchase"
@@ -123,6 +126,17 @@ Partial Class MainApp
         Me.btnPurchaseList.Document = Me.docPurchaseList
         Me.btnPurchaseList.Name = "btnPurchaseList"
         Me.TileContainer1.Items.Add(Me.btnPurchaseList)
+        '
+        'docAccounts
+        '
+        Me.docAccounts.Caption = "Accounts"
+        Me.docAccounts.ControlName = "UCAccounts"
+        '
+        'btnAccounts
+        '
+        Me.btnAccounts.Document = Me.docAccounts
+        Me.btnAccounts.Name = "btnAccounts"
+        Me.TileContainer1.Items.Add(Me.btnAccounts)
         '
         'MainApp
         '
@@ -153,6 +167,8 @@ Partial Class MainApp
     Friend WithEvents btnReports As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
     Friend WithEvents docVouchers As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
     Friend WithEvents btnVouchers As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
+    Friend WithEvents docAccounts As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnAccounts As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
     Friend WithEvents docPurchase As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
     Friend WithEvents btnPurchase As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
     Friend WithEvents docPurchaseList As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
