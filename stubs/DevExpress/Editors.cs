@@ -531,7 +531,26 @@ namespace DevExpress.XtraEditors
         public SplitGroupPanel Panel2 { get; }
         public bool Horizontal { get { return split.Orientation == Orientation.Vertical; } set { split.Orientation = value ? Orientation.Vertical : Orientation.Horizontal; } }
         public SplitFixedPanel FixedPanel { get { return (SplitFixedPanel)(int)split.FixedPanel; } set { split.FixedPanel = (FixedPanel)(int)value; } }
-        public int SplitterPosition { get { return split.SplitterDistance; } set { try { split.SplitterDistance = value; } catch (Exception) { } } }
+
+        // SplitterPosition is the size of the fixed panel (Panel2 when it is the fixed one, else Panel1).
+        // The designer sets it before the size, so it waits until the control is large enough.
+        private int position = -1;
+        private int Extent { get { return split.Orientation == Orientation.Vertical ? split.Width : split.Height; } }
+        public int SplitterPosition
+        {
+            get { return FixedPanel == SplitFixedPanel.Panel2 ? Extent - split.SplitterDistance - split.SplitterWidth : split.SplitterDistance; }
+            set { position = value; ApplyPosition(); }
+        }
+        private void ApplyPosition()
+        {
+            if (position < 0) return;
+            int distance = FixedPanel == SplitFixedPanel.Panel2 ? Extent - position - split.SplitterWidth : position;
+            if (distance <= 0 || distance >= Extent - split.SplitterWidth) return;
+            split.SplitterDistance = distance;
+            position = -1;
+        }
+        // The panels take their size at once (the designer places anchored controls in them before its layout runs).
+        protected override void OnSizeChanged(EventArgs e) { base.OnSizeChanged(e); split.Size = ClientSize; ApplyPosition(); }
         public void BeginInit() { }
         public void EndInit() { }
     }
