@@ -96,11 +96,11 @@ Public Class PurchaseTests
     End Function
 
     ''' <summary>
-    ''' Types Keys on the keypad of the line Row, then presses Button (Set Qty or Set Cost).
+    ''' Clicks the line Row, types Typed on its keypad, then presses Button.
     ''' </summary>
-    Private Shared Sub Keypad(ByVal Screen As UCPurchase, ByVal Row As Integer, ByVal Keys As String, ByVal Button As DevExpress.XtraEditors.SimpleButton)
+    Private Shared Sub Keypad(ByVal Screen As UCPurchase, ByVal Row As Integer, ByVal Typed As String, ByVal Button As DevExpress.XtraEditors.SimpleButton)
         ClickLine(Screen, Row)
-        For Each c As Char In Keys
+        For Each c As Char In Typed
             Screen.PanelQty.Controls.OfType(Of DevExpress.XtraEditors.SimpleButton).First(Function(b) CStr(b.Tag) = c).PerformClick()
         Next
         Button.PerformClick()
@@ -170,8 +170,9 @@ Public Class PurchaseTests
         Press(Screen, Keys.F4)
         Assert.Equal({0D, 4D}, {Line(Screen, 1, "lineTotal"), Line(Screen, 1, "Status")})
         Assert.Equal({"1", "12.00"}, {Screen.lblTotalItems.Text, Screen.lblTotalFirstBase.Text})
+        Screen.LookUpSupplier.EditValue = New Guid(Supplier)
         Press(Screen, Keys.F1)
-        Assert.Equal({"Please select an Supplier."}, TestDb.Messages)
+        Assert.Equal({"urgent 12"}, Rows("SELECT inv_remark, inv_total FROM tblInvoice").Cast(Of DataRow).Select(Function(r) r(0) & " " & CDec(r(1)).ToString("0")))
     End Sub
 
     <Fact>
