@@ -4,3 +4,11 @@
 Public Enum TransactionType
     Purchases = 2
 End Enum
+
+''' <summary>
+''' A menu kind of tblScreenMenuCategories.MenuScreen (1 sales, 2 purchase, 3 both) that
+''' ListRespond.ScreenMenuList leaves out: the purchase screen leaves out POS, the sales till's own.
+''' </summary>
+Public Enum MenuScreenType
+    POS = 1
+End Enum

@@ -81,7 +81,7 @@ Partial Public Class UCPurchase
     End Sub
 
     Private Sub LoadDataTable()
-        ScreenMenu = ListRespond.ScreenMenuList(ScreenType.POS)
+        ScreenMenu = ListRespond.ScreenMenuList(MenuScreenType.POS)
         Invoice = ListRespond.Invoice("")
         RepositoryItemLookUpEditUOM.DataSource = ListRespond.UOMList()
 

@@ -616,8 +616,5 @@ Partial Public Class UCPurchase
     Public Enum ScreenType As Integer
         AddNew = 0
         Edit = 1
-        ' The menu kind (tblScreenMenuCategories.MenuScreen 2, purchase) that LoadDataTable reads
-        ' the menus of; the till asks for the same kind.
-        POS = 2
     End Enum
 End Class

@@ -24,8 +24,8 @@ Public Class PurchaseTests
 
     ''' <summary>
     ''' A signed-in shop with an open work period: Nails (barcode 2001, cost 4, taxed) and Glue (2002,
-    ''' cost 2.5) on the purchase menu Hardware (red item cards), Glue on Paint (blue), a sales
-    ''' menu Drinks, and the supplier Acme.
+    ''' cost 2.5) on the purchase menu Hardware (red item cards), Glue on Paint (blue, a menu of
+    ''' both screens), a sales menu Drinks, and the supplier Acme.
     ''' </summary>
     Private Shared Sub NewShop()
         TestDb.SignedIn()
@@ -34,7 +34,7 @@ Public Class PurchaseTests
             "INSERT INTO tblStockDetail (StockDetail_id, Stock_id, Barcode, Price1, Cost) VALUES ('C0000000-0000-0000-0000-000000000001', 'B0000000-0000-0000-0000-000000000001', N'2001', 6, 4);" &
             "INSERT INTO tblStockDetail (StockDetail_id, Stock_id, Barcode, Price1, Cost) VALUES ('C0000000-0000-0000-0000-000000000002', 'B0000000-0000-0000-0000-000000000002', N'2002', 4, 2.5);" &
             "INSERT INTO tblScreenMenuCategories (Id, Name, SortOrder, MenuScreen, MenuItemButtonColor) VALUES ('D0000000-0000-0000-0000-000000000001', N'Hardware', 1, 2, -65536);" &
-            "INSERT INTO tblScreenMenuCategories (Id, Name, SortOrder, MenuScreen, MenuItemButtonColor) VALUES ('D0000000-0000-0000-0000-000000000002', N'Paint', 2, 2, -16776961);" &
+            "INSERT INTO tblScreenMenuCategories (Id, Name, SortOrder, MenuScreen, MenuItemButtonColor) VALUES ('D0000000-0000-0000-0000-000000000002', N'Paint', 2, 3, -16776961);" &
             "INSERT INTO tblScreenMenuCategories (Id, Name, SortOrder, MenuScreen) VALUES ('D0000000-0000-0000-0000-000000000003', N'Drinks', 3, 1);" &
             "INSERT INTO tblScreenMenuItems (ScreenMenuItemId, ScreenMenuCategoryId, Name, SortOrder, StockDetail_id) VALUES ('E0000000-0000-0000-0000-000000000001', 'D0000000-0000-0000-0000-000000000001', N'Nails', 1, 'C0000000-0000-0000-0000-000000000001');" &
             "INSERT INTO tblScreenMenuItems (ScreenMenuItemId, ScreenMenuCategoryId, Name, SortOrder, StockDetail_id) VALUES ('E0000000-0000-0000-0000-000000000002', 'D0000000-0000-0000-0000-000000000001', N'Glue', 2, 'C0000000-0000-0000-0000-000000000002');" &
