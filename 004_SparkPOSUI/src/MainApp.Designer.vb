@@ -24,6 +24,8 @@ Partial Class MainApp
         Me.TileContainer1 = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.TileContainer(Me.components)
         Me.docInventory = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
         Me.btnInventory = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
+        Me.docWorkPeriod = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnWorkPeriod = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         CType(Me.DocumentManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.WindowsUIView1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TileContainer1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -82,6 +84,14 @@ Partial Class MainApp
         Me.btnInventory.Name = "btnInventory"
         Me.TileContainer1.Items.Add(Me.btnInventory)
         '
+        'docWorkPeriod / btnWorkPeriod
+        '
+        Me.docWorkPeriod.Caption = "Work Period"
+        Me.docWorkPeriod.ControlName = "UCWorkPeriod"
+        Me.btnWorkPeriod.Document = Me.docWorkPeriod
+        Me.btnWorkPeriod.Name = "btnWorkPeriod"
+        Me.TileContainer1.Items.Add(Me.btnWorkPeriod)
+        '
         'MainApp
         '
         Me.ClientSize = New System.Drawing.Size(1024, 700)
@@ -107,4 +117,6 @@ Partial Class MainApp
     Friend WithEvents TileContainer1 As DevExpress.XtraBars.Docking2010.Views.WindowsUI.TileContainer
     Friend WithEvents docInventory As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
     Friend WithEvents btnInventory As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
+    Friend WithEvents docWorkPeriod As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnWorkPeriod As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
 End Class

@@ -135,8 +135,6 @@ Public Class frmReduction
             Case 3
                 SqlQuery += " AND IsService = 0 "
                 blnIsDeletingInvoices = False
-            Case Else
-                blnIsDeletingInvoices = True
         End Select
 
         Dim wt As New WaitDialogForm("Loading Data Please Wait")
@@ -183,7 +181,7 @@ Public Class frmReduction
                             For Each INV As vwInvoiceParent In InvoiceParentList
                                 hs_Console_Update = New Hashtable
                                 With hs_Console_Update
-                                    .Add("StockDetail_id", INV.Inv_id.ToString)
+                                    .Add("Inv_id", INV.Inv_id.ToString)
                                     .Add("Deleted", 1)
                                 End With
                                 ' Each entry is one update of tblInvoice keyed by Inv_id. The
