@@ -1044,13 +1044,18 @@ namespace DevExpress.XtraEditors
     public class CheckedComboBoxEdit : ButtonEdit
     {
         private readonly CheckedListBox list = new CheckedListBox { CheckOnClick = true, BorderStyle = System.Windows.Forms.BorderStyle.None };
-        private readonly ToolStripDropDown popup = new ToolStripDropDown { AutoClose = true, Padding = Padding.Empty };
+        // A borderless form, not a ToolStripDropDown: under Mono a hosted CheckedListBox stays blank there.
+        private readonly Form popup = new Form { FormBorderStyle = FormBorderStyle.None, ShowInTaskbar = false, StartPosition = FormStartPosition.Manual };
         private bool building;
 
         public CheckedComboBoxEdit() : base(new RepositoryItemCheckedComboBoxEdit())
         {
             textBox.ReadOnly = true;
-            popup.Items.Add(new ToolStripControlHost(list) { AutoSize = false, Margin = Padding.Empty, Padding = Padding.Empty });
+            list.Dock = DockStyle.Fill;
+            popup.Controls.Add(list);
+            popup.Deactivate += (s, e) => popup.Hide();
+            list.LostFocus += (s, e) => popup.Hide();
+            list.KeyDown += (s, e) => { if (e.KeyCode == Keys.Escape || e.KeyCode == Keys.Enter) popup.Hide(); };
             Properties.PropertiesChanged += (s, e) => Rebuild();
             Properties.checkedItems = () =>
             {
@@ -1067,10 +1072,9 @@ namespace DevExpress.XtraEditors
 
         public override void ShowPopup()
         {
-            list.Width = Math.Max(Width, 150);
-            list.Height = Math.Min(Math.Max(1, list.Items.Count), Math.Max(Properties.DropDownRows, 7)) * list.ItemHeight + 6;
-            ((ToolStripControlHost)popup.Items[0]).Size = list.Size;
-            popup.Show(this, new Point(0, Height));
+            popup.Size = new Size(Math.Max(Width, 150), Math.Min(Math.Max(1, list.Items.Count), Math.Max(Properties.DropDownRows, 7)) * list.ItemHeight + 6);
+            popup.Location = PointToScreen(new Point(0, Height));
+            popup.Show(FindForm());
         }
 
         private void Rebuild()
