@@ -72,7 +72,9 @@ Public Class VouchersTests
             Assert.Equal("1PV", SysRefs(uc))
             Assert.Equal(5, uc.LookupJvType.Properties.DataSource.Count)
             Assert.Contains(CType(uc.LookUpAccount.Properties.DataSource, IEnumerable(Of SparkPOSUI.vwAccountList)), Function(a) a.Account_id = Cash)
-            Assert.Equal({Client}, CType(uc.LookUpThirdParty.Properties.DataSource, IEnumerable(Of SparkPOSUI.vwAccountList)).Where(Function(a) a.AccountName <> "VAT").Select(Function(a) a.Account_id))
+            Dim ThirdParties = CType(uc.LookUpThirdParty.Properties.DataSource, IEnumerable(Of SparkPOSUI.vwAccountList)).Select(Function(a) a.Account_id)
+            Assert.Contains(Client, ThirdParties)
+            Assert.DoesNotContain(Cash, ThirdParties)
             Assert.Equal(2, uc.LookUpCurr.Properties.DataSource.Count)
         End Using
     End Sub
@@ -119,9 +121,9 @@ Public Class VouchersTests
             uc.btnFilter.PerformClick()
             Assert.Equal("2PV,1PV", SysRefs(uc))
             ' Edit opens the focused row of the filtered list.
-            uc.grdViewJV.FocusedRowHandle = 1
+            uc.grdViewJV.FocusedRowHandle = 0
             uc.btnEdit.PerformClick()
-            Assert.Equal(1, uc.txtSysRef.EditValue)
+            Assert.Equal(2, uc.txtSysRef.EditValue)
             uc.btnCancel.PerformClick()
 
             uc.LookupJvType.PerformButtonClick(uc.LookupJvType.Properties.Buttons(0))
@@ -145,17 +147,18 @@ Public Class VouchersTests
         TestDb.SignedIn()
         Dim Client As Guid = Customer()
         Dim CheckDate As Date = Now.Date.AddDays(30)
+        AddVoucher(PV, 1, Now.Date)
         Using app As New SparkPOSUI.MainApp
             Dim uc = Open(app)
             uc.btnRV.PerformClick()
             Assert.Same(uc.pgDetail, uc.NavigationFrame1.SelectedPage)
+            Assert.Equal({"0", ""}, {uc.txtSysRef.Text, uc.txtDescription.Text})
             Enter(uc.LookUpCurr, EUR)
             Enter(uc.spnRate, 1.5D)
             Enter(uc.LookUpAccount, Cash)
             Enter(uc.LookUpThirdParty, Client)
             Enter(uc.spnAmount, 100D)
             Enter(uc.chkIsCheck, True)
-            uc.chkIsCheck.Checked = True
             Enter(uc.txtCheckNumber, "CH-1")
             Enter(uc.dteCheckValueDate, CheckDate)
             Enter(uc.txtDescription, "Paid by Client A")
@@ -164,9 +167,10 @@ Public Class VouchersTests
             uc.btnSave.PerformClick()
             Assert.Equal({"Update done"}, TestDb.Messages)
             Assert.Same(uc.pgList, uc.NavigationFrame1.SelectedPage)
-            Assert.Equal("1RV", SysRefs(uc))
+            Assert.Equal("1PV,1RV", SysRefs(uc))
         End Using
-        Dim JV As DataRow = Rows("SELECT * FROM tblJV").Rows(0)
+        Assert.Equal(10D, CDec(Rows("SELECT Amount FROM tblJV WHERE JvType_id = @pv", New SqlParameter("@pv", PV)).Rows(0)(0)))
+        Dim JV As DataRow = Rows("SELECT * FROM tblJV WHERE JvType_id = @rv", New SqlParameter("@rv", RV)).Rows(0)
         Assert.Equal({RV, 1, EUR, 1.5D, 100D, Cash, Client, True, "CH-1", CheckDate, "Paid by Client A"},
                      {JV!JvType_id, JV!SysRef, JV!Curr_id, JV!Rate, JV!Amount, JV!Account_id, JV!ThirdParty_id, JV!IsCheck, JV!CheckNumber, JV!CheckValueDate, JV!Description})
         Dim Lines As DataTable = Rows("SELECT * FROM tblJVDetail WHERE Jv_id = @id ORDER BY DC DESC", New SqlParameter("@id", JV!Jv_id))
@@ -214,6 +218,8 @@ Public Class VouchersTests
         Using app As New SparkPOSUI.MainApp
             Dim uc = Open(app)
             uc.btnRV.PerformClick()
+            uc.LookUpAccount.Focus()
+            Assert.True(uc.btnSave.Focus()) ' an empty field can be left for Save
             uc.btnSave.PerformClick()
             Assert.Equal({"Required Field", "Required Field", "", "Required Field", ""},
                          {uc.DxErrorProvider1.GetError(uc.LookUpAccount), uc.DxErrorProvider1.GetError(uc.LookUpThirdParty), uc.DxErrorProvider1.GetError(uc.LookUpCurr),
@@ -239,6 +245,7 @@ Public Class VouchersTests
         TestDb.SignedIn()
         Dim Client As Guid = Customer()
         Dim id As Guid = AddVoucher(PV, 3, Now.Date, ThirdParty_id:=Client)
+        AddVoucher(PV, 4, Now.Date)
         Spark.Core.DL.Settings.RunCommand("INSERT INTO tblJVDetail (JVDetail_id, Jv_id, Account_id, DC, Amount) VALUES (NEWID(), @id, @acc, 'C', 10)", New SqlParameter("@id", id), New SqlParameter("@acc", Cash))
         Using app As New SparkPOSUI.MainApp
             Dim uc = Open(app)
@@ -249,8 +256,12 @@ Public Class VouchersTests
             Enter(uc.spnAmount, 40D)
             uc.btnSave.Focus()
             uc.btnSave.PerformClick()
+            ' After the save, Edit follows the focused row again.
+            uc.grdViewJV.FocusedRowHandle = 1
+            uc.btnEdit.PerformClick()
+            Assert.Equal(4, uc.txtSysRef.EditValue)
         End Using
-        Dim JV As DataRow = Rows("SELECT * FROM tblJV").Rows.Cast(Of DataRow).Single
+        Dim JV As DataRow = Rows("SELECT * FROM tblJV WHERE SysRef = 3").Rows.Cast(Of DataRow).Single
         Assert.Equal({id, 3, 40D, "admin"}, {JV!Jv_id, JV!SysRef, JV!Amount, JV!EditedBy})
         Assert.Equal(1, Rows("SELECT * FROM tblJVDetail WHERE Deleted = 1").Rows.Count)
         Dim Lines As DataTable = Rows("SELECT * FROM tblJVDetail WHERE Jv_id = @id AND Deleted = 0 ORDER BY DC DESC", New SqlParameter("@id", id))
