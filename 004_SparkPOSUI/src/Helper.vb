@@ -35,7 +35,14 @@ Public Module Helper
     ''' <summary>
     ''' True while the signed-in user has an open work period; the main window's POS tile follows it.
     ''' </summary>
-    Public EnablePOS As Boolean
+    Public Property EnablePOS As Boolean
+        Get
+            Return MainApp.btnPOS.Enabled
+        End Get
+        Set(ByVal value As Boolean)
+            MainApp.btnPOS.Enabled = value
+        End Set
+    End Property
 
     Public Function IsDBNullOrEmptyString(ByVal Obj As Object) As Boolean
         Return Spark.Core.Helper.IsDBNullOrEmptyString(Obj)

@@ -22,6 +22,10 @@ Partial Class MainApp
         Me.DocumentManager1 = New DevExpress.XtraBars.Docking2010.DocumentManager(Me.components)
         Me.WindowsUIView1 = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.WindowsUIView(Me.components)
         Me.TileContainer1 = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.TileContainer(Me.components)
+        Me.docPOS = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnPOS = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
+        Me.docTables = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnTables = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         CType(Me.DocumentManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.WindowsUIView1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TileContainer1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -72,6 +76,22 @@ Partial Class MainApp
         '
         Me.TileContainer1.Name = "TileContainer1"
         '
+        'docPOS / btnPOS
+        '
+        Me.docPOS.Caption = "POS"
+        Me.docPOS.ControlName = "UCPOS"
+        Me.btnPOS.Document = Me.docPOS
+        Me.btnPOS.Name = "btnPOS"
+        Me.TileContainer1.Items.Add(Me.btnPOS)
+        '
+        'docTables / btnTables
+        '
+        Me.docTables.Caption = "Tables"
+        Me.docTables.ControlName = "UCTables"
+        Me.btnTables.Document = Me.docTables
+        Me.btnTables.Name = "btnTables"
+        Me.TileContainer1.Items.Add(Me.btnTables)
+        '
         'MainApp
         '
         Me.ClientSize = New System.Drawing.Size(1024, 700)
@@ -95,4 +115,8 @@ Partial Class MainApp
     Friend WithEvents DocumentManager1 As DevExpress.XtraBars.Docking2010.DocumentManager
     Friend WithEvents WindowsUIView1 As DevExpress.XtraBars.Docking2010.Views.WindowsUI.WindowsUIView
     Friend WithEvents TileContainer1 As DevExpress.XtraBars.Docking2010.Views.WindowsUI.TileContainer
+    Friend WithEvents docPOS As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnPOS As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
+    Friend WithEvents docTables As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnTables As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
 End Class
