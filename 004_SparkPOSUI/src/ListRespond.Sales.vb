@@ -41,6 +41,14 @@ Partial Public Module ListRespond
         Return If(List.Count > 0, List, Nothing)
     End Function
 
+    ''' <summary>
+    ''' The product unit (on a menu or not) that StrFilter selects, as a menu item; an empty one
+    ''' (Barcode Nothing) when there is none.
+    ''' </summary>
+    Public Function ScreenMenuItemFilter(ByVal StrFilter As String, ByVal ParamArray Parameters() As SqlParameter) As ScreenMenuItem
+        Return If(Spark.Core.Helper.DataTableToList(Of ScreenMenuItem)(Fuctions.GetAllWithoutDeleted("vwStock", StrFilter, "", Parameters)).FirstOrDefault(), New ScreenMenuItem)
+    End Function
+
     Public Function TablesList() As List(Of Tables)
         Return Spark.Core.Helper.DataTableToList(Of Tables)(Fuctions.GetAllWithoutDeleted("tblTables", "", "Text"))
     End Function

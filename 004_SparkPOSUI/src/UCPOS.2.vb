@@ -159,7 +159,6 @@ Partial Public Class UCPOS
         grdItems.DataSource = bsStockDetail
         ' The price column shown follows the user's default POS price field.
         colPrice.FieldName = Permission.DefaultPOSPrice
-        grdViewCategory.FocusedRowHandle = -1
 
         txtBarcode.Focus()
     End Sub

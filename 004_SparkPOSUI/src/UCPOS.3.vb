@@ -353,7 +353,7 @@ Partial Public Class UCPOS
         Dim Code As String = clsPOSStation.ID.ToString & "-" & DateTime.Now.Year.ToString & "-" & vwInvoice.Last.WPNumber & "-" & vwInvoice.Last.InvNb
         ' Barcodes for this invoice are generated first, so the lookup below can return them.
         brcd.GenerateBracode(1, InvID)
-        For Each obj As Barcode In BarcodeList("InvID='" & InvID.ToString & "'")
+        For Each obj As Barcode In ListRespond.BarcodeList("InvID='" & InvID.ToString & "'")
             rptBarCode.XrBarCode1.Text = obj.BarcodeValue.ToString
             rptBarCode.xrlblInvoiceCode.Text = Code
             ' Convert.ToInt32 rounds half to even, so 2.5 prints as 2 and 3.5 as 4.

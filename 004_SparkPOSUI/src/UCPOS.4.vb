@@ -83,12 +83,8 @@ Partial Public Class UCPOS
             PrintLine(1, Chr(27) & "p" & Chr(0) & Chr(25) & Chr(250))
             FileClose(1)
 
-            Shell("print /d:lpt1 c:\escapes.txt", vbNormalFocus, False)
-            FileOpen(1, System.AppDomain.CurrentDomain.BaseDirectory & "open.txt", OpenMode.Output)
-            PrintLine(1, Chr(27) & "p" & Chr(0) & Chr(25) & Chr(250))
-            FileClose(1)
-
-            Shell("print /d:com1 open.txt", vbHide, False)
+            Shell("print /d:lpt1 """ & System.AppDomain.CurrentDomain.BaseDirectory & "open.txt""", vbNormalFocus, False)
+            Shell("print /d:com1 """ & System.AppDomain.CurrentDomain.BaseDirectory & "open.txt""", vbHide, False)
             txtBarcode.Focus()
         Catch ex As Exception
             ' Rethrowing passes any file or shell error up to the caller, and the focus reset
@@ -200,7 +196,7 @@ Partial Public Class UCPOS
                 End If
             End If
         End If
-        SAVE(Spark_BL.Helper.InvStatus.Cash)
+        SAVE(Helper.InvStatus.Cash)
         txtBarcode.Focus()
     End Sub
 
@@ -208,7 +204,7 @@ Partial Public Class UCPOS
         If grdViewPOS.RowCount <= 0 Then
             txtBarcode.Focus() : Exit Sub
         End If
-        SAVE(Spark_BL.Helper.InvStatus.Visa)
+        SAVE(Helper.InvStatus.Visa)
         txtBarcode.Focus()
     End Sub
     Private Sub btnHold_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnHold.Click
@@ -216,7 +212,7 @@ Partial Public Class UCPOS
         ' With rows present, the button holds the invoice. On an empty grid it shows the held
         ' invoices instead.
         If grdViewPOS.RowCount > 0 Then
-            SAVE(Spark_BL.Helper.InvStatus.Hold)
+            SAVE(Helper.InvStatus.Hold)
         Else
             'View Last invoice hold 
             TotalInvoiceHold = CDbl(InvoiceHoldList.Sum(Function(x) x.inv_gtotal))
@@ -261,7 +257,7 @@ Partial Public Class UCPOS
             End With
             Invoice.Save(InvoiceDetailList, 2)
             'Load Last Invoice Hold on invoiceList --> Add, or refresh InvoiceHoldList
-            If Inv_Status = Spark_BL.Helper.InvStatus.Hold And ScreenModeInvoice = ScreenType.AddNew Then
+            If Inv_Status = Helper.InvStatus.Hold And ScreenModeInvoice = ScreenType.AddNew Then
                 Dim dt = Invoice.Clone
                 InvoiceHoldList.Add(dt)
             Else
@@ -383,7 +379,7 @@ Partial Public Class UCPOS
         If Not LayoutViewHold.IsValidRowHandle(LayoutViewHold.FocusedRowHandle) Then
             Exit Sub
         Else
-            Dim InvHoldId As String = LayoutViewHold.GetFocusedRowCellValue(ColInvHold_id).ToString
+            Dim InvHoldId As String = LayoutViewHold.GetFocusedRowCellValue(GridColumn4).ToString
             ' The header and all its detail rows are reloaded from the held invoice id.
             Invoice = ListRespond.Invoice(InvHoldId)
 

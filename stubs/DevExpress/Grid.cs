@@ -985,7 +985,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             finally { building = false; }
         }
 
-        internal override void OnColumnsChanged() { if (!IsLocked) { building = true; try { BuildColumns(); } finally { building = false; } } }
+        internal override void OnColumnsChanged() { if (!IsLocked) { building = true; try { BuildColumns(); } finally { building = false; } AutoHeightRows(); } }
         internal override void OnSortChanged() { if (!IsLocked) ApplySort(); }
         protected override void OnOptionsChanged() { ApplyOptions(); }
         protected override void OnDataChanged() { UpdateFooter(); }
@@ -1053,9 +1053,13 @@ namespace DevExpress.XtraGrid.Views.Grid
             dgv.ColumnHeadersVisible = OptionsView.ShowColumnHeaders;
             dgv.RowHeadersVisible = OptionsView.ShowIndicator;
             dgv.AutoSizeRowsMode = OptionsView.RowAutoHeight ? DataGridViewAutoSizeRowsMode.AllCells : DataGridViewAutoSizeRowsMode.None;
+            AutoHeightRows();
             footer.Visible = OptionsView.ShowFooter;
             UpdateFooter();
         }
+
+        /// <summary>Sizes the rows to their text (RowAutoHeight): rows added by a rebind are otherwise not painted under Mono.</summary>
+        private void AutoHeightRows() { if (OptionsView.RowAutoHeight && dgv.Rows.Count > 0) dgv.AutoResizeRows(); }
 
         private void ApplySort()
         {
@@ -1342,7 +1346,8 @@ namespace DevExpress.XtraGrid.Views.Layout
         private IEnumerable<GridColumn> ShownColumns()
         {
             var hidden = new HashSet<object>(HiddenFields());
-            return Columns.Where(c => c.Visible && !(c is LayoutViewColumn lc && lc.LayoutViewField != null && hidden.Contains(lc.LayoutViewField)))
+            // A layout column with a field shows while its field is on the card (not hidden), as the designer leaves Visible unset.
+            return Columns.Where(c => c is LayoutViewColumn lc && lc.LayoutViewField != null ? !hidden.Contains(lc.LayoutViewField) : c.Visible)
                           .OrderBy(c => c.VisibleIndex < 0 ? int.MaxValue : c.VisibleIndex);
         }
 
