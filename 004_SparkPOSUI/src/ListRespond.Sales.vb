@@ -42,6 +42,14 @@ Partial Public Module ListRespond
     End Function
 
     ''' <summary>
+    ''' The menus of every screen but HiddenMenuScreen's own (MenuScreen 1 sales, 2 purchase, 3
+    ''' both): the till passes 2 and gets the sales menus and those of both.
+    ''' </summary>
+    Public Function ScreenMenuList(ByVal HiddenMenuScreen As Integer) As List(Of ScreenMenu)
+        Return Spark.Core.Helper.DataTableToList(Of ScreenMenu)(Fuctions.GetAllWithoutDeleted("tblScreenMenuCategories", "MenuScreen <> @Hidden", "SortOrder, Name", New SqlParameter("@Hidden", HiddenMenuScreen)))
+    End Function
+
+    ''' <summary>
     ''' The product unit (on a menu or not) that StrFilter selects, as a menu item; an empty one
     ''' (Barcode Nothing) when there is none.
     ''' </summary>

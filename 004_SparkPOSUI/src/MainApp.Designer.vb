@@ -26,6 +26,12 @@ Partial Class MainApp
         Me.btnPOS = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         Me.docTables = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
         Me.btnTables = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
+        Me.docInventory = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnInventory = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
+        Me.docReports = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnReports = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
+        Me.docVouchers = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnVouchers = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         CType(Me.DocumentManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.WindowsUIView1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TileContainer1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -84,6 +90,33 @@ Partial Class MainApp
         Me.btnPOS.Name = "btnPOS"
         Me.TileContainer1.Items.Add(Me.btnPOS)
         '
+        'docInventory / btnInventory
+        '
+        Me.docInventory.Caption = "Inventory"
+        Me.docInventory.ControlName = "UCInventory"
+        Me.btnInventory.Document = Me.docInventory
+        Me.btnInventory.Name = "btnInventory"
+        Me.TileContainer1.Items.Add(Me.btnInventory)
+        '
+        'docReports / btnReports
+        '
+        Me.docReports.Caption = "Reports"
+        Me.docReports.ControlName = "UCReports"
+        Me.btnReports.Document = Me.docReports
+        Me.btnReports.Name = "btnReports"
+        Me.TileContainer1.Items.Add(Me.btnReports)
+        '
+        'docVouchers
+        '
+        Me.docVouchers.Caption = "Vouchers"
+        Me.docVouchers.ControlName = "UCVoucher"
+        '
+        'btnVouchers
+        '
+        Me.btnVouchers.Document = Me.docVouchers
+        Me.btnVouchers.Name = "btnVouchers"
+        Me.TileContainer1.Items.Add(Me.btnVouchers)
+        '
         'docTables / btnTables
         '
         Me.docTables.Caption = "Tables"
@@ -119,4 +152,10 @@ Partial Class MainApp
     Friend WithEvents btnPOS As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
     Friend WithEvents docTables As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
     Friend WithEvents btnTables As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
+    Friend WithEvents docInventory As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnInventory As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
+    Friend WithEvents docReports As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnReports As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
+    Friend WithEvents docVouchers As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnVouchers As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
 End Class

@@ -615,12 +615,27 @@ namespace DevExpress.XtraGrid.Views.Base
         internal override void SetDataSource(object value)
         {
             DetachManager();
+            if (addingSource != null) { addingSource.AddingNew -= SourceAddingNew; addingSource.ListChanged -= SourceListChanged; }
+            addingSource = value as BindingSource;
+            if (addingSource != null) { addingSource.AddingNew += SourceAddingNew; addingSource.ListChanged += SourceListChanged; }
             dataSource = value;
             rawList = DevExpress.XtraEditors.Repository.ListHelper.GetList(value);
             if (Columns.Count == 0 && value != null && OptionsBehavior.AutoPopulateColumns) PopulateColumns();
+            EnsureManager(); // before the control binds, so ManagerListChanged runs ahead of its handlers
             BindControl(value);
             lastFocused = FocusedRowHandle;
             OnDataChanged();
+        }
+
+        // Mono's BindingSource.AddNew leaves Position where it was; on .NET it moves to the new row.
+        private BindingSource addingSource;
+        private bool addingNew;
+        private void SourceAddingNew(object sender, AddingNewEventArgs e) { addingNew = true; }
+        private void SourceListChanged(object sender, ListChangedEventArgs e)
+        {
+            if (!addingNew || e.ListChangedType != ListChangedType.ItemAdded) return;
+            addingNew = false;
+            addingSource.Position = e.NewIndex;
         }
 
         /// <summary>Adds a column per field of the data source.</summary>
@@ -658,7 +673,14 @@ namespace DevExpress.XtraGrid.Views.Base
         }
 
         private void ManagerPositionChanged(object sender, EventArgs e) { OnPositionChanged(); }
-        private void ManagerListChanged(object sender, ListChangedEventArgs e) { if (updateLock == 0) OnDataChanged(); }
+        private void ManagerListChanged(object sender, ListChangedEventArgs e)
+        {
+            // Mono's CurrencyManager keeps its old position while a BindingSource's list is replaced
+            // by a shorter one, and the bound grid and editors then fail on it: bring it in range.
+            if (manager != null && manager.Position >= manager.Count) ListPosition.SetValue(manager, manager.Count - 1);
+            if (updateLock == 0) OnDataChanged();
+        }
+        private static readonly System.Reflection.FieldInfo ListPosition = typeof(CurrencyManager).GetField("listposition", System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.Instance);
 
         /// <summary>The rows in view order.</summary>
         protected IList List { get { var m = Manager; return m != null ? m.List : rawList; } }
@@ -916,6 +938,20 @@ namespace DevExpress.XtraGrid.Views.Grid
             if (e.KeyData != offered && KeyHook != null && KeyHook(e)) return true;
             return base.ProcessDataGridViewKey(e);
         }
+        // When the data source is swapped for a shorter list, Mono rebuilds the rows while its
+        // CurrencyManager still holds the old position: moving or leaving the current cell then
+        // reads past the list. The rows are rebuilt anyway, so such a move is skipped.
+        protected override void OnCellLeave(DataGridViewCellEventArgs e)
+        {
+            if (e.RowIndex < 0 || e.RowIndex >= Rows.Count || e.ColumnIndex < 0 || e.ColumnIndex >= Rows.SharedRow(e.RowIndex).Cells.Count) return;
+            base.OnCellLeave(e);
+        }
+        protected override bool SetCurrentCellAddressCore(int columnIndex, int rowIndex, bool setAnchorCellAddress, bool validateCurrentCell, bool throughMouseClick)
+        {
+            try { return base.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick); }
+            catch (IndexOutOfRangeException) { return false; }
+            catch (ArgumentOutOfRangeException) { return false; }
+        }
     }
 
     /// <summary>Rows and columns in a DataGridView bound to the data source; an optional footer shows column summaries.</summary>
@@ -936,10 +972,19 @@ namespace DevExpress.XtraGrid.Views.Grid
                 KeyHook = e => GridControl != null && GridControl.RaiseProcessGridKey(e),
                 Dock = DockStyle.Fill, AutoGenerateColumns = false, SelectionMode = DataGridViewSelectionMode.FullRowSelect,
                 MultiSelect = false, AllowUserToAddRows = false, AllowUserToDeleteRows = false, AllowUserToResizeRows = false,
-                BackgroundColor = SystemColors.Window, RowHeadersWidth = 24, EditMode = DataGridViewEditMode.EditOnEnter,
+                // As DevExpress: a click focuses a cell (the Delete key then reaches KeyDown), typing or F2 opens its editor.
+                BackgroundColor = SystemColors.Window, RowHeadersWidth = 24, EditMode = DataGridViewEditMode.EditOnKeystrokeOrF2,
             };
             host.Controls.Add(dgv);
             host.Controls.Add(footer);
+            host.Controls.Add(groupList);
+            groupList.DoubleClick += (s, e) => ExpandAllGroups();
+            host.Controls.Add(newRow);
+            newRow.DataError += (s, e) => { e.ThrowException = false; e.Cancel = false; };
+            newRow.CellEnter += (s, e) => newRowCurrent = true;
+            newRow.Leave += (s, e) => PostNewRow();
+            newRow.KeyHook = e => { if (e.KeyData != Keys.Enter) return false; newRow.EndEdit(); PostNewRow(); newRowCurrent = true; return true; };
+            dgv.CellEnter += (s, e) => { if (newRowCurrent) PostNewRow(); };
             dgv.DataError += (s, e) => { e.ThrowException = false; e.Cancel = false; };
             dgv.CellFormatting += CellFormatting;
             dgv.CurrentCellChanged += (s, e) => { if (!building) CheckFocusedRowChanged(); };
@@ -961,6 +1006,11 @@ namespace DevExpress.XtraGrid.Views.Grid
                 UpdateFooter();
             };
             dgv.CurrentCellDirtyStateChanged += (s, e) => { if (dgv.CurrentCell is DataGridViewCheckBoxCell) dgv.CommitEdit(DataGridViewDataErrorContexts.Commit); };
+            dgv.CellEndEdit += LookupValue;
+            newRow.CellEndEdit += LookupValue;
+            dgv.CellFormatting += LookupText;
+            newRow.CellFormatting += LookupText;
+            dgv.EditingControlShowing += (s, e) => { if (e.Control is ComboBox cb && dgv.CurrentCell?.Value != null) try { cb.SelectedValue = dgv.CurrentCell.Value; } catch (Exception) { } };
             dgv.RowValidated += (s, e) => { if (rowDirty) { rowDirty = false; RaiseRowUpdated(HandleOfRow(e.RowIndex)); } };
         }
 
@@ -988,7 +1038,7 @@ namespace DevExpress.XtraGrid.Views.Grid
         internal override void OnColumnsChanged() { if (!IsLocked) { building = true; try { BuildColumns(); } finally { building = false; } AutoHeightRows(); } }
         internal override void OnSortChanged() { if (!IsLocked) ApplySort(); }
         protected override void OnOptionsChanged() { ApplyOptions(); }
-        protected override void OnDataChanged() { UpdateFooter(); }
+        protected override void OnDataChanged() { UpdateFooter(); if (groupsCollapsed) ShowGroups(); }
         protected override void LayoutRestored() { OnColumnsChanged(); }
 
         private void BuildColumns()
@@ -1028,12 +1078,47 @@ namespace DevExpress.XtraGrid.Views.Grid
             if (OptionsView.ColumnAutoWidth && dgv.Columns.Count > 0) dgv.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill;
             if (Appearance.Row.Font != null) dgv.DefaultCellStyle.Font = Appearance.Row.Font;
             if (Appearance.HeaderPanel.Font != null) dgv.ColumnHeadersDefaultCellStyle.Font = Appearance.HeaderPanel.Font;
-            if (Appearance.FocusedRow.BackColor != Color.Empty) dgv.DefaultCellStyle.SelectionBackColor = Appearance.FocusedRow.BackColor;
+            if (Appearance.FocusedRow.BackColor != Color.Empty) { dgv.DefaultCellStyle.SelectionBackColor = Appearance.FocusedRow.BackColor; dgv.DefaultCellStyle.SelectionForeColor = dgv.DefaultCellStyle.ForeColor; }
             if (Appearance.FocusedRow.ForeColor != Color.Empty) dgv.DefaultCellStyle.SelectionForeColor = Appearance.FocusedRow.ForeColor;
+            // Rows as tall as their largest font (Mono draws no text in a row too short for it).
+            int rowHeight = dgv.Columns.Cast<DataGridViewColumn>().Select(dc => dc.DefaultCellStyle.Font).Concat(new[] { dgv.DefaultCellStyle.Font })
+                .Where(f => f != null).Select(f => f.Height + 6).DefaultIfEmpty(0).Max();
+            if (rowHeight > dgv.RowTemplate.Height) dgv.RowTemplate.Height = rowHeight;
+            newRow.CurrentCell = null;
+            newRow.Rows.Clear();
+            newRow.Columns.Clear();
+            foreach (DataGridViewColumn dc in dgv.Columns) newRow.Columns.Add((DataGridViewColumn)dc.Clone());
+            if (newRow.Columns.Count > 0) { newRow.RowTemplate.Height = dgv.RowTemplate.Height; newRow.Rows.Add(); newRow.AutoSizeColumnsMode = dgv.AutoSizeColumnsMode; }
+            newRow.Height = dgv.RowTemplate.Height + 4;
             UpdateFooter();
         }
 
         private void LookupChanged(object sender, EventArgs e) { OnColumnsChanged(); }
+
+        // Mono's combo box cell shows its value as it is and keeps the chosen text as its value:
+        // show the lookup's text for the value, and give the cell the value of the chosen text.
+        private static void LookupValue(object sender, DataGridViewCellEventArgs e)
+        {
+            var g = (DataGridView)sender;
+            var cell = e.RowIndex < 0 ? null : g.Rows[e.RowIndex].Cells[e.ColumnIndex];
+            if (cell?.Value is string text && Lookup(g, e.ColumnIndex, text, false, out var value)) cell.Value = value;
+        }
+        private static void LookupText(object sender, DataGridViewCellFormattingEventArgs e)
+        {
+            if (e.Value != null && !(e.Value is string) && Lookup((DataGridView)sender, e.ColumnIndex, e.Value, true, out var text)) { e.Value = text; e.FormattingApplied = true; }
+        }
+        private static bool Lookup(DataGridView g, int column, object key, bool byValue, out object result)
+        {
+            result = null;
+            if (column < 0 || !(g.Columns[column] is DataGridViewComboBoxColumn col) || !(col.DataSource is IList entries)) return false;
+            foreach (var entry in entries)
+            {
+                var props = TypeDescriptor.GetProperties(entry);
+                object value = props[col.ValueMember]?.GetValue(entry), text = Convert.ToString(props[col.DisplayMember]?.GetValue(entry));
+                if (byValue ? Equals(value, key) : Equals(text, key)) { result = byValue ? text : value; return true; }
+            }
+            return false;
+        }
 
         private Type FieldType(string field)
         {
@@ -1048,8 +1133,9 @@ namespace DevExpress.XtraGrid.Views.Grid
             bool editable = OptionsBehavior.Editable && !OptionsBehavior.ReadOnly;
             dgv.ReadOnly = !editable;
             bool allowNew = editable && OptionsView.NewItemRowPosition != NewItemRowPosition.None && OptionsBehavior.AllowAddRows != DefaultBoolean.False;
-            try { dgv.AllowUserToAddRows = allowNew; } catch (Exception) { }
-            dgv.AllowUserToDeleteRows = editable && OptionsBehavior.AllowDeleteRows == DefaultBoolean.True;
+            newRow.Visible = allowNew;
+            newRow.Dock = OptionsView.NewItemRowPosition == NewItemRowPosition.Top ? DockStyle.Top : DockStyle.Bottom;
+            dgv.AllowUserToDeleteRows = false; // the Delete key is the screens' own (DevExpress deletes a row on Ctrl+Del only)
             dgv.ColumnHeadersVisible = OptionsView.ShowColumnHeaders;
             dgv.RowHeadersVisible = OptionsView.ShowIndicator;
             dgv.AutoSizeRowsMode = OptionsView.RowAutoHeight ? DataGridViewAutoSizeRowsMode.AllCells : DataGridViewAutoSizeRowsMode.None;
@@ -1108,18 +1194,20 @@ namespace DevExpress.XtraGrid.Views.Grid
         {
             get
             {
-                if (dgv.CurrentRow != null && dgv.CurrentRow.IsNewRow) return GridControl.NewItemRowHandle;
+                if (newRowCurrent) return GridControl.NewItemRowHandle;
                 return base.FocusedRowHandle;
             }
             set
             {
-                if (value == GridControl.NewItemRowHandle && dgv.AllowUserToAddRows && dgv.Rows.Count > 0 && dgv.Columns.Count > 0)
+                if (value == GridControl.NewItemRowHandle)
                 {
-                    var first = dgv.Columns.Cast<DataGridViewColumn>().Where(c => c.Visible).OrderBy(c => c.DisplayIndex).FirstOrDefault();
-                    if (first != null) dgv.CurrentCell = dgv.Rows[dgv.Rows.Count - 1].Cells[first.Index];
+                    if (!newRow.Visible || newRow.Rows.Count == 0) return;
+                    newRowCurrent = true;
+                    newRow.Focus();
                     CheckFocusedRowChanged();
                     return;
                 }
+                if (newRowCurrent) PostNewRow();
                 if (value < 0 && value != GridControl.NewItemRowHandle) { dgv.ClearSelection(); return; }
                 base.FocusedRowHandle = value;
                 if (IsValidRowHandle(value) && value < dgv.Rows.Count && dgv.CurrentRow?.Index != value && dgv.Columns.Count > 0)
@@ -1130,15 +1218,14 @@ namespace DevExpress.XtraGrid.Views.Grid
             }
         }
 
-        public override bool IsValidRowHandle(int rowHandle) { return base.IsValidRowHandle(rowHandle) || (rowHandle == GridControl.NewItemRowHandle && dgv.AllowUserToAddRows); }
+        public override bool IsValidRowHandle(int rowHandle) { return base.IsValidRowHandle(rowHandle) || (rowHandle == GridControl.NewItemRowHandle && newRow.Visible); }
 
         public override object GetRowCellValue(int rowHandle, string fieldName)
         {
             if (rowHandle == GridControl.NewItemRowHandle)
             {
-                var row = dgv.CurrentRow != null && dgv.CurrentRow.IsNewRow ? dgv.CurrentRow : null;
                 var dc = map.FirstOrDefault(kv => string.Equals(kv.Value.FieldName, fieldName, StringComparison.OrdinalIgnoreCase)).Key;
-                return row != null && dc != null ? row.Cells[dc.Index].Value : null;
+                return newRow.Rows.Count > 0 && dc != null ? newRow.Rows[0].Cells[dc.Index].Value : null;
             }
             return base.GetRowCellValue(rowHandle, fieldName);
         }
@@ -1198,8 +1285,71 @@ namespace DevExpress.XtraGrid.Views.Grid
             if (RowCount > 0) FocusedRowHandle = Math.Max(0, FocusedRowHandle - page);
         }
 
-        public void ExpandAllGroups() { }
-        public void CollapseAllGroups() { }
+        // The new item row: a one-row grid of its own under (or over) the rows. Leaving it (or Enter)
+        // with values adds a row through the list's AddNew (so BindingSource.AddingNew supplies it),
+        // gives it the values, focuses it and raises RowUpdated with NewItemRowHandle.
+        private readonly GridDataGridView newRow = new GridDataGridView
+        {
+            Visible = false, AllowUserToAddRows = false, AllowUserToDeleteRows = false, AllowUserToResizeRows = false, AutoGenerateColumns = false,
+            ColumnHeadersVisible = false, RowHeadersVisible = false, ScrollBars = ScrollBars.None, EditMode = DataGridViewEditMode.EditOnKeystrokeOrF2,
+            BackgroundColor = SystemColors.Window,
+        };
+        private bool newRowCurrent, posting;
+
+        public override bool UpdateCurrentRow() { if (newRowCurrent) PostNewRow(); return base.UpdateCurrentRow(); }
+
+        private void PostNewRow()
+        {
+            newRowCurrent = false;
+            if (posting || newRow.Rows.Count == 0) return;
+            newRow.EndEdit();
+            var cells = newRow.Rows[0].Cells.Cast<DataGridViewCell>().Where(c => c.Value != null && !(c.Value is DBNull) && !"".Equals(c.Value)).ToList();
+            var m = Manager;
+            if (cells.Count == 0 || m == null) return;
+            posting = true;
+            try
+            {
+                object item;
+                if (DataSource is BindingSource bs) item = bs.AddNew(); else { m.AddNew(); item = m.Current; }
+                var props = TypeDescriptor.GetProperties(item);
+                foreach (var c in cells)
+                {
+                    var p = props.Find(c.OwningColumn.DataPropertyName, true);
+                    if (p == null || p.IsReadOnly) continue;
+                    var t = Nullable.GetUnderlyingType(p.PropertyType) ?? p.PropertyType;
+                    object v = c.Value;
+                    try { if (!t.IsInstanceOfType(v)) v = t == typeof(Guid) ? new Guid(v.ToString()) : Convert.ChangeType(v, t); } catch (Exception) { continue; }
+                    p.SetValue(item, v);
+                }
+                m.EndCurrentEdit();
+                foreach (DataGridViewCell c in newRow.Rows[0].Cells) c.Value = null;
+                int index = m.List.IndexOf(item);
+                if (index >= 0) m.Position = index;
+                dgv.Invalidate();
+                RaiseRowUpdated(GridControl.NewItemRowHandle);
+            }
+            finally { posting = false; }
+        }
+
+        // Grouping: rows are shown ungrouped; with all groups collapsed a list of the group rows
+        // (the grouped column's text and its row count) takes the grid's place.
+        private readonly ListBox groupList = new ListBox { Dock = DockStyle.Fill, Visible = false, IntegralHeight = false };
+        private bool groupsCollapsed;
+        public void ExpandAllGroups() { groupsCollapsed = false; ShowGroups(); }
+        public void CollapseAllGroups() { groupsCollapsed = GroupCount > 0; ShowGroups(); }
+        /// <summary>Whether a group row (a negative handle) shows its rows.</summary>
+        public bool GetRowExpanded(int rowHandle) { return rowHandle < 0 && GroupCount > 0 && !groupsCollapsed; }
+        private void ShowGroups()
+        {
+            groupList.Visible = groupsCollapsed;
+            dgv.Visible = !groupsCollapsed;
+            if (!groupsCollapsed) return;
+            var col = Columns.FirstOrDefault(c => c.GroupIndex >= 0) ?? SortInfo.Select(i => i.Column).FirstOrDefault(c => c != null);
+            groupList.Items.Clear();
+            if (col == null) return;
+            foreach (var g in Enumerable.Range(0, RowCount).GroupBy(h => GetRowCellDisplayText(h, col)))
+                groupList.Items.Add(col.Caption + ": " + g.Key + " (" + g.Count() + ")");
+        }
     }
 }
 

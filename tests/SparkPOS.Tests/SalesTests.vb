@@ -16,8 +16,9 @@ Public Class SalesTests
     End Function
 
     ''' <summary>
-    ''' A signed-in shop: Cola (barcode 1001, 2.50, taxed) on the menu Drinks, Chips (1002, 1.25) on
-    ''' Snacks, Cheese (scale item 12345, 10.00), and an open work period.
+    ''' A signed-in shop: Cola (barcode 1001, 2.50, taxed) on the sales menu Drinks, Chips (1002, 1.25)
+    ''' on Snacks (sales and purchase), a purchase menu, Cheese (scale item 12345, 10.00), and an open
+    ''' work period.
     ''' </summary>
     Private Shared Sub NewShop()
         TestDb.SignedIn()
@@ -27,8 +28,9 @@ Public Class SalesTests
             "INSERT INTO tblStockDetail (StockDetail_id, Stock_id, Barcode, Price1, Price2, Cost, IsBalance) VALUES ('C0000000-0000-0000-0000-000000000001', 'B0000000-0000-0000-0000-000000000001', N'1001', 2.5, 3, 1, 0);" &
             "INSERT INTO tblStockDetail (StockDetail_id, Stock_id, Barcode, Price1, Price2, Cost, IsBalance) VALUES ('C0000000-0000-0000-0000-000000000002', 'B0000000-0000-0000-0000-000000000002', N'1002', 1.25, 1.5, 0.5, 0);" &
             "INSERT INTO tblStockDetail (StockDetail_id, Stock_id, Barcode, Price1, Price2, Cost, IsBalance) VALUES ('C0000000-0000-0000-0000-000000000003', 'B0000000-0000-0000-0000-000000000003', N'12345', 10, 10, 5, 1);" &
-            "INSERT INTO tblScreenMenuCategories (Id, Name, SortOrder, MenuScreen) VALUES ('D0000000-0000-0000-0000-000000000001', N'Drinks', 1, 2);" &
-            "INSERT INTO tblScreenMenuCategories (Id, Name, SortOrder, MenuScreen) VALUES ('D0000000-0000-0000-0000-000000000002', N'Snacks', 2, 2);" &
+            "INSERT INTO tblScreenMenuCategories (Id, Name, SortOrder, MenuScreen) VALUES ('D0000000-0000-0000-0000-000000000001', N'Drinks', 1, 1);" &
+            "INSERT INTO tblScreenMenuCategories (Id, Name, SortOrder, MenuScreen) VALUES ('D0000000-0000-0000-0000-000000000002', N'Snacks', 2, 3);" &
+            "INSERT INTO tblScreenMenuCategories (Id, Name, SortOrder, MenuScreen) VALUES ('D0000000-0000-0000-0000-000000000003', N'Stock room', 3, 2);" &
             "INSERT INTO tblScreenMenuItems (ScreenMenuItemId, ScreenMenuCategoryId, Name, SortOrder, StockDetail_id) VALUES ('E0000000-0000-0000-0000-000000000001', 'D0000000-0000-0000-0000-000000000001', N'Cola', 1, 'C0000000-0000-0000-0000-000000000001');" &
             "INSERT INTO tblScreenMenuItems (ScreenMenuItemId, ScreenMenuCategoryId, Name, SortOrder, StockDetail_id) VALUES ('E0000000-0000-0000-0000-000000000002', 'D0000000-0000-0000-0000-000000000002', N'Chips', 1, 'C0000000-0000-0000-0000-000000000002')")
         Dim WorkPeriod As Guid = Guid.NewGuid
