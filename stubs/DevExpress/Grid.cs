@@ -1566,7 +1566,7 @@ namespace DevExpress.XtraGrid.Views.Layout
                 if (rule != null) StyleCard(btn, rule);
                 btn.Text = string.Join(Environment.NewLine, lines);
                 btn.MouseUp += (s, e) => CardMouseUp(handle, e);
-                btn.DoubleClick += (s, e) => OnDoubleClick(e);
+                btn.MouseDown += (s, e) => { if (e.Clicks > 1) OnDoubleClick(e); }; // a Button raises no DoubleClick
                 btn.KeyDown += (s, e) => OnKeyDown(e);
                 cards.Add(btn);
             }

@@ -79,7 +79,7 @@ Public Class SalesTests
     ''' A click on line Row of the till's invoice grid.
     ''' </summary>
     Private Shared Sub ClickLine(ByVal Till As UCPOS, ByVal Row As Integer)
-        Dim Grid As DataGridView = Till.grdViewPOS.ViewControl.Controls.OfType(Of DataGridView).Single
+        Dim Grid As DataGridView = Till.grdViewPOS.ViewControl.Controls.OfType(Of DataGridView).First
         Grid.CurrentCell = Grid.Rows(Row).Cells(0)
         Raise(Grid, "OnCellMouseClick", New DataGridViewCellMouseEventArgs(0, Row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
     End Sub
@@ -117,9 +117,11 @@ Public Class SalesTests
         Run("INSERT INTO tblInvoice (Invoicetype_id, POSStation, inv_sysref, inv_status, inv_gtotal) VALUES ('00000000-0000-0000-0000-000000000161', 1, 7, 3, 4)")
         Helper.Permission.Hold = False
         Dim Till As UCPOS = OpenTill()
-        Assert.Equal(2, Till.grdViewCategory.RowCount)
+        Assert.Equal({2, 1}, {Till.grdViewCategory.RowCount, Till.LayoutViewHold.RowCount})
         Assert.Equal({False, True}, {Till.btnHold.Enabled, Till.btnCash.Enabled})
         Till.btnClose.PerformClick()
+        Helper.EnablePOS = False
+        Assert.False(WinView.Controller.Activate(SparkPOSUI.My.MyProject.Forms.MainApp.btnPOS))
         Helper.WorkPeriod_Id = ""
         WinView.Controller.Activate(SparkPOSUI.My.MyProject.Forms.MainApp.docPOS)
         Assert.Null(WinView.ActiveDocument)
