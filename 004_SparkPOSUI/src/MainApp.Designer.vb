@@ -32,6 +32,8 @@ Partial Class MainApp
         Me.btnReports = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         Me.docVouchers = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
         Me.btnVouchers = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
+        Me.docAccounts = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnAccounts = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         CType(Me.DocumentManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.WindowsUIView1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TileContainer1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -117,6 +119,17 @@ Partial Class MainApp
         Me.btnVouchers.Name = "btnVouchers"
         Me.TileContainer1.Items.Add(Me.btnVouchers)
         '
+        'docAccounts
+        '
+        Me.docAccounts.Caption = "Accounts"
+        Me.docAccounts.ControlName = "UCAccounts"
+        '
+        'btnAccounts
+        '
+        Me.btnAccounts.Document = Me.docAccounts
+        Me.btnAccounts.Name = "btnAccounts"
+        Me.TileContainer1.Items.Add(Me.btnAccounts)
+        '
         'docTables / btnTables
         '
         Me.docTables.Caption = "Tables"
@@ -158,4 +171,6 @@ Partial Class MainApp
     Friend WithEvents btnReports As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
     Friend WithEvents docVouchers As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
     Friend WithEvents btnVouchers As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
+    Friend WithEvents docAccounts As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnAccounts As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
 End Class
