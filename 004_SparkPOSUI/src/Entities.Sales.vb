@@ -129,7 +129,6 @@ Public Class vwInvoiceParent
     Public Property ComputerName As String
     Public Property Deleted As Boolean
     Public Property InvoiceTypeCode As String
-    Public Property TransactionType As Integer
     Public Property CurrCode As String
     Public Property CurrName As String
     Public Property CurrSymbol As String
@@ -140,68 +139,27 @@ End Class
 ''' </summary>
 Public Class vwInvoice
     Public Property Inv_id As Guid
-    Public Property Invoicetype_id As Guid
-    Public Property POSStation As Integer
     Public Property inv_sysref As Integer
     Public Property InvNb As Integer
     Public Property inv_user_ref As String
-    Public Property Account_id As Guid?
-    Public Property Contact_id As Guid?
-    Public Property inv_curr As Guid?
     Public Property inv_rate As Decimal
-    Public Property inv_total As Decimal
-    Public Property inv_disc As Decimal
-    Public Property inv_discpercent As Decimal
     Public Property inv_vat As Decimal
-    Public Property Round As Decimal
     Public Property inv_gtotal As Decimal
-    Public Property inv_remark As String
-    Public Property inv_status As Integer
-    Public Property IsPosted As Boolean
-    Public Property InOut As Integer
-    Public Property WorkPeriod_Id As Guid?
     Public Property WPNumber As Integer
-    Public Property CreateBy As String
     Public Property CreateDate As Date
-    Public Property EditedBy As String
-    Public Property EditedDate As Date?
-    Public Property ComputerName As String
-    Public Property Deleted As Boolean
-    Public Property InvDetail_id As Guid
     Public Property InvDetail_Desc As String
-    Public Property Barcode As String
-    Public Property IsFree As Boolean
-    Public Property InvDetailOrder As Integer
-    Public Property StockDetail_id As Guid?
-    Public Property Stock_id As Guid?
-    Public Property uom_id As Guid?
-    Public Property Cost As Decimal
     Public Property Price As Decimal
     Public Property qty As Decimal
-    Public Property Disc As Decimal
-    Public Property DiscPercent As Decimal
-    Public Property VAT As Decimal
     Public Property lineTotal As Decimal
-    Public Property Status As Integer
-    Public Property Note As String
     Public Property IsService As Boolean
     Public Property InvoiceTypeCode As String
-    Public Property TransactionType As Integer
-    Public Property CurrCode As String
-    Public Property CurrName As String
-    Public Property CurrSymbol As String
 End Class
 
 ''' <summary>
 ''' A row of tblBarcode: a ticket barcode printed for an invoice.
 ''' </summary>
 Public Class Barcode
-    Public Property Barcode_id As Guid
-    Public Property InvID As Guid
     Public Property BarcodeValue As String
-    Public Property CreateBy As String
-    Public Property CreateDate As Date
-    Public Property Deleted As Boolean
 
     ''' <summary>
     ''' Adds Count new ticket barcodes to the invoice InvID.
@@ -228,7 +186,6 @@ End Class
 ''' (fb first, sb second, tb third, fob fourth currency).
 ''' </summary>
 Public Class CashReturn
-    Public Property CashReturn_id As Guid
     Public Property fb1 As Decimal
     Public Property fb2 As Decimal
     Public Property fb3 As Decimal
@@ -255,7 +212,6 @@ End Class
 ''' A row of tblTimeColor: the ticket colour (OLE colour) of a quarter hour (Time 15, 30, 45, 60).
 ''' </summary>
 Public Class TimeColor
-    Public Property TimeColor_id As Guid
     Public Property Time As Integer
     Public Property Color As Integer
 End Class
