@@ -22,6 +22,10 @@ Partial Class MainApp
         Me.DocumentManager1 = New DevExpress.XtraBars.Docking2010.DocumentManager(Me.components)
         Me.WindowsUIView1 = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.WindowsUIView(Me.components)
         Me.TileContainer1 = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.TileContainer(Me.components)
+        Me.docPOS = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnPOS = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
+        Me.docTables = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnTables = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         Me.docInventory = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
         Me.btnInventory = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         Me.docWorkPeriod = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
@@ -82,6 +86,14 @@ Partial Class MainApp
         '
         Me.TileContainer1.Name = "TileContainer1"
         '
+        'docPOS / btnPOS
+        '
+        Me.docPOS.Caption = "POS"
+        Me.docPOS.ControlName = "UCPOS"
+        Me.btnPOS.Document = Me.docPOS
+        Me.btnPOS.Name = "btnPOS"
+        Me.TileContainer1.Items.Add(Me.btnPOS)
+        '
         'docInventory / btnInventory
         '
         Me.docInventory.Caption = "Inventory"
@@ -128,6 +140,14 @@ Partial Class MainApp
         Me.btnAccounts.Name = "btnAccounts"
         Me.TileContainer1.Items.Add(Me.btnAccounts)
         '
+        'docTables / btnTables
+        '
+        Me.docTables.Caption = "Tables"
+        Me.docTables.ControlName = "UCTables"
+        Me.btnTables.Document = Me.docTables
+        Me.btnTables.Name = "btnTables"
+        Me.TileContainer1.Items.Add(Me.btnTables)
+        '
         'MainApp
         '
         Me.ClientSize = New System.Drawing.Size(1024, 700)
@@ -151,6 +171,10 @@ Partial Class MainApp
     Friend WithEvents DocumentManager1 As DevExpress.XtraBars.Docking2010.DocumentManager
     Friend WithEvents WindowsUIView1 As DevExpress.XtraBars.Docking2010.Views.WindowsUI.WindowsUIView
     Friend WithEvents TileContainer1 As DevExpress.XtraBars.Docking2010.Views.WindowsUI.TileContainer
+    Friend WithEvents docPOS As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnPOS As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
+    Friend WithEvents docTables As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnTables As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
     Friend WithEvents docInventory As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
     Friend WithEvents btnInventory As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
     Friend WithEvents docWorkPeriod As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
