@@ -7,4 +7,11 @@ Partial Public Module ListRespond
         Return Spark.Core.Helper.DataTableToList(Of WorkPeriod)(Fuctions.GetAllWithoutDeleted("vwWorkPeriod", StrFilter, "WorkPeriodNumber"))
     End Function
 
+    ''' <summary>
+    ''' The invoices (headers) that StrFilter selects, oldest first.
+    ''' </summary>
+    Public Function vwInvoiceParent(ByVal StrFilter As String) As List(Of vwInvoiceParent)
+        Return Spark.Core.Helper.DataTableToList(Of vwInvoiceParent)(Fuctions.GetAllWithoutDeleted("vwInvoiceParent", StrFilter, "CreateDate"))
+    End Function
+
 End Module
