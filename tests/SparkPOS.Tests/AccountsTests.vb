@@ -374,7 +374,7 @@ Public Class AccountsTests
         Assert.Equal(5, v.RowCount)
 
         Dim Preview As String = Nothing
-        WhenShown(Function(f) f IsNot Main, Sub(f)
+        WhenShown(Function(f) f.Modal AndAlso f.Controls.OfType(Of TextBox).Count = 1, Sub(f)
                                                   Preview = f.Controls.OfType(Of TextBox).Single.Text
                                                   f.Close()
                                               End Sub)
