@@ -183,6 +183,9 @@ namespace DevExpress.XtraBars.Docking2010.Views.WindowsUI
     {
         private Control host;
         private readonly Panel tilesPanel = new Panel { Dock = DockStyle.Fill };
+        private readonly Panel backBar = new Panel { Dock = DockStyle.Top, Height = 34, Visible = false };
+        private readonly Button backButton = new Button { Text = "\u2190", Dock = DockStyle.Left, Width = 44, FlatStyle = FlatStyle.Flat, Font = new Font(FontFamily.GenericSansSerif, 14f) };
+        private readonly Label backCaption = new Label { Dock = DockStyle.Fill, Font = new Font(FontFamily.GenericSansSerif, 13f), TextAlign = ContentAlignment.MiddleLeft };
         private readonly Label header = new Label { Dock = DockStyle.Top, Height = 56, Font = new Font(FontFamily.GenericSansSerif, 20f), Padding = new Padding(24, 8, 0, 0) };
         private readonly FlowLayoutPanel tilesFlow = new FlowLayoutPanel { Dock = DockStyle.Fill, AutoScroll = true, Padding = new Padding(20) };
         private TileContainer shownContainer;
@@ -197,6 +200,9 @@ namespace DevExpress.XtraBars.Docking2010.Views.WindowsUI
             Controller = new WindowsUIViewController(this);
             tilesPanel.Controls.Add(tilesFlow);
             tilesPanel.Controls.Add(header);
+            backBar.Controls.Add(backCaption);
+            backBar.Controls.Add(backButton); // the screen's header: its caption and the back arrow to the tiles
+            backButton.Click += (s, e) => Controller.Back();
             ContentContainers.changed = () => BuildTiles();
         }
 
@@ -211,11 +217,12 @@ namespace DevExpress.XtraBars.Docking2010.Views.WindowsUI
         {
             host = container;
             host.Controls.Add(tilesPanel);
+            host.Controls.Add(backBar);
             tilesPanel.BringToFront();
             BuildTiles();
         }
 
-        internal override void Detach() { host?.Controls.Remove(tilesPanel); host = null; }
+        internal override void Detach() { host?.Controls.Remove(tilesPanel); host?.Controls.Remove(backBar); host = null; }
 
         private TileContainer StartContainer { get { return shownContainer ?? ContentContainers.OfType<TileContainer>().FirstOrDefault(); } }
 
@@ -262,6 +269,8 @@ namespace DevExpress.XtraBars.Docking2010.Views.WindowsUI
             c.Dock = DockStyle.Fill;
             ActiveDocument = document;
             tilesPanel.Visible = false;
+            backCaption.Text = document.Caption;
+            backBar.Visible = true;
             if (c.Parent != host) host.Controls.Add(c);
             c.Visible = true;
             if (ActiveDocument != document) return false; // the screen went back while it loaded
@@ -290,6 +299,7 @@ namespace DevExpress.XtraBars.Docking2010.Views.WindowsUI
             bool wasDocument = document != null;
             ActiveDocument = null;
             BuildTiles();
+            backBar.Visible = false;
             tilesPanel.Visible = true;
             tilesPanel.BringToFront();
             if (wasDocument) NavigatedBack?.Invoke(this, EventArgs.Empty);
