@@ -22,8 +22,14 @@ Partial Class MainApp
         Me.DocumentManager1 = New DevExpress.XtraBars.Docking2010.DocumentManager(Me.components)
         Me.WindowsUIView1 = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.WindowsUIView(Me.components)
         Me.TileContainer1 = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.TileContainer(Me.components)
+        Me.docPOS = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnPOS = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
+        Me.docTables = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnTables = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         Me.docInventory = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
         Me.btnInventory = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
+        Me.docWorkPeriod = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnWorkPeriod = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         Me.docReports = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
         Me.btnReports = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         Me.docVouchers = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
@@ -84,6 +90,14 @@ Partial Class MainApp
         '
         Me.TileContainer1.Name = "TileContainer1"
         '
+        'docPOS / btnPOS
+        '
+        Me.docPOS.Caption = "POS"
+        Me.docPOS.ControlName = "UCPOS"
+        Me.btnPOS.Document = Me.docPOS
+        Me.btnPOS.Name = "btnPOS"
+        Me.TileContainer1.Items.Add(Me.btnPOS)
+        '
         'docInventory / btnInventory
         '
         Me.docInventory.Caption = "Inventory"
@@ -91,6 +105,14 @@ Partial Class MainApp
         Me.btnInventory.Document = Me.docInventory
         Me.btnInventory.Name = "btnInventory"
         Me.TileContainer1.Items.Add(Me.btnInventory)
+        '
+        'docWorkPeriod / btnWorkPeriod
+        '
+        Me.docWorkPeriod.Caption = "Work Period"
+        Me.docWorkPeriod.ControlName = "UCWorkPeriod"
+        Me.btnWorkPeriod.Document = Me.docWorkPeriod
+        Me.btnWorkPeriod.Name = "btnWorkPeriod"
+        Me.TileContainer1.Items.Add(Me.btnWorkPeriod)
         '
         'docReports / btnReports
         '
@@ -138,6 +160,14 @@ Partial Class MainApp
         Me.btnAccounts.Name = "btnAccounts"
         Me.TileContainer1.Items.Add(Me.btnAccounts)
         '
+        'docTables / btnTables
+        '
+        Me.docTables.Caption = "Tables"
+        Me.docTables.ControlName = "UCTables"
+        Me.btnTables.Document = Me.docTables
+        Me.btnTables.Name = "btnTables"
+        Me.TileContainer1.Items.Add(Me.btnTables)
+        '
         'MainApp
         '
         Me.ClientSize = New System.Drawing.Size(1024, 700)
@@ -161,8 +191,14 @@ Partial Class MainApp
     Friend WithEvents DocumentManager1 As DevExpress.XtraBars.Docking2010.DocumentManager
     Friend WithEvents WindowsUIView1 As DevExpress.XtraBars.Docking2010.Views.WindowsUI.WindowsUIView
     Friend WithEvents TileContainer1 As DevExpress.XtraBars.Docking2010.Views.WindowsUI.TileContainer
+    Friend WithEvents docPOS As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnPOS As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
+    Friend WithEvents docTables As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnTables As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
     Friend WithEvents docInventory As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
     Friend WithEvents btnInventory As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
+    Friend WithEvents docWorkPeriod As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnWorkPeriod As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
     Friend WithEvents docReports As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
     Friend WithEvents btnReports As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
     Friend WithEvents docVouchers As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
