@@ -1543,29 +1543,10 @@ namespace DevExpress.XtraGrid.Views.Layout
             for (int h = pageStart; h < end; h++)
             {
                 int handle = h;
-                var lines = new List<string>();
                 var btn = new Button { Size = CardSize, Margin = new Padding(CardHorzInterval, CardVertInterval, CardHorzInterval, CardVertInterval), Tag = handle, UseVisualStyleBackColor = false, FlatStyle = FlatStyle.Flat };
-                StyleCard(btn, Appearance.Card);
                 if (Appearance.FieldValue.Font != null) btn.Font = Appearance.FieldValue.Font;
                 if (Appearance.FieldValue.ForeColor != Color.Empty) btn.ForeColor = Appearance.FieldValue.ForeColor;
-                foreach (var c in shown)
-                {
-                    object value = GetRowCellValue(handle, c);
-                    string text = c.GetDisplayText(value);
-                    var appearance = new AppearanceObject();
-                    var draw = new RowCellCustomDrawEventArgs(handle, c, value, text, appearance, new Rectangle(Point.Empty, CardSize));
-                    CustomDrawCardFieldValue?.Invoke(this, draw);
-                    var style = new LayoutViewFieldValueStyleEventArgs(handle, c, appearance);
-                    CustomFieldValueStyle?.Invoke(this, style);
-                    StyleCard(btn, Appearance.Card);
-                    StyleCard(btn, appearance);
-                    if (appearance.Font != null) btn.Font = appearance.Font;
-                    if (appearance.ForeColor != Color.Empty) btn.ForeColor = appearance.ForeColor;
-                    if (!string.IsNullOrEmpty(draw.DisplayText)) lines.Add(draw.DisplayText);
-                }
-                var rule = RuleAppearance(handle);
-                if (rule != null) StyleCard(btn, rule);
-                btn.Text = string.Join(Environment.NewLine, lines);
+                btn.Text = string.Join(Environment.NewLine, Paint(btn, handle, shown));
                 btn.MouseUp += (s, e) => CardMouseUp(handle, e);
                 btn.MouseDown += (s, e) => { if (e.Clicks > 1) OnDoubleClick(e); }; // a Button raises no DoubleClick
                 btn.KeyDown += (s, e) => OnKeyDown(e);
@@ -1574,6 +1555,31 @@ namespace DevExpress.XtraGrid.Views.Layout
             panel.Controls.AddRange(cards.ToArray());
             panel.ResumeLayout();
             HighlightFocused();
+        }
+
+        /// <summary>Styles a card through the draw and style events of its fields; returns the fields' text.</summary>
+        private List<string> Paint(Button btn, int handle, List<GridColumn> shown)
+        {
+            var lines = new List<string>();
+            StyleCard(btn, Appearance.Card);
+            foreach (var c in shown)
+            {
+                object value = GetRowCellValue(handle, c);
+                string text = c.GetDisplayText(value);
+                var appearance = new AppearanceObject();
+                var draw = new RowCellCustomDrawEventArgs(handle, c, value, text, appearance, new Rectangle(Point.Empty, CardSize));
+                CustomDrawCardFieldValue?.Invoke(this, draw);
+                var style = new LayoutViewFieldValueStyleEventArgs(handle, c, appearance);
+                CustomFieldValueStyle?.Invoke(this, style);
+                StyleCard(btn, Appearance.Card);
+                StyleCard(btn, appearance);
+                if (appearance.Font != null) btn.Font = appearance.Font;
+                if (appearance.ForeColor != Color.Empty) btn.ForeColor = appearance.ForeColor;
+                if (!string.IsNullOrEmpty(draw.DisplayText)) lines.Add(draw.DisplayText);
+            }
+            var rule = RuleAppearance(handle);
+            if (rule != null) StyleCard(btn, rule);
+            return lines;
         }
 
         private static void StyleCard(Button b, AppearanceObject a)
@@ -1593,6 +1599,9 @@ namespace DevExpress.XtraGrid.Views.Layout
             FocusedRowHandle = handle;
             CardClick?.Invoke(this, new CardClickEventArgs(handle, e.Button, e.Clicks));
             OnClick(e);
+            // The cards are painted again after a click, so their style events run again.
+            var shown = ShownColumns().ToList();
+            foreach (var b in cards.ToList()) if (!b.IsDisposed) Paint(b, (int)b.Tag, shown);
         }
 
         public override void MoveNextPage()

@@ -141,10 +141,9 @@ Public Class PurchaseTests
         Scan(Screen, "9999")
         Assert.Equal({"Not Found"}, TestDb.Messages)
         Assert.Equal(2, Screen.grdViewPOS.RowCount)
-        ' Redrawn categories colour the item cards from the clicked one.
+        ' The categories, painted again after a click, colour the item cards from the clicked one.
         ClickCard(Screen.grdViewCategory, 1)
         Assert.Equal(1, Screen.grdViewItems.RowCount)
-        Screen.FindForm.Height -= 40
         Assert.Equal(-16776961, Screen.grdViewItems.Appearance.Card.BackColor.ToArgb())
     End Sub
 
