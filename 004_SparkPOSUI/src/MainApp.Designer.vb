@@ -24,6 +24,8 @@ Partial Class MainApp
         Me.TileContainer1 = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.TileContainer(Me.components)
         Me.docInventory = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
         Me.btnInventory = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
+        Me.docInvoiceList = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnInvoiceList = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         CType(Me.DocumentManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.WindowsUIView1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TileContainer1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -82,6 +84,14 @@ Partial Class MainApp
         Me.btnInventory.Name = "btnInventory"
         Me.TileContainer1.Items.Add(Me.btnInventory)
         '
+        'docInvoiceList / btnInvoiceList
+        '
+        Me.docInvoiceList.Caption = "Invoice List"
+        Me.docInvoiceList.ControlName = "UCInvoiceList"
+        Me.btnInvoiceList.Document = Me.docInvoiceList
+        Me.btnInvoiceList.Name = "btnInvoiceList"
+        Me.TileContainer1.Items.Add(Me.btnInvoiceList)
+        '
         'MainApp
         '
         Me.ClientSize = New System.Drawing.Size(1024, 700)
@@ -107,4 +117,6 @@ Partial Class MainApp
     Friend WithEvents TileContainer1 As DevExpress.XtraBars.Docking2010.Views.WindowsUI.TileContainer
     Friend WithEvents docInventory As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
     Friend WithEvents btnInventory As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
+    Friend WithEvents docInvoiceList As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnInvoiceList As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
 End Class

@@ -127,12 +127,13 @@ Partial Public Class UCInvoiceList
         Else
             If IsDBNullOrEmptyString(dteFromDate.EditValue) = False AndAlso IsDBNullOrEmptyString(dteTillDate.EditValue) = False Then
                 If strFilterData <> "" Then
-                    strFilterData = strFilterData & " AND (Convert(VARCHAR(8), CreateDate, 112) between '" & MyHelper.SQLdate(dteFromDate.DateTime) & "' And '" & MyHelper.SQLdate(dteTillDate.DateTime) & "') 
-                                And WorkPeriod_Id IN (SELECT WorkPeriod_Id FROM tblWorkPeriods WHERE [User_Id] = '" & User.User_id.ToString & "') AND POSStation = " & clsPOSStation.ID & " "
+                    strFilterData = strFilterData & " AND (Convert(VARCHAR(8), CreateDate, 112) between '" & MyHelper.SQLdate(dteFromDate.DateTime) & "' And '" & MyHelper.SQLdate(dteTillDate.DateTime) & "') "
                 Else
-                    strFilterData = " (Convert(VARCHAR(8), CreateDate, 112) between '" & MyHelper.SQLdate(dteFromDate.DateTime) & "' And '" & MyHelper.SQLdate(dteTillDate.DateTime) & "') 
-                                 And WorkPeriod_Id IN (SELECT WorkPeriod_Id FROM tblWorkPeriods WHERE [User_Id] = '" & User.User_id.ToString & "') AND POSStation = " & clsPOSStation.ID & " "
+                    strFilterData = " (Convert(VARCHAR(8), CreateDate, 112) between '" & MyHelper.SQLdate(dteFromDate.DateTime) & "' And '" & MyHelper.SQLdate(dteTillDate.DateTime) & "') "
                 End If
+            End If
+            If strFilterData <> "" Then
+                strFilterData = strFilterData & " And WorkPeriod_Id IN (SELECT WorkPeriod_Id FROM tblWorkPeriods WHERE [User_Id] = '" & User.User_id.ToString & "') AND POSStation = " & clsPOSStation.ID & " "
             End If
         End If
 
@@ -194,7 +195,7 @@ Partial Public Class UCInvoiceList
     End Sub
 
 
-    Private Sub GridView1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub GridView1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridView1.Click
         If IsFilter = True Then Exit Sub
         'Check That's A valid data row
         If GridView1.IsValidRowHandle(GridView1.FocusedRowHandle) = False Then
@@ -247,7 +248,7 @@ Partial Public Class UCInvoiceList
     ''' Opens the invoice read-only in a UCPOS hosted in a fixed-size modal window. Both are
     ''' disposed once the dialog closes.
     ''' </summary>
-    Private Sub GridView1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub GridView1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridView1.DoubleClick
         'Check That's A valid data row
         If GridView1.IsValidRowHandle(GridView1.FocusedRowHandle) = False Then
             Exit Sub

@@ -1,6 +1,6 @@
 // Stand-in for DevExpress.XtraBars and XtraBars.Ribbon (DevExpress is not available here). Bar
-// items raise ItemClick; a RadialMenu pops up its items as a context menu. Bars, ribbons and dock
-// controls are kept as the designer sets them (the project shows no toolbar).
+// items raise ItemClick; a RadialMenu pops up its items as a context menu; a ribbon and its status
+// bar show their items as tool strips. Bars and dock controls are kept as the designer sets them.
 using System;
 using System.Collections.Generic;
 using System.ComponentModel;
@@ -98,6 +98,7 @@ namespace DevExpress.XtraBars
     public class LinksInfo : List<LinkPersistInfo>
     {
         public void AddRange(LinkPersistInfo[] items) { base.AddRange(items); }
+        public void Add(BarItem item) { Add(new LinkPersistInfo(item)); }
     }
 
     public class BarItems : List<BarItem>
@@ -188,14 +189,44 @@ namespace DevExpress.XtraBars.Ribbon
         public void HidePopup() { menu?.Close(); }
     }
 
+    /// <summary>A ribbon along the top: EndInit shows each page's groups as one tool strip of their
+    /// items (a sub item drops down its links); clicking one raises its ItemClick.</summary>
     public class RibbonControl : Control, ISupportInitialize
     {
+        public RibbonControl() { Dock = DockStyle.Top; Height = 48; }
         public BarItems Items { get; } = new BarItems();
         public List<RibbonPage> Pages { get; } = new List<RibbonPage>();
+        public RepositoryItemCollection RepositoryItems { get; } = new RepositoryItemCollection();
         public int MaxItemId { get; set; }
         public RibbonStatusBar StatusBar { get; set; }
         public void BeginInit() { }
-        public void EndInit() { }
+        public void EndInit()
+        {
+            Controls.Add(ToolStripOf(Pages.SelectMany(p => p.Groups).Select(g => g.ItemLinks), DockStyle.Fill));
+            StatusBar?.Controls.Add(ToolStripOf(new[] { StatusBar.ItemLinks }, DockStyle.Fill));
+        }
+
+        internal static ToolStrip ToolStripOf(IEnumerable<LinksInfo> groups, DockStyle dock)
+        {
+            var strip = new ToolStrip { Dock = dock, GripStyle = ToolStripGripStyle.Hidden };
+            foreach (var links in groups)
+            {
+                if (strip.Items.Count > 0) strip.Items.Add(new ToolStripSeparator());
+                foreach (var link in links) strip.Items.Add(ToolItem(link.Item));
+            }
+            return strip;
+        }
+
+        private static ToolStripItem ToolItem(BarItem item)
+        {
+            if (item is BarStaticItem || item is BarEditItem) return new ToolStripLabel(item.Caption);
+            var sub = item as BarSubItem;
+            ToolStripItem t = sub != null ? new ToolStripDropDownButton(item.Caption) : (ToolStripItem)new ToolStripButton(item.Caption);
+            t.Enabled = item.Enabled;
+            if (sub != null) foreach (var link in sub.LinksPersistInfo) ((ToolStripDropDownButton)t).DropDownItems.Add(link.Item.Caption, null, (s, e) => link.Item.PerformClick());
+            else t.Click += (s, e) => item.PerformClick();
+            return t;
+        }
     }
 
     public class RibbonPage : Component
@@ -214,6 +245,8 @@ namespace DevExpress.XtraBars.Ribbon
 
     public class RibbonStatusBar : Control
     {
+        public RibbonStatusBar() { Dock = DockStyle.Bottom; Height = 25; }
         public RibbonControl Ribbon { get; set; }
+        public LinksInfo ItemLinks { get; } = new LinksInfo();
     }
 }

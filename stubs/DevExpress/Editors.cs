@@ -515,10 +515,12 @@ namespace DevExpress.XtraEditors
         public int MinSize { get { return Host == null ? 0 : (Host.Parent as SplitContainer)?.Panel1 == Host ? ((SplitContainer)Host.Parent).Panel1MinSize : ((SplitContainer)Host.Parent).Panel2MinSize; } set { var sc = Host?.Parent as SplitContainer; if (sc == null) return; if (sc.Panel1 == Host) sc.Panel1MinSize = value; else sc.Panel2MinSize = value; } }
     }
 
-    /// <summary>Two panels with a splitter between them.</summary>
+    /// <summary>Two panels with a splitter between them; SplitterPosition is the size of Panel2 when
+    /// that panel is the fixed one, else of Panel1.</summary>
     public class SplitContainerControl : Panel, ISupportInitialize
     {
         private readonly SplitContainer split = new SplitContainer { Dock = DockStyle.Fill };
+        private int position = -1;
         public SplitContainerControl()
         {
             Panel1 = new SplitGroupPanel { Dock = DockStyle.Fill, Host = split.Panel1 };
@@ -526,12 +528,24 @@ namespace DevExpress.XtraEditors
             split.Panel1.Controls.Add(Panel1);
             split.Panel2.Controls.Add(Panel2);
             Controls.Add(split);
+            split.SizeChanged += (s, e) => { if (position >= 0) ApplyPosition(); };
+            split.SplitterMoved += (s, e) => { if (position >= 0) position = SplitterPosition; };
         }
         public SplitGroupPanel Panel1 { get; }
         public SplitGroupPanel Panel2 { get; }
         public bool Horizontal { get { return split.Orientation == Orientation.Vertical; } set { split.Orientation = value ? Orientation.Vertical : Orientation.Horizontal; } }
         public SplitFixedPanel FixedPanel { get { return (SplitFixedPanel)(int)split.FixedPanel; } set { split.FixedPanel = (FixedPanel)(int)value; } }
-        public int SplitterPosition { get { return split.SplitterDistance; } set { try { split.SplitterDistance = value; } catch (Exception) { } } }
+        private int Length { get { return (Horizontal ? split.Width : split.Height) - split.SplitterWidth; } }
+        public int SplitterPosition
+        {
+            get { return FixedPanel == SplitFixedPanel.Panel2 ? Length - split.SplitterDistance : split.SplitterDistance; }
+            set { position = value; ApplyPosition(); }
+        }
+        private void ApplyPosition()
+        {
+            int distance = FixedPanel == SplitFixedPanel.Panel2 ? Length - position : position;
+            try { if (distance > 0 && distance != split.SplitterDistance) split.SplitterDistance = distance; } catch (Exception) { }
+        }
         public void BeginInit() { }
         public void EndInit() { }
     }
