@@ -1077,7 +1077,7 @@ Partial Class UCInvoiceList
         '
         'btnSaveLayout
         '
-        Me.btnSaveLayout.Appearance.BackColor = System.Drawing.SystemColors.InactiveCaptionText
+        Me.btnSaveLayout.Appearance.BackColor = System.Drawing.Color.DimGray
         Me.btnSaveLayout.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnSaveLayout.Appearance.ForeColor = System.Drawing.Color.White
         Me.btnSaveLayout.Appearance.Options.UseBackColor = True

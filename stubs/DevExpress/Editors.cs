@@ -472,7 +472,11 @@ namespace DevExpress.XtraEditors
         public AppearanceObject AppearanceCaption { get; } = new AppearanceObject();
         public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
         public new BorderStyles BorderStyle { get; set; }
-        public bool ShowCaption { get; set; } = true;
+        private bool showCaption = true;
+        /// <summary>False leaves out the caption and frame, and their room.</summary>
+        public bool ShowCaption { get { return showCaption; } set { showCaption = value; PerformLayout(); Invalidate(); } }
+        public override Rectangle DisplayRectangle { get { return showCaption ? base.DisplayRectangle : new Rectangle(Point.Empty, ClientSize); } }
+        protected override void OnPaint(PaintEventArgs e) { if (showCaption) base.OnPaint(e); }
         public void BeginInit() { }
         public void EndInit() { }
     }
