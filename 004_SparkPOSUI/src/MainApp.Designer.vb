@@ -26,6 +26,8 @@ Partial Class MainApp
         Me.btnInventory = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         Me.docInvoiceList = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
         Me.btnInvoiceList = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
+        Me.docReports = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnReports = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         CType(Me.DocumentManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.WindowsUIView1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TileContainer1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -92,6 +94,14 @@ Partial Class MainApp
         Me.btnInvoiceList.Name = "btnInvoiceList"
         Me.TileContainer1.Items.Add(Me.btnInvoiceList)
         '
+        'docReports / btnReports
+        '
+        Me.docReports.Caption = "Reports"
+        Me.docReports.ControlName = "UCReports"
+        Me.btnReports.Document = Me.docReports
+        Me.btnReports.Name = "btnReports"
+        Me.TileContainer1.Items.Add(Me.btnReports)
+        '
         'MainApp
         '
         Me.ClientSize = New System.Drawing.Size(1024, 700)
@@ -119,4 +129,6 @@ Partial Class MainApp
     Friend WithEvents btnInventory As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
     Friend WithEvents docInvoiceList As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
     Friend WithEvents btnInvoiceList As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
+    Friend WithEvents docReports As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnReports As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
 End Class

@@ -1036,7 +1036,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             if (OptionsView.ColumnAutoWidth && dgv.Columns.Count > 0) dgv.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill;
             if (Appearance.Row.Font != null) dgv.DefaultCellStyle.Font = Appearance.Row.Font;
             if (Appearance.HeaderPanel.Font != null) dgv.ColumnHeadersDefaultCellStyle.Font = Appearance.HeaderPanel.Font;
-            if (Appearance.FocusedRow.BackColor != Color.Empty) dgv.DefaultCellStyle.SelectionBackColor = Appearance.FocusedRow.BackColor;
+            if (Appearance.FocusedRow.BackColor != Color.Empty) { dgv.DefaultCellStyle.SelectionBackColor = Appearance.FocusedRow.BackColor; dgv.DefaultCellStyle.SelectionForeColor = dgv.DefaultCellStyle.ForeColor; }
             if (Appearance.FocusedRow.ForeColor != Color.Empty) dgv.DefaultCellStyle.SelectionForeColor = Appearance.FocusedRow.ForeColor;
             // Rows as tall as their largest font (Mono draws no text in a row too short for it).
             int rowHeight = dgv.Columns.Cast<DataGridViewColumn>().Select(dc => dc.DefaultCellStyle.Font).Concat(new[] { dgv.DefaultCellStyle.Font })
