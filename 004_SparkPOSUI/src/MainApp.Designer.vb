@@ -22,6 +22,10 @@ Partial Class MainApp
         Me.DocumentManager1 = New DevExpress.XtraBars.Docking2010.DocumentManager(Me.components)
         Me.WindowsUIView1 = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.WindowsUIView(Me.components)
         Me.TileContainer1 = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.TileContainer(Me.components)
+        Me.docPOS = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnPOS = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
+        Me.docTables = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnTables = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         Me.docInventory = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
         Me.btnInventory = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         Me.docInvoiceList = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
@@ -30,6 +34,8 @@ Partial Class MainApp
         Me.btnReports = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         Me.docVouchers = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
         Me.btnVouchers = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
+        Me.docAccounts = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnAccounts = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         CType(Me.DocumentManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.WindowsUIView1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TileContainer1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -80,6 +86,14 @@ Partial Class MainApp
         '
         Me.TileContainer1.Name = "TileContainer1"
         '
+        'docPOS / btnPOS
+        '
+        Me.docPOS.Caption = "POS"
+        Me.docPOS.ControlName = "UCPOS"
+        Me.btnPOS.Document = Me.docPOS
+        Me.btnPOS.Name = "btnPOS"
+        Me.TileContainer1.Items.Add(Me.btnPOS)
+        '
         'docInventory / btnInventory
         '
         Me.docInventory.Caption = "Inventory"
@@ -115,6 +129,25 @@ Partial Class MainApp
         Me.btnVouchers.Name = "btnVouchers"
         Me.TileContainer1.Items.Add(Me.btnVouchers)
         '
+        'docAccounts
+        '
+        Me.docAccounts.Caption = "Accounts"
+        Me.docAccounts.ControlName = "UCAccounts"
+        '
+        'btnAccounts
+        '
+        Me.btnAccounts.Document = Me.docAccounts
+        Me.btnAccounts.Name = "btnAccounts"
+        Me.TileContainer1.Items.Add(Me.btnAccounts)
+        '
+        'docTables / btnTables
+        '
+        Me.docTables.Caption = "Tables"
+        Me.docTables.ControlName = "UCTables"
+        Me.btnTables.Document = Me.docTables
+        Me.btnTables.Name = "btnTables"
+        Me.TileContainer1.Items.Add(Me.btnTables)
+        '
         'MainApp
         '
         Me.ClientSize = New System.Drawing.Size(1024, 700)
@@ -138,6 +171,10 @@ Partial Class MainApp
     Friend WithEvents DocumentManager1 As DevExpress.XtraBars.Docking2010.DocumentManager
     Friend WithEvents WindowsUIView1 As DevExpress.XtraBars.Docking2010.Views.WindowsUI.WindowsUIView
     Friend WithEvents TileContainer1 As DevExpress.XtraBars.Docking2010.Views.WindowsUI.TileContainer
+    Friend WithEvents docPOS As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnPOS As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
+    Friend WithEvents docTables As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnTables As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
     Friend WithEvents docInventory As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
     Friend WithEvents btnInventory As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
     Friend WithEvents docInvoiceList As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
@@ -146,4 +183,6 @@ Partial Class MainApp
     Friend WithEvents btnReports As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
     Friend WithEvents docVouchers As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
     Friend WithEvents btnVouchers As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
+    Friend WithEvents docAccounts As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnAccounts As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
 End Class
