@@ -30,6 +30,8 @@ Partial Class MainApp
         Me.btnInventory = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         Me.docInvoiceList = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
         Me.btnInvoiceList = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
+        Me.docWorkPeriod = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnWorkPeriod = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         Me.docReports = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
         Me.btnReports = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         Me.docVouchers = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
@@ -110,6 +112,14 @@ Partial Class MainApp
         Me.btnInvoiceList.Name = "btnInvoiceList"
         Me.TileContainer1.Items.Add(Me.btnInvoiceList)
         '
+        'docWorkPeriod / btnWorkPeriod
+        '
+        Me.docWorkPeriod.Caption = "Work Period"
+        Me.docWorkPeriod.ControlName = "UCWorkPeriod"
+        Me.btnWorkPeriod.Document = Me.docWorkPeriod
+        Me.btnWorkPeriod.Name = "btnWorkPeriod"
+        Me.TileContainer1.Items.Add(Me.btnWorkPeriod)
+        '
         'docReports / btnReports
         '
         Me.docReports.Caption = "Reports"
@@ -179,6 +189,8 @@ Partial Class MainApp
     Friend WithEvents btnInventory As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
     Friend WithEvents docInvoiceList As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
     Friend WithEvents btnInvoiceList As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
+    Friend WithEvents docWorkPeriod As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnWorkPeriod As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
     Friend WithEvents docReports As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
     Friend WithEvents btnReports As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
     Friend WithEvents docVouchers As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
