@@ -28,6 +28,8 @@ Partial Class MainApp
         Me.btnTables = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         Me.docInventory = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
         Me.btnInventory = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
+        Me.docInvoiceList = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
+        Me.btnInvoiceList = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         Me.docWorkPeriod = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
         Me.btnWorkPeriod = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile(Me.components)
         Me.docReports = New DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document(Me.components)
@@ -105,6 +107,14 @@ Partial Class MainApp
         Me.btnInventory.Document = Me.docInventory
         Me.btnInventory.Name = "btnInventory"
         Me.TileContainer1.Items.Add(Me.btnInventory)
+        '
+        'docInvoiceList / btnInvoiceList
+        '
+        Me.docInvoiceList.Caption = "Invoice List"
+        Me.docInvoiceList.ControlName = "UCInvoiceList"
+        Me.btnInvoiceList.Document = Me.docInvoiceList
+        Me.btnInvoiceList.Name = "btnInvoiceList"
+        Me.TileContainer1.Items.Add(Me.btnInvoiceList)
         '
         'docWorkPeriod / btnWorkPeriod
         '
@@ -197,6 +207,8 @@ Partial Class MainApp
     Friend WithEvents btnTables As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
     Friend WithEvents docInventory As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
     Friend WithEvents btnInventory As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
+    Friend WithEvents docInvoiceList As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
+    Friend WithEvents btnInvoiceList As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
     Friend WithEvents docWorkPeriod As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document
     Friend WithEvents btnWorkPeriod As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Tile
     Friend WithEvents docReports As DevExpress.XtraBars.Docking2010.Views.WindowsUI.Document

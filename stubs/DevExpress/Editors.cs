@@ -472,7 +472,11 @@ namespace DevExpress.XtraEditors
         public AppearanceObject AppearanceCaption { get; } = new AppearanceObject();
         public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
         public new BorderStyles BorderStyle { get; set; }
-        public bool ShowCaption { get; set; } = true;
+        private bool showCaption = true;
+        /// <summary>False leaves out the caption and frame, and their room.</summary>
+        public bool ShowCaption { get { return showCaption; } set { showCaption = value; PerformLayout(); Invalidate(); } }
+        public override Rectangle DisplayRectangle { get { return showCaption ? base.DisplayRectangle : new Rectangle(Point.Empty, ClientSize); } }
+        protected override void OnPaint(PaintEventArgs e) { if (showCaption) base.OnPaint(e); }
         public void BeginInit() { }
         public void EndInit() { }
     }
@@ -515,10 +519,12 @@ namespace DevExpress.XtraEditors
         public int MinSize { get { return Host == null ? 0 : (Host.Parent as SplitContainer)?.Panel1 == Host ? ((SplitContainer)Host.Parent).Panel1MinSize : ((SplitContainer)Host.Parent).Panel2MinSize; } set { var sc = Host?.Parent as SplitContainer; if (sc == null) return; if (sc.Panel1 == Host) sc.Panel1MinSize = value; else sc.Panel2MinSize = value; } }
     }
 
-    /// <summary>Two panels with a splitter between them.</summary>
+    /// <summary>Two panels with a splitter between them; SplitterPosition is the size of Panel2 when
+    /// that panel is the fixed one, else of Panel1.</summary>
     public class SplitContainerControl : Panel, ISupportInitialize
     {
         private readonly SplitContainer split = new SplitContainer { Dock = DockStyle.Fill };
+        private int position = -1;
         public SplitContainerControl()
         {
             Panel1 = new SplitGroupPanel { Dock = DockStyle.Fill, Host = split.Panel1 };
@@ -526,31 +532,26 @@ namespace DevExpress.XtraEditors
             split.Panel1.Controls.Add(Panel1);
             split.Panel2.Controls.Add(Panel2);
             Controls.Add(split);
+            split.SizeChanged += (s, e) => { if (position >= 0) ApplyPosition(); };
+            split.SplitterMoved += (s, e) => { if (position >= 0) position = SplitterPosition; };
         }
         public SplitGroupPanel Panel1 { get; }
         public SplitGroupPanel Panel2 { get; }
         public bool Horizontal { get { return split.Orientation == Orientation.Vertical; } set { split.Orientation = value ? Orientation.Vertical : Orientation.Horizontal; } }
         public SplitFixedPanel FixedPanel { get { return (SplitFixedPanel)(int)split.FixedPanel; } set { split.FixedPanel = (FixedPanel)(int)value; } }
-
-        // SplitterPosition is the size of the fixed panel (Panel2 when it is the fixed one, else Panel1).
-        // The designer sets it before the size, so it waits until the control is large enough.
-        private int position = -1;
-        private int Extent { get { return split.Orientation == Orientation.Vertical ? split.Width : split.Height; } }
+        private int Length { get { return (Horizontal ? split.Width : split.Height) - split.SplitterWidth; } }
         public int SplitterPosition
         {
-            get { return FixedPanel == SplitFixedPanel.Panel2 ? Extent - split.SplitterDistance - split.SplitterWidth : split.SplitterDistance; }
+            get { return FixedPanel == SplitFixedPanel.Panel2 ? Length - split.SplitterDistance : split.SplitterDistance; }
             set { position = value; ApplyPosition(); }
         }
         private void ApplyPosition()
         {
-            if (position < 0) return;
-            int distance = FixedPanel == SplitFixedPanel.Panel2 ? Extent - position - split.SplitterWidth : position;
-            if (distance <= 0 || distance >= Extent - split.SplitterWidth) return;
-            split.SplitterDistance = distance;
-            position = -1;
+            int distance = FixedPanel == SplitFixedPanel.Panel2 ? Length - position : position;
+            try { if (distance > 0 && distance != split.SplitterDistance) split.SplitterDistance = distance; } catch (Exception) { }
         }
         // The panels take their size at once (the designer places anchored controls in them before its layout runs).
-        protected override void OnSizeChanged(EventArgs e) { base.OnSizeChanged(e); split.Size = ClientSize; ApplyPosition(); }
+        protected override void OnSizeChanged(EventArgs e) { base.OnSizeChanged(e); split.Size = ClientSize; }
         public void BeginInit() { }
         public void EndInit() { }
     }
