@@ -184,7 +184,7 @@ Partial Class MainApp
         Me.Controls.Add(Me.pnlTop)
         Me.Name = "MainApp"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Spark POS"
+        Me.Text = "Point of Sale"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.DocumentManager1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.WindowsUIView1, System.ComponentModel.ISupportInitialize).EndInit()

@@ -5,7 +5,7 @@
 //
 //   Dim view As New WindowsUIView()
 //   Dim manager As New DocumentManager() With {.ContainerControl = Me, .View = view}
-//   Dim tiles As New TileContainer() With {.Caption = "Spark POS"}
+//   Dim tiles As New TileContainer() With {.Caption = "Start"}
 //   view.ContentContainers.Add(tiles)
 //   btnPOS = New Tile() With {.Caption = "POS", .Document = New Document() With {.Caption = "POS", .Control = New UCPOS()}}
 //   tiles.Items.Add(btnPOS)          ' a Document without Control is asked for through view.QueryControl
