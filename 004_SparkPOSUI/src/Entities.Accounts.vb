@@ -4,6 +4,7 @@
 Public Class Account
     Public Property Account_id As Guid
     Public Property acnbr As Integer
+    Public Property AccountNB As String
     Public Property Title As String
     Public Property AccountName As String
     Public Property Curr_id As Guid

@@ -84,12 +84,3 @@ Public Class JvType
     Public Property JvName As String
     Public Property JvDescription As String
 End Class
-
-''' <summary>
-''' A row of vwAccountLists for the account and third-party lookups.
-''' </summary>
-Public Class vwAccountList
-    Public Property Account_id As Guid
-    Public Property AccountNB As String
-    Public Property AccountName As String
-End Class

@@ -20,15 +20,15 @@ Partial Public Module ListRespond
         Return Spark.Core.Helper.DataTableToList(Of JvType)(Fuctions.GetAllWithoutDeleted("tblJvType", "", "JvName"))
     End Function
 
-    Public Function vwAccountLists() As List(Of vwAccountList)
-        Return Spark.Core.Helper.DataTableToList(Of vwAccountList)(Fuctions.GetAllWithoutDeleted("vwAccountLists", "", "AccountName"))
+    Public Function vwAccountLists() As List(Of Account)
+        Return Spark.Core.Helper.DataTableToList(Of Account)(Fuctions.GetAllWithoutDeleted("vwAccountLists", "", "AccountName"))
     End Function
 
     ''' <summary>
     ''' The accounts of third parties: receivable, payable, customer and supplier accounts (AccType 1, 2, 7, 8).
     ''' </summary>
-    Public Function ThirdPartyList() As List(Of vwAccountList)
-        Return Spark.Core.Helper.DataTableToList(Of vwAccountList)(Fuctions.GetAllWithoutDeleted("vwAccountLists", "AccType IN (1, 2, 7, 8)", "AccountName"))
+    Public Function ThirdPartyList() As List(Of Account)
+        Return Spark.Core.Helper.DataTableToList(Of Account)(Fuctions.GetAllWithoutDeleted("vwAccountLists", "AccType IN (1, 2, 7, 8)", "AccountName"))
     End Function
 
 End Module

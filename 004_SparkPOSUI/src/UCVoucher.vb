@@ -46,11 +46,11 @@ Partial Public Class UCVoucher
     ''' </summary>
     Dim JV As New vwJV
     Dim JVTypeList As New List(Of JvType)
-    Dim AcccountLists As New List(Of vwAccountList)
+    Dim AcccountLists As New List(Of Account)
     ''' <summary>
-    ''' Third parties are held as vwAccountList rows, the same type as the account list.
+    ''' Third parties are held as Account records, the same type as the account list.
     ''' </summary>
-    Dim ThirdPartyList As New List(Of vwAccountList)
+    Dim ThirdPartyList As New List(Of Account)
     ''' <summary>
     ''' Declared without New, so it is Nothing until assigned, and using it earlier throws a
     ''' NullReferenceException.
