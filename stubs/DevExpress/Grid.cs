@@ -812,7 +812,10 @@ namespace DevExpress.XtraGrid.Views.Base
         public virtual void MovePrevPage() { MoveFirst(); }
 
         public void BeginUpdate() { updateLock++; }
-        public void EndUpdate() { if (updateLock > 0) updateLock--; if (updateLock == 0) { OnColumnsChanged(); OnDataChanged(); } }
+        /// <summary>Set when columns changed while the view was locked: EndUpdate then rebuilds them (and only then,
+        /// as a rebuild under an edit or a row change loses the grid's current cell).</summary>
+        internal bool ColumnsPending;
+        public void EndUpdate() { if (updateLock > 0) updateLock--; if (updateLock == 0) { if (ColumnsPending) OnColumnsChanged(); OnDataChanged(); } }
         public void BeginDataUpdate() { BeginUpdate(); }
         public void EndDataUpdate() { EndUpdate(); }
         public void BeginSort() { BeginUpdate(); }
@@ -946,11 +949,15 @@ namespace DevExpress.XtraGrid.Views.Grid
             if (e.RowIndex < 0 || e.RowIndex >= Rows.Count || e.ColumnIndex < 0 || e.ColumnIndex >= Rows.SharedRow(e.RowIndex).Cells.Count) return;
             base.OnCellLeave(e);
         }
+        /// <summary>The row the current cell is moving to (Mono raises RowLeave for a move within the row too).</summary>
+        internal int TargetRow = -1;
         protected override bool SetCurrentCellAddressCore(int columnIndex, int rowIndex, bool setAnchorCellAddress, bool validateCurrentCell, bool throughMouseClick)
         {
+            TargetRow = rowIndex;
             try { return base.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick); }
             catch (IndexOutOfRangeException) { return false; }
             catch (ArgumentOutOfRangeException) { return false; }
+            finally { TargetRow = -1; }
         }
     }
 
@@ -1006,12 +1013,21 @@ namespace DevExpress.XtraGrid.Views.Grid
                 UpdateFooter();
             };
             dgv.CurrentCellDirtyStateChanged += (s, e) => { if (dgv.CurrentCell is DataGridViewCheckBoxCell) dgv.CommitEdit(DataGridViewDataErrorContexts.Commit); };
-            dgv.CellEndEdit += LookupValue;
-            newRow.CellEndEdit += LookupValue;
             dgv.CellFormatting += LookupText;
             newRow.CellFormatting += LookupText;
             dgv.EditingControlShowing += (s, e) => { if (e.Control is ComboBox cb && dgv.CurrentCell?.Value != null) try { cb.SelectedValue = dgv.CurrentCell.Value; } catch (Exception) { } };
-            dgv.RowValidated += (s, e) => { if (rowDirty) { rowDirty = false; RaiseRowUpdated(HandleOfRow(e.RowIndex)); } };
+            // RowUpdated once an edited row loses the focus, while it is still the current item (Mono raises no RowValidated).
+            dgv.RowLeave += (s, e) => { if (((GridDataGridView)dgv).TargetRow != e.RowIndex) PostRow(e.RowIndex); };
+            dgv.Leave += (s, e) => PostRow(dgv.CurrentCell?.RowIndex ?? -1);
+        }
+
+        private void PostRow(int rowIndex)
+        {
+            if (!rowDirty || building || rowIndex < 0) return;
+            rowDirty = false;
+            bool focused = dgv.Focused;
+            RaiseRowUpdated(HandleOfRow(rowIndex));
+            if (focused && !dgv.Focused) dgv.Focus(); // Mono gives no focus back after a handler's message box
         }
 
         public override Control ViewControl { get { return host; } }
@@ -1031,11 +1047,12 @@ namespace DevExpress.XtraGrid.Views.Grid
         protected override void BindControl(object value)
         {
             building = true;
+            rowDirty = false;
             try { dgv.DataSource = null; BuildColumns(); dgv.DataSource = value; ApplyOptions(); ApplySort(); }
             finally { building = false; }
         }
 
-        internal override void OnColumnsChanged() { if (!IsLocked) { building = true; try { BuildColumns(); } finally { building = false; } AutoHeightRows(); } }
+        internal override void OnColumnsChanged() { ColumnsPending = IsLocked; if (!IsLocked) { building = true; try { BuildColumns(); } finally { building = false; } AutoHeightRows(); } }
         internal override void OnSortChanged() { if (!IsLocked) ApplySort(); }
         protected override void OnOptionsChanged() { ApplyOptions(); }
         protected override void OnDataChanged() { UpdateFooter(); if (groupsCollapsed) ShowGroups(); }
@@ -1055,7 +1072,7 @@ namespace DevExpress.XtraGrid.Views.Grid
                 else if (c.ColumnEdit is RepositoryItemLookUpEditBase lk && colEditable)
                 {
                     var entries = lk.GetEntries();
-                    dc = new DataGridViewComboBoxColumn { DataSource = entries, DisplayMember = "Text", ValueMember = "Value", DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing, FlatStyle = FlatStyle.Flat };
+                    dc = new DataGridViewComboBoxColumn { CellTemplate = new LookupCell(), DataSource = entries, DisplayMember = "Text", ValueMember = "Value", DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing, FlatStyle = FlatStyle.Flat };
                     lk.PropertiesChanged -= LookupChanged; lk.PropertiesChanged += LookupChanged;
                 }
                 else dc = new DataGridViewTextBoxColumn();
@@ -1095,13 +1112,16 @@ namespace DevExpress.XtraGrid.Views.Grid
 
         private void LookupChanged(object sender, EventArgs e) { OnColumnsChanged(); }
 
-        // Mono's combo box cell shows its value as it is and keeps the chosen text as its value:
-        // show the lookup's text for the value, and give the cell the value of the chosen text.
-        private static void LookupValue(object sender, DataGridViewCellEventArgs e)
+        // Mono's combo box cell shows its value as it is and parses the chosen text as the value:
+        // show the lookup's text for the value, and give the cell the value of the chosen text
+        // (a bound row refuses the text, and the edit would stay open).
+        private class LookupCell : DataGridViewComboBoxCell
         {
-            var g = (DataGridView)sender;
-            var cell = e.RowIndex < 0 ? null : g.Rows[e.RowIndex].Cells[e.ColumnIndex];
-            if (cell?.Value is string text && Lookup(g, e.ColumnIndex, text, false, out var value)) cell.Value = value;
+            public override object ParseFormattedValue(object formattedValue, DataGridViewCellStyle cellStyle, TypeConverter formattedValueTypeConverter, TypeConverter valueTypeConverter)
+            {
+                if (DataGridView != null && formattedValue is string text && Lookup(DataGridView, ColumnIndex, text, false, out var value)) return value;
+                return base.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter);
+            }
         }
         private static void LookupText(object sender, DataGridViewCellFormattingEventArgs e)
         {

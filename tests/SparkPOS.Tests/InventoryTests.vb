@@ -82,6 +82,15 @@ Public Class InventoryTests
     End Sub
 
     ''' <summary>
+    ''' Types Text into a row's cell of Field, as the keyboard does in the cell's editor.
+    ''' </summary>
+    Private Shared Sub Type(ByVal Grid As DataGridView, ByVal Row As Integer, ByVal Field As String, ByVal Text As String)
+        Grid.CurrentCell = Grid.Rows(Row).Cells.Cast(Of DataGridViewCell).First(Function(c) c.OwningColumn.DataPropertyName = Field)
+        Grid.BeginEdit(True)
+        Grid.EditingControl.Text = Text
+    End Sub
+
+    ''' <summary>
     ''' Acts on the next window of type T (a dialog the screen opens modally) once it is shown.
     ''' </summary>
     Private Shared Sub OnForm(Of T As Form)(ByVal Act As Action(Of T))
@@ -247,6 +256,15 @@ Public Class InventoryTests
         Assert.Equal({2.5D, 3D}, {CDec(Unit("Price1")), CDec(Unit("ReorderPoint"))})
         Assert.True(CBool(Unit("IsBalance")))
         Assert.Equal("admin", Unit("CreateBy"))
+
+        ' A listed unit edited in its cells (its UOM chosen in the lookup cell) is saved when another row takes the focus.
+        Dim Grid As DataGridView = Rows(Inv.grdViewProductDetail)
+        Focus(Inv.grdViewProductDetail, "Barcode", "111")
+        Dim Row As Integer = Grid.CurrentRow.Index
+        Type(Grid, Row, "uom_id", "Box") : Type(Grid, Row, "Price1", "4.5")
+        Grid.CurrentCell = Grid.Rows(1 - Row).Cells(0)
+        Unit = Query("SELECT * FROM tblStockDetail WHERE Barcode = '111'").Rows(0)
+        Assert.Equal(New Object() {Box.uom_id, 4.5D, "admin"}, New Object() {Unit("uom_id"), CDec(Unit("Price1")), Unit("EditedBy")})
 
         Focus(Inv.grdViewProductDetail, "Barcode", "111")
         Raise(Rows(Inv.grdViewProductDetail), "OnKeyDown", New KeyEventArgs(Keys.Delete))

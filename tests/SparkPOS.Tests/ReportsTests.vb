@@ -322,6 +322,12 @@ Public Class ReportsTests
     <Fact>
     Public Sub Tabs_close_by_their_buttons_and_the_side_panel_hides_and_shows()
         Open()
+        uc.btnItemSalesRpt.PerformClick()
+        uc.btnListOfInvoicesRpt.PerformClick()
+        uc.btnCloseInvoiceList.Focus()
+        uc.btnCloseInvoiceList.PerformClick()
+        Assert.Same(uc.pgItemSalesRpt, uc.XtraTabPage.SelectedTabPage)
+        uc.btnCloseItemSales.PerformClick()
         uc.btnListOfAccountsRpt.PerformClick()
         uc.btnCostRpt.PerformClick()
         Assert.Equal(2, uc.XtraTabPage.TabPages.Count)
