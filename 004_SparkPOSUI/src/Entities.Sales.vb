@@ -148,6 +148,7 @@ Public Class vwInvoice
     Public Property WPNumber As Integer
     Public Property CreateDate As Date
     Public Property InvDetail_Desc As String
+    Public Property Cost As Decimal
     Public Property Price As Decimal
     Public Property qty As Decimal
     Public Property lineTotal As Decimal

@@ -370,7 +370,8 @@ NextRow:
     End Sub
 
     Private Sub btnCancelPriceEditor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancelPriceEditor.Click
-        ' Reloads every detail from the store, dropping unsaved edits shown in the grid.
+        ' Reloads every detail from the store, dropping unsaved edits shown in the grid and those kept for Save.
+        PriceEditorList.Clear()
         StockDetails = ListRespond.ProductDetailList("")
         bsPriceEditorList.DataSource = StockDetails
     End Sub

@@ -167,10 +167,10 @@ Partial Public Class UCPOS
                     btnContact.PerformClick()
                 Case Keys.Add ' Plus
                     If Not Permission.Plus Then Exit Sub
-                    btnPlusQty.PerformClick()
+                    btnPlusQty.PerformClick() : e.SuppressKeyPress = True
                 Case Keys.Subtract ' Minus
                     If Not Permission.Minus Then Exit Sub
-                    btnMinusQty.PerformClick()
+                    btnMinusQty.PerformClick() : e.SuppressKeyPress = True
                 Case Keys.Enter
                     If Not Permission.EnableBarcode Then Exit Sub
                     ' The return-amount panel is sent back before searching so it does not cover

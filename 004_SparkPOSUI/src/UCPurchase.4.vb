@@ -62,9 +62,9 @@ Partial Public Class UCPurchase
             Case Keys.F5
                 If Helper.Permission.Note Then btnNote.PerformClick() Else Return
             Case Keys.Add
-                If Helper.Permission.Plus Then btnPlusQty.PerformClick() Else Return
+                If Helper.Permission.Plus Then btnPlusQty.PerformClick() : e.SuppressKeyPress = True Else Return
             Case Keys.Subtract
-                If Helper.Permission.Minus Then btnMinusQty.PerformClick() Else Return
+                If Helper.Permission.Minus Then btnMinusQty.PerformClick() : e.SuppressKeyPress = True Else Return
             Case Keys.Enter
                 If Helper.Permission.EnableBarcode Then SearchBarcode() Else Return
         End Select

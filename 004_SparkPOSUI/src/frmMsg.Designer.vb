@@ -30,6 +30,9 @@ Partial Class frmMsg
         'lblMessage
         '
         Me.lblMessage.Appearance.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.lblMessage.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.lblMessage.AutoSize = False
         Me.lblMessage.Location = New System.Drawing.Point(56, 12)
         Me.lblMessage.Name = "lblMessage"
@@ -37,6 +40,7 @@ Partial Class frmMsg
         '
         'btnOK
         '
+        Me.btnOK.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnOK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.btnOK.Location = New System.Drawing.Point(297, 80)
         Me.btnOK.Name = "btnOK"

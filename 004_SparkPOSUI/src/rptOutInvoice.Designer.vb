@@ -147,7 +147,7 @@ Partial Class rptOutInvoice
         Me.XrLabel10.LocationFloat = New DevExpress.Utils.PointFloat(390.0!, 0.0!)
         Me.XrLabel10.Name = "XrLabel10"
         Me.XrLabel10.SizeF = New System.Drawing.SizeF(130.0!, 25.0!)
-        Me.XrLabel10.Text = "[Price]"
+        Me.XrLabel10.Text = "[Cost]"
         '
         'XrLabel11
         '

@@ -286,6 +286,8 @@ Public Class InventoryTests
         PickFile(Sheet)
         Inv.btnImportFromExcel.PerformClick()
         Assert.Contains(TestDb.Messages, Function(m) m.Contains("2 Imported") AndAlso m.Contains("1 Failed") AndAlso m.Contains("1 Exists"))
+        Dim Shown As DevExpress.XtraEditors.LabelControl = Helper.MsgBox.lblMessage
+        Assert.True(Shown.Height >= TextRenderer.MeasureText(Shown.Text, Shown.Font, New Drawing.Size(Shown.Width, 0), TextFormatFlags.WordBreak).Height)
         Dim Box As DataRow = Query("SELECT * FROM tblStockDetail d JOIN tblUOM u ON u.uom_id = d.uom_id WHERE d.Barcode = '112'").Rows(0)
         Assert.Equal({Tea.Stock_id, "Box", 50D}, {Box("Stock_id"), Box("uom_Symbol"), CDec(Box("Price1"))})
         Dim Fries As DataRow = Query("SELECT s.StockName, c.Cat_name, d.Price1, d.IsBalance, d.uom_id FROM tblStock s JOIN tblCategory c ON c.Cat_id = s.Cat_id JOIN tblStockDetail d ON d.Stock_id = s.Stock_id WHERE s.StockCode = 'F1'").Rows(0)
@@ -422,6 +424,10 @@ Public Class InventoryTests
         Focus(Inv.grdViewPriceEditor, "Barcode", "111")
         Assert.Equal(0D, CDec(Inv.grdViewPriceEditor.GetFocusedRowCellValue("Price3")))
         Assert.Equal(0D, Price("111", "Price3"))
+        Focus(Inv.grdViewPriceEditor, "Barcode", "222")
+        Inv.grdViewPriceEditor.SetFocusedRowCellValue("Price3", 5D)
+        Inv.btnSavePriceEditor.PerformClick()
+        Assert.Equal({0D, 5D}, {Price("111", "Price3"), Price("222", "Price3")})
     End Sub
 
     <Fact>

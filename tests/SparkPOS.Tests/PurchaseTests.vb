@@ -72,9 +72,10 @@ Public Class PurchaseTests
         Target.GetType.GetMethod(Method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {Args.GetType}, Nothing).Invoke(Target, {Args})
     End Sub
 
-    Private Shared Sub Press(ByVal Screen As UCPurchase, ByVal Key As Keys)
-        Raise(Screen.txtBarcode.Controls(0), "OnKeyDown", New KeyEventArgs(Key))
-    End Sub
+    Private Shared Function Press(ByVal Screen As UCPurchase, ByVal Key As Keys) As KeyEventArgs
+        Press = New KeyEventArgs(Key)
+        Raise(Screen.txtBarcode.Controls(0), "OnKeyDown", Press)
+    End Function
 
     Private Shared Sub Scan(ByVal Screen As UCPurchase, ByVal Barcode As String)
         Screen.txtBarcode.Text = Barcode
@@ -157,7 +158,7 @@ Public Class PurchaseTests
         Assert.False(Screen.btnMinusQty.Enabled)
         ClickLine(Screen, 0)
         Press(Screen, Keys.Add)
-        Press(Screen, Keys.Add)
+        Assert.True(Press(Screen, Keys.Add).SuppressKeyPress) ' the sign stays out of the box
         Press(Screen, Keys.Subtract)
         Assert.Equal({3D, 12D}, {Line(Screen, 0, "qty"), Line(Screen, 0, "lineTotal")})
         Press(Screen, Keys.F5)
@@ -237,7 +238,9 @@ Public Class PurchaseTests
         Assert.Equal({New Guid("00000000-0000-0000-0000-000000000162"), New Guid(Supplier)}, {Inv("Invoicetype_id"), Inv("Account_id")})
         Dim Lines As DataRow() = Rows("SELECT * FROM tblInvoiceDetail").Cast(Of DataRow).ToArray
         Assert.Equal({1D, 4D, 10D}, {CDec(Lines.Single()("qty")), CDec(Lines(0)("Cost")), CDec(Lines(0)("VAT"))})
-        Assert.Contains("PU-1", IO.File.ReadAllText(IO.Directory.GetFiles(DevExpress.XtraReports.UI.ReportPrintTool.PrintFolder).Single))
+        Dim Receipt As String = IO.File.ReadAllText(IO.Directory.GetFiles(DevExpress.XtraReports.UI.ReportPrintTool.PrintFolder).Single)
+        Assert.Contains("PU-1", Receipt)
+        Assert.Matches("1.0000 +4.0000 +4.0000", Receipt) ' quantity, cost, total
         Dim JV As DataRow = Rows("SELECT * FROM tblJV").Cast(Of DataRow).Single
         Assert.Equal({New Guid("00000000-0000-0000-0000-000000000174"), 1}, {JV("JvType_id"), JV("SysRef")})
         ' Credit the supplier the gross, debit the purchase account the net and the tax account the VAT.

@@ -58,9 +58,10 @@ Public Class SalesTests
     ''' <summary>
     ''' A key pressed in an editor.
     ''' </summary>
-    Private Shared Sub Press(ByVal Edit As Control, ByVal Key As Keys)
-        Raise(Edit.Controls(0), "OnKeyDown", New KeyEventArgs(Key))
-    End Sub
+    Private Shared Function Press(ByVal Edit As Control, ByVal Key As Keys) As KeyEventArgs
+        Press = New KeyEventArgs(Key)
+        Raise(Edit.Controls(0), "OnKeyDown", Press)
+    End Function
 
     Private Shared Sub Scan(ByVal Till As UCPOS, ByVal Barcode As String)
         Till.txtBarcode.Text = Barcode
@@ -198,8 +199,8 @@ Public Class SalesTests
         Press(Till.txtBarcode, Keys.F9)
         Scan(Till, "1001")
         Press(Till.txtBarcode, Keys.Add)
-        Press(Till.txtBarcode, Keys.Add)
-        Press(Till.txtBarcode, Keys.Subtract)
+        Assert.True(Press(Till.txtBarcode, Keys.Add).SuppressKeyPress) ' the sign stays out of the box
+        Assert.True(Press(Till.txtBarcode, Keys.Subtract).SuppressKeyPress)
         Press(Till.txtBarcode, Keys.F2)
         Assert.Equal({"2:5.00:F0000000-0000-0000-0000-000000000001"}, Invoices.Cast(Of DataRow).Select(Function(r) r("inv_status") & ":" & CDec(r("inv_gtotal")).ToString("0.00") & ":" & r("Contact_id").ToString.ToUpper))
         WinView.Controller.Back()
@@ -258,7 +259,6 @@ Public Class SalesTests
     Public Sub Cash_takes_the_notes_shows_the_change_and_saves_numbered_printed_invoices_visa_and_zero_totals_too()
         NewShop()
         Dim Folder As String = PrintFolder()
-        Helper.Permission.PrintInvoiceAfterSave = True
         Helper.Permission.NumberOfCopy = 2
         Dim Till As UCPOS = OpenTill()
         Scan(Till, "1001")
@@ -336,6 +336,7 @@ Public Class SalesTests
     Public Sub Print_last_invoice_prints_the_work_periods_last_sale_or_says_there_is_none()
         NewShop()
         Dim Folder As String = PrintFolder()
+        Helper.Permission.PrintInvoiceAfterSave = False
         Dim Till As UCPOS = OpenTill()
         Press(Till.txtBarcode, Keys.F7)
         Assert.Equal({"There is no invoice on your work period !"}, TestDb.Messages)
@@ -372,6 +373,7 @@ Public Class SalesTests
     Public Sub View_only_shows_a_saved_invoice_with_only_print_active()
         NewShop()
         Dim Folder As String = PrintFolder()
+        Helper.Permission.PrintInvoiceAfterSave = False
         Dim Till As UCPOS = OpenTill()
         Scan(Till, "1001")
         Scan(Till, "1002")
@@ -403,13 +405,12 @@ Public Class SalesTests
     <Fact>
     Public Sub The_tables_screen_shows_a_button_per_table_that_opens_the_till()
         NewShop()
-        Run("INSERT INTO tblTables (Text, FontSize) VALUES (N'T1', 2); INSERT INTO tblTables (Text, FontSize) VALUES (N'T2', 2)")
         Dim Main As MainApp = SparkPOSUI.My.MyProject.Forms.MainApp
         Main.Show()
         WinView.Controller.Back()
         WinView.Controller.Activate(Main.btnTables)
         Dim Buttons = Main.docTables.Control.Controls.OfType(Of FlowLayoutPanel).Single.Controls.OfType(Of SimpleButton).ToList
-        Assert.Equal({"T1", "T2"}, Buttons.Select(Function(b) b.Text))
+        Assert.Equal({"Table 1", "Table 2", "Table 3", "Table 4"}, Buttons.Select(Function(b) b.Text))
         Buttons(1).PerformClick()
         Assert.IsType(Of UCPOS)(WinView.ActiveDocument.Control)
         WinView.Controller.Back()
