@@ -949,6 +949,9 @@ namespace DevExpress.XtraGrid.Views.Grid
             if (e.RowIndex < 0 || e.RowIndex >= Rows.Count || e.ColumnIndex < 0 || e.ColumnIndex >= Rows.SharedRow(e.RowIndex).Cells.Count) return;
             base.OnCellLeave(e);
         }
+        // Mono focuses a clicked grid only when its container doesn't hold it as active already, as a
+        // container still does after a message box took the focus away: the click then left keys nowhere.
+        protected override void OnMouseDown(MouseEventArgs e) { if (!ContainsFocus) Focus(); base.OnMouseDown(e); }
         /// <summary>The row the current cell is moving to (Mono raises RowLeave for a move within the row too).</summary>
         internal int TargetRow = -1;
         protected override bool SetCurrentCellAddressCore(int columnIndex, int rowIndex, bool setAnchorCellAddress, bool validateCurrentCell, bool throughMouseClick)
@@ -1055,7 +1058,7 @@ namespace DevExpress.XtraGrid.Views.Grid
         internal override void OnColumnsChanged() { ColumnsPending = IsLocked; if (!IsLocked) { building = true; try { BuildColumns(); } finally { building = false; } AutoHeightRows(); } }
         internal override void OnSortChanged() { if (!IsLocked) ApplySort(); }
         protected override void OnOptionsChanged() { ApplyOptions(); }
-        protected override void OnDataChanged() { UpdateFooter(); if (groupsCollapsed) ShowGroups(); }
+        protected override void OnDataChanged() { dgv.Invalidate(); UpdateFooter(); if (groupsCollapsed) ShowGroups(); }
         protected override void LayoutRestored() { OnColumnsChanged(); }
 
         private void BuildColumns()

@@ -47,14 +47,17 @@ namespace DevExpress.XtraTab
         public XtraTabPage Add(string text) { return Add(new XtraTabPage { Text = text }); }
         public void AddRange(XtraTabPage[] pages) { foreach (var p in pages) Add(p); }
         public void Insert(int index, XtraTabPage page) { if (!Pages.Contains(page)) Pages.Insert(index, page); }
-        /// <summary>Removes the page; a selected page gives the selection and the focus to a neighbour first
-        /// (Mono reads the removed page's index when the focus leaves a removed page).</summary>
+        /// <summary>Removes the page; a selected page gives the selection and the focus to a neighbour first,
+        /// and containers holding one of its controls as active hold the tabs instead (Mono reads the
+        /// removed page's index when the focus or a container's active control leaves a removed page).</summary>
         public void Remove(XtraTabPage page)
         {
             int index = Pages.IndexOf(page);
             if (index < 0) return;
             if (page == owner.Tabs.SelectedTab && Pages.Count > 1) owner.Tabs.SelectedIndex = index > 0 ? index - 1 : 1;
             if (page.ContainsFocus) owner.Tabs.Focus();
+            for (Control c = owner.Parent; c != null; c = c.Parent)
+                if (c is ContainerControl cc && cc.ActiveControl != null && (cc.ActiveControl == page || page.Contains(cc.ActiveControl))) cc.ActiveControl = owner.Tabs;
             Pages.Remove(page);
         }
         public void RemoveAt(int index) { Pages.RemoveAt(index); }

@@ -189,7 +189,7 @@ Public Class InventoryTests
     Public Sub Product_detail_adds_a_product_stays_on_it_after_the_first_save_then_edits_and_cancels()
         TestDb.SignedIn()
         Dim Drinks As Category = NewCategory("Drinks")
-        Dim Apple As Stock = NewProduct("A1", "Apple", Drinks, "111", NewUOM("Pcs"))
+        Dim Pcs As UOM = NewUOM("Pcs"), Apple As Stock = NewProduct("A1", "Apple", Drinks, "111", Pcs)
         Apple.Brand = "Acme" : Apple.Update()
         Open("Product List")
         Inv.btnAddProduct.PerformClick()
@@ -205,10 +205,20 @@ Public Class InventoryTests
         Assert.Equal(Drinks.Cat_id, Juice("Cat_id"))
         Assert.True(CBool(Juice("VAT")) AndAlso CBool(Juice("IsActive")) AndAlso Not CBool(Juice("IsService")))
 
+        ' After the save's message a click on the unit's UOM cell takes the keys: Tab after a lookup choice moves on to the barcode.
+        Dim Grid As DataGridView = Rows(Inv.grdViewProductDetail), Cell As Drawing.Rectangle = Grid.GetCellDisplayRectangle(0, 0, False)
+        Raise(Grid, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, Cell.X + 5, Cell.Y + 5, 0))
+        Type(Grid, 0, "uom_id", "Pcs")
+        Dim Focused As Control = Descendants(Grid.FindForm).Single(Function(c) c.Focused)
+        Focused.GetType.GetMethod("ProcessDialogKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Focused, {Keys.Tab})
+        Grid.BeginEdit(True) : Grid.EditingControl.Text = "5001"
+        Type(Grid, 0, "Price1", "2")
+
         Enter(Inv.txtProductName, "Orange juice")
-        Inv.btnSaveProduct.PerformClick()
+        Inv.btnSaveProduct.Focus() : Inv.btnSaveProduct.PerformClick()
         Assert.Same(Inv.pgProductList, Inv.NavigationFrameProductList.SelectedPage)
         Assert.Equal(1, Count("SELECT COUNT(*) FROM tblStock WHERE StockCode = 'J1' AND StockName = 'Orange juice'"))
+        Assert.Equal(Pcs.uom_id, Query("SELECT uom_id FROM tblStockDetail WHERE Barcode = '5001'").Rows(0)(0))
 
         Focus(Inv.grdViewProductList, "StockCode", "A1")
         Raise(Rows(Inv.grdViewProductList), "OnDoubleClick", EventArgs.Empty)
@@ -270,6 +280,13 @@ Public Class InventoryTests
         Raise(Rows(Inv.grdViewProductDetail), "OnKeyDown", New KeyEventArgs(Keys.Delete))
         Assert.True(CBool(Query("SELECT Deleted FROM tblStockDetail WHERE Barcode = '111'").Rows(0)(0)))
         Assert.Equal(1, Inv.grdViewProductDetail.RowCount)
+
+        ' After a message from the new row, a click on a cell gives the grid the keys.
+        NewRow(Inv.grdViewProductDetail, "Barcode", "5001", "uom_id", Pcs.uom_id, "Price1", "1")
+        Assert.Equal("Barcode already exist", TestDb.Messages.Last)
+        Dim Cell As Drawing.Rectangle = Grid.GetCellDisplayRectangle(2, 0, False)
+        Raise(Grid, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, Cell.X + 5, Cell.Y + 5, 0))
+        Assert.True(Grid.ContainsFocus)
     End Sub
 
     <Fact>

@@ -323,6 +323,13 @@ Public Class ReportsTests
     Public Sub Tabs_close_by_their_buttons_and_the_side_panel_hides_and_shows()
         Open()
         uc.btnItemSalesRpt.PerformClick()
+        uc.ActiveControl = uc.dteItemSalesFrom
+        uc.dteItemSalesFrom.EditValue = Nothing
+        uc.btnRefreshItemSales.PerformClick()
+        Assert.Equal({"Please Select Dates Or Work Period "}, TestDb.Messages)
+        uc.btnCloseItemSales.PerformClick()
+        Assert.Equal(0, uc.XtraTabPage.TabPages.Count)
+        uc.btnItemSalesRpt.PerformClick()
         uc.btnListOfInvoicesRpt.PerformClick()
         uc.btnCloseInvoiceList.Focus()
         uc.btnCloseInvoiceList.PerformClick()

@@ -319,7 +319,12 @@ Public Class SalesTests
         Scan(Till, "1001")
         Scan(Till, "1002")
         Till.grdViewPOS.FocusedRowHandle = 0
+        Dim Grid As DataGridView = Till.grdViewPOS.ViewControl.Controls.OfType(Of DataGridView).First, Painted As New List(Of String)
+        Grid.Update()
+        AddHandler Grid.CellFormatting, Sub(s, e) If e.RowIndex = 0 AndAlso Grid.Columns(e.ColumnIndex).DataPropertyName = "lineTotal" Then Painted.Add(e.Value & " " & e.CellStyle.BackColor.Name)
         Press(Till.txtBarcode, Keys.F4)
+        Grid.Update()
+        Assert.Equal("0.00 LightCoral", Painted.LastOrDefault)
         Assert.Equal({True, 0D}, {Till.grdViewPOS.GetRowCellValue(0, "Deleted"), Till.grdViewPOS.GetRowCellValue(0, "lineTotal")})
         Assert.Equal("1", Till.lblTotalItems.Text)
         Press(Till.txtBarcode, Keys.F5)
