@@ -20,6 +20,9 @@ Public Module TestDb
     Public QuestionAnswer As DialogResult = DialogResult.Yes
 
     Sub New()
+        ' Mono's file dialogs fall back to the Desktop folder when the last folder they remember is gone,
+        ' and without one they stop on a message no test answers.
+        IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop, Environment.SpecialFolderOption.DoNotVerify))
         AddHandler SparkPOSUI.Helper.MsgBox.VisibleChanged, Sub() Answer(SparkPOSUI.Helper.MsgBox, SparkPOSUI.Helper.MsgBox.lblMessage.Text, DialogResult.OK)
         AddHandler SparkPOSUI.Helper.MsgBoxQ.VisibleChanged, Sub() Answer(SparkPOSUI.Helper.MsgBoxQ, SparkPOSUI.Helper.MsgBoxQ.lblMessage.Text, QuestionAnswer)
     End Sub
