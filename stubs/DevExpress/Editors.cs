@@ -939,7 +939,13 @@ namespace DevExpress.XtraEditors
     public class DateEdit : ButtonEdit
     {
         private readonly DateTimePicker picker;
-        public DateEdit() : this(new DateTimePicker { Format = DateTimePickerFormat.Short }) { }
+        public DateEdit() : this(new DatePicker { Format = DateTimePickerFormat.Short }) { }
+        // Mono focuses a clicked DateTimePicker only while its form holds the focus: after a wait dialog or a
+        // message had it, nothing in the form does, and the typed digits were lost.
+        private class DatePicker : DateTimePicker
+        {
+            protected override void OnMouseDown(MouseEventArgs e) { if (!Focused) Focus(); base.OnMouseDown(e); }
+        }
         private DateEdit(DateTimePicker picker) : base(new RepositoryItemDateEdit(), picker)
         {
             this.picker = picker;

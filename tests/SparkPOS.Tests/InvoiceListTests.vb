@@ -164,6 +164,20 @@ Public Class InvoiceListTests
     End Sub
 
     <Fact>
+    Public Sub After_Filter_a_click_on_a_date_field_gives_it_the_keys()
+        TestDb.SignedIn()
+        Open()
+        Controls(Of DateTimePicker)(uc.dteFromDate).Single.Focus()
+        uc.btnFilter.PerformClick()
+        ' The wait dialog had the focus; a click reaches the picker as Mono's button messages.
+        Dim Till As DateTimePicker = Controls(Of DateTimePicker)(uc.dteTillDate).Single
+        For Each Msg As Integer In {&H201, &H202}
+            GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Till, {Message.Create(Till.Handle, Msg, New IntPtr(1), New IntPtr(10 << 16 Or 30))})
+        Next
+        Assert.True(Till.Focused)
+    End Sub
+
+    <Fact>
     Public Sub Clear_buttons_empty_their_field_and_a_station_narrows_the_invoice_types()
         TestDb.SignedIn()
         Run("INSERT INTO tblPOSStation (ID, POSName) VALUES (2, N'POS 2')")
