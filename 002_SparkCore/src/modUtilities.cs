@@ -2,6 +2,7 @@ using System;
 using System.Collections;
 using System.Data;
 using System.Data.SqlClient;
+using System.Globalization;
 using System.Windows.Forms;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
@@ -49,7 +50,7 @@ namespace Spark.Core
                                 }
                             case "System.DateTime":
                                 {
-                                    InsertStr = Conversions.ToString(Operators.ConcatenateObject(Operators.ConcatenateObject(InsertStr + ",'", oDict.Value), "'"));
+                                    InsertStr = InsertStr + ",'" + ((DateTime)oDict.Value).ToString("yyyy-MM-ddTHH:mm:ss.fff", CultureInfo.InvariantCulture) + "'";
                                     break;
                                 }
                             case "System.Boolean":
@@ -62,7 +63,12 @@ namespace Spark.Core
                                 }
                             case "System.Guid":
                                 {
-                                    InsertStr = InsertStr + "," + oDict.Value;
+                                    InsertStr = InsertStr + ",'" + oDict.Value + "'";
+                                    break;
+                                }
+                            case "System.Byte[]":
+                                {
+                                    InsertStr = InsertStr + ",0x" + BitConverter.ToString((byte[])oDict.Value).Replace("-", "");
                                     break;
                                 }
                             default:
@@ -104,7 +110,7 @@ namespace Spark.Core
 
                 while (oDict.MoveNext())
                 {
-                    if (oDict.Value == null)
+                    if (oDict.Value == null || Information.IsDBNull(oDict.Value))
                     {
                         ColStr = Conversions.ToString(ColStr + "," + oDict.Key + "=Null");
                     }
@@ -124,7 +130,7 @@ namespace Spark.Core
                                 }
                             case "System.DateTime":
                                 {
-                                    ColStr = Conversions.ToString(Operators.ConcatenateObject(Operators.ConcatenateObject(ColStr + "," + oDict.Key + "='", oDict.Value), "'"));
+                                    ColStr = Conversions.ToString(ColStr + "," + oDict.Key + "='" + ((DateTime)oDict.Value).ToString("yyyy-MM-ddTHH:mm:ss.fff", CultureInfo.InvariantCulture) + "'");
                                     break;
                                 }
                             case "System.Boolean":
@@ -133,6 +139,16 @@ namespace Spark.Core
                                         ColStr = Conversions.ToString(ColStr + "," + oDict.Key + "= 1");
                                     else
                                         ColStr = Conversions.ToString(ColStr + "," + oDict.Key + "= 0");
+                                    break;
+                                }
+                            case "System.Guid":
+                                {
+                                    ColStr = Conversions.ToString(ColStr + "," + oDict.Key + "='" + oDict.Value + "'");
+                                    break;
+                                }
+                            case "System.Byte[]":
+                                {
+                                    ColStr = Conversions.ToString(ColStr + "," + oDict.Key + "=0x" + BitConverter.ToString((byte[])oDict.Value).Replace("-", ""));
                                     break;
                                 }
                             default:
