@@ -488,7 +488,7 @@ Public Class Settings
                             End If
                             My_Values = My_Values & "," & StrUniCode & "'" & myValue & "'"
                         Case "System.DateTime"
-                            My_Values = My_Values & ",'" & EnumHashTable.Value & "'"
+                            My_Values = My_Values & ",'" & CDate(EnumHashTable.Value).ToString("yyyy-MM-ddTHH:mm:ss.fff", Globalization.CultureInfo.InvariantCulture) & "'"
                         Case "System.Boolean"
                             If EnumHashTable.Value = True Then
                                 My_Values = My_Values & ",1"
@@ -496,7 +496,9 @@ Public Class Settings
                                 My_Values = My_Values & ",0"
                             End If
                         Case "System.Guid"
-                            My_Values = My_Values & "," & EnumHashTable.Value.ToString
+                            My_Values = My_Values & ",'" & EnumHashTable.Value.ToString & "'"
+                        Case "System.Byte[]"
+                            My_Values = My_Values & ",0x" & BitConverter.ToString(EnumHashTable.Value).Replace("-", "")
                         Case Else
                             My_Values = My_Values & "," & EnumHashTable.Value
                     End Select
