@@ -37,12 +37,22 @@ Public Class CoreTests
     End Sub
 
     <Fact>
-    Public Sub String_factories_quote_strings_and_write_booleans_as_bits()
+    Public Sub String_factories_quote_strings_and_Guids_write_booleans_as_bits_and_dates_culture_free()
         Dim values As New Hashtable From {{"Name", "O'Brien"}}
         Assert.Equal(" (Name) Values (N'O''Brien')", Spark.Core.modUtilities.InsertStringFactory(values))
         Dim flags As New Hashtable From {{"Deleted", True}}
         Assert.Equal("Deleted= 1", Spark.Core.modUtilities.UpdateStringFactory(flags))
         Assert.Equal("Deleted=Null", Spark.Core.modUtilities.UpdateStringFactory(New Hashtable From {{"Deleted", Nothing}}))
+        Dim id As Guid = Guid.NewGuid
+        Assert.Equal(" (ID) Values ('" & id.ToString & "')", Spark.Core.modUtilities.InsertStringFactory(New Hashtable From {{"ID", id}}))
+        Assert.Equal(" (ID) Values ('" & id.ToString & "')", Spark.Core.DL.Settings.InsertStringFactory(New Hashtable From {{"ID", id}}))
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Assert.Equal("Made='2026-12-15T14:30:00.000'", Spark.Core.modUtilities.UpdateStringFactory(New Hashtable From {{"Made", New Date(2026, 12, 15, 14, 30, 0)}}))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     <Fact>
