@@ -48,7 +48,6 @@ namespace Spark.Core
                         catch (Exception ex)
                         {
                             ProjectData.SetProjectError(ex);
-                            var ex2 = ex;
                             ProjectData.ClearProjectError();
                         }
                     }
@@ -152,25 +151,23 @@ namespace Spark.Core
 
                 foreach (DataRow c in table.AsEnumerable())
                 {
-                    var m_Item = new T();
-                    T TheType = m_Item;
-                    var TheProperties = TheType.GetType().GetProperties();
+                    var Item = new T();
+                    var TheProperties = Item.GetType().GetProperties();
                     foreach (var pro in TheProperties)
                     {
                         try
                         {
-                            PropertyInfo TargetProperty = TheType.GetType().GetProperty(pro.Name);
+                            PropertyInfo TargetProperty = Item.GetType().GetProperty(pro.Name);
                             object curVal = c[pro.Name];
                             var t = Nullable.GetUnderlyingType(TargetProperty.PropertyType) ?? TargetProperty.PropertyType;
                             try
                             {
                                 object safeValue = (curVal == null || DBNull.Value.Equals(curVal)) ? null : Convert.ChangeType(curVal, t);
-                                TargetProperty.SetValue(TheType, safeValue, null);
+                                TargetProperty.SetValue(Item, safeValue, null);
                             }
                             catch (Exception ex)
                             {
                                 ProjectData.SetProjectError(ex);
-                                var ex2 = ex;
                                 ProjectData.ClearProjectError();
                             }
                         }
@@ -181,7 +178,7 @@ namespace Spark.Core
                         }
                     }
 
-                    returnValue.Add(TheType);
+                    returnValue.Add(Item);
                 }
                 return returnValue;
             }

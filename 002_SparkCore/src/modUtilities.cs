@@ -79,7 +79,7 @@ namespace Spark.Core
                         }
                     }
 
-                    ColStr = Conversions.ToString(ColStr + "," + oDict.Key);
+                    ColStr = ColStr + "," + oDict.Key;
                     if (intrec == 0)
                     {
                         InsertStr = InsertStr.Substring(1);
@@ -94,8 +94,7 @@ namespace Spark.Core
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                var ex2 = ex;
-                throw ex2;
+                throw ex;
             }
         }
 
@@ -112,7 +111,7 @@ namespace Spark.Core
                 {
                     if (oDict.Value == null || Information.IsDBNull(oDict.Value))
                     {
-                        ColStr = Conversions.ToString(ColStr + "," + oDict.Key + "=Null");
+                        ColStr = ColStr + "," + oDict.Key + "=Null";
                     }
                     else
                     {
@@ -125,30 +124,30 @@ namespace Spark.Core
                                     MyStr = Conversions.ToString(oDict.Value);
                                     if (MyStr != "")
                                         MyStr = Strings.Replace(MyStr, "'", "''", 1, -1, CompareMethod.Text);
-                                    ColStr = Conversions.ToString(ColStr + "," + oDict.Key + "=" + StrUniCode + "'" + MyStr + "'");
+                                    ColStr = ColStr + "," + oDict.Key + "=" + StrUniCode + "'" + MyStr + "'";
                                     break;
                                 }
                             case "System.DateTime":
                                 {
-                                    ColStr = Conversions.ToString(ColStr + "," + oDict.Key + "='" + ((DateTime)oDict.Value).ToString("yyyy-MM-ddTHH:mm:ss.fff", CultureInfo.InvariantCulture) + "'");
+                                    ColStr = ColStr + "," + oDict.Key + "='" + ((DateTime)oDict.Value).ToString("yyyy-MM-ddTHH:mm:ss.fff", CultureInfo.InvariantCulture) + "'";
                                     break;
                                 }
                             case "System.Boolean":
                                 {
                                     if (Operators.ConditionalCompareObjectEqual(oDict.Value, true, false))
-                                        ColStr = Conversions.ToString(ColStr + "," + oDict.Key + "= 1");
+                                        ColStr = ColStr + "," + oDict.Key + "= 1";
                                     else
-                                        ColStr = Conversions.ToString(ColStr + "," + oDict.Key + "= 0");
+                                        ColStr = ColStr + "," + oDict.Key + "= 0";
                                     break;
                                 }
                             case "System.Guid":
                                 {
-                                    ColStr = Conversions.ToString(ColStr + "," + oDict.Key + "='" + oDict.Value + "'");
+                                    ColStr = ColStr + "," + oDict.Key + "='" + oDict.Value + "'";
                                     break;
                                 }
                             case "System.Byte[]":
                                 {
-                                    ColStr = Conversions.ToString(ColStr + "," + oDict.Key + "=0x" + BitConverter.ToString((byte[])oDict.Value).Replace("-", ""));
+                                    ColStr = ColStr + "," + oDict.Key + "=0x" + BitConverter.ToString((byte[])oDict.Value).Replace("-", "");
                                     break;
                                 }
                             default:
@@ -168,8 +167,7 @@ namespace Spark.Core
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                var ex2 = ex;
-                throw ex2;
+                throw ex;
             }
         }
 
