@@ -12,12 +12,10 @@ namespace Spark.Core
         }
         public static void OpenForm(ref XtraForm myfrm, ref WaitDialogForm Dialog)
         {
-            var argmyfrm = myfrm;
-            argmyfrm.MdiParent = MainForm;
-            argmyfrm.Show();
+            myfrm.MdiParent = MainForm;
+            myfrm.Show();
             if (Dialog != null)
                 Dialog.Close();
-            argmyfrm = null;
         }
     }
 }
