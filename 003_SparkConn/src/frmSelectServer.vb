@@ -19,6 +19,9 @@ Public Class frmSelectServer
             MsgBox("Login Failed . Data couldnot be retrieved .")
         Catch ex As Exception
             MsgBox("Error Number 2. Unknown error please call BrineVel." & vbCrLf & " Please take Note and call BrineVel")
+        Finally
+            If drdGetMasterData IsNot Nothing Then drdGetMasterData.Close()
+            If conSql IsNot Nothing Then conSql.Close()
         End Try
     End Sub
     Function CheckConnection() As Boolean
@@ -217,7 +220,11 @@ Public Class frmSelectServer
                 .CommandType = CommandType.StoredProcedure
                 .Parameters.AddWithValue("@dbName", txtNewDatabase.Text.Trim)
             End With
-            cmdSql.ExecuteNonQuery()
+            Try
+                cmdSql.ExecuteNonQuery()
+            Catch ex As SqlClient.SqlException
+                MsgBox("Error Number 1 . SqlServer.Server.CreateDatabase " & vbNewLine & ex.Message & " Please take Note and call Spark.")
+            End Try
 
             conSql.Close()
         End Using
