@@ -138,6 +138,7 @@ Public Class GeneralHelp
             MyDialog.Close()
             designForm.ShowDialog()
             designPanel.CloseReport()
+            designForm.Dispose()
             SaveDialog.ShowDialog()
             If SaveDialog.FileName <> "" Then
                 CurrentReport.SaveLayout(SaveDialog.FileName)
@@ -146,6 +147,7 @@ Public Class GeneralHelp
                 CurrentReport.LoadLayout(StrCustomReportName)
                 CurrentReport.CreateDocument()
             End If
+            SaveDialog.Dispose()
         Catch ex As Exception
             MyDialog.Close()
             Throw ex
@@ -162,7 +164,7 @@ Public Class GeneralHelp
         If Obj.GetType().ToString().ToLower() = "system.string" Then
             If Obj.ToString() = "" Then Return True
         Else
-            Return True
+            Return False
         End If
         Return False
     End Function
