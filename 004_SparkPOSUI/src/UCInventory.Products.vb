@@ -12,6 +12,7 @@ Partial Public Class UCInventory : Inherits DevExpress.XtraEditors.XtraUserContr
             If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 m_PhotoPath = dlg.FileName
                 Dim Image As Image = image.FromFile(m_PhotoPath)
+                Image.Dispose()
                 Dim fi As New System.IO.FileInfo(m_PhotoPath)
                 ' The limit is 200000 bytes, checked on the file on disk before the extension
                 ' check, so a large non-JPG file gets the size message.
@@ -27,7 +28,7 @@ Partial Public Class UCInventory : Inherits DevExpress.XtraEditors.XtraUserContr
                 ProductPic.Image = image.FromFile(m_PhotoPath)
             End If
         Catch ex As Exception
-            ex.ToString() : Exit Sub
+            MsgBox.Display("Picture was not saved: " & ex.Message, frmMsg.ImagesType.Forbidden) : MsgBox.ShowDialog() : Exit Sub
         End Try
     End Sub
     Private Sub btnClearProductPic_Click(sender As Object, e As EventArgs) Handles btnClearProductPic.Click
@@ -46,6 +47,7 @@ Partial Public Class UCInventory : Inherits DevExpress.XtraEditors.XtraUserContr
             mdlWait.Close()
         Catch ex As Exception
             mdlWait.Close()
+            MsgBox.Display("Picture was not removed from the database: " & ex.Message, frmMsg.ImagesType.Forbidden) : MsgBox.ShowDialog()
             Exit Sub
         End Try
     End Sub
@@ -174,6 +176,7 @@ Partial Public Class UCInventory : Inherits DevExpress.XtraEditors.XtraUserContr
             MsgBox.Display("Deleted done", frmMsg.ImagesType.Info) : MsgBox.ShowDialog()
         Catch ex As Exception
             wait.Close()
+            MsgBox.Display("Delete failed: " & ex.Message, frmMsg.ImagesType.Forbidden) : MsgBox.ShowDialog()
             Exit Sub
         End Try
     End Sub
@@ -248,6 +251,7 @@ Partial Public Class UCInventory : Inherits DevExpress.XtraEditors.XtraUserContr
                         MsgBox.Display("Deleted done", frmMsg.ImagesType.Info) : MsgBox.ShowDialog()
                     Catch ex As Exception
                         mdlWait.Close()
+                        MsgBox.Display("Delete failed: " & ex.Message, frmMsg.ImagesType.Forbidden) : MsgBox.ShowDialog()
                     End Try
                 End If
             End If
@@ -302,18 +306,20 @@ Partial Public Class UCInventory : Inherits DevExpress.XtraEditors.XtraUserContr
                 .Add("Stock_id", Product.Stock_id.ToString)
                 .Add("Barcode", ProductDetail.Barcode.ToString)
                 .Add("uom_id", ProductDetail.uom_id.ToString)
-                ' Every save, edits included, writes 0 for QtyOnHand, Price2, Price3 and ZPrice,
-                ' overwriting what the row held.
-                .Add("QtyOnHand", 0)
                 .Add("ReorderPoint", ProductDetail.ReorderPoint)
                 .Add("Price1", ProductDetail.Price1)
-                .Add("Price2", 0)
-                .Add("Price3", 0)
-                .Add("ZPrice", 0)
                 .Add("Cost", ProductDetail.Cost)
                 .Add("IsBalance", ProductDetail.IsBalance)
                 .Add("Deleted", 0)
             End With
+            ' A new unit starts with 0 for QtyOnHand, Price2, Price3 and ZPrice; an existing
+            ' unit keeps what the row held.
+            If Not Fuctions.IsExistWithinTable("tblStockDetail", "StockDetail_id", ProductDetail.StockDetail_id.ToString, "") Then
+                fieldsh.Add("QtyOnHand", 0)
+                fieldsh.Add("Price2", 0)
+                fieldsh.Add("Price3", 0)
+                fieldsh.Add("ZPrice", 0)
+            End If
             ' Both branches upsert by StockDetail_id. Only the audit columns differ: new rows get
             ' CreateBy/CreateDate, existing rows get EditedBy/EditedDate.
             If grdViewProductDetail.IsNewItemRow(e.RowHandle) Then
@@ -369,7 +375,7 @@ Partial Public Class UCInventory : Inherits DevExpress.XtraEditors.XtraUserContr
                 ImportFromExcel(ds)
             End If
         Catch ex As Exception
-            ex.ToString() : Exit Sub
+            MsgBox.Display("Import failed: " & ex.Message, frmMsg.ImagesType.Forbidden) : MsgBox.ShowDialog() : Exit Sub
         End Try
     End Sub
 End Class
