@@ -214,7 +214,7 @@ Partial Public Class UCPOS
         If blnStopMemuItemGrid Then Exit Sub
         Try
             ' The item card colour comes from the focused category row, not from the item itself.
-            If Spark.Core.Helper.IsDBNullOrEmptyString(grdViewCategory.GetRowCellValue(grdViewCategory.FocusedRowHandle, "MenuItemButtonColor").ToString()) = False Then
+            If Spark.Core.Helper.IsDBNullOrEmptyString(Convert.ToString(grdViewCategory.GetRowCellValue(grdViewCategory.FocusedRowHandle, "MenuItemButtonColor"))) = False Then
                 Dim clrButton As Color = ColorTranslator.FromHtml(grdViewCategory.GetRowCellValue(grdViewCategory.FocusedRowHandle, "MenuItemButtonColor").ToString())
                 Dim MenuItemFontSize As Decimal = CDec(grdViewCategory.GetRowCellValue(grdViewCategory.FocusedRowHandle, "MenuItemFontSize"))
                 grdViewItems.Appearance.Card.BackColor = clrButton
@@ -258,9 +258,9 @@ Partial Public Class UCPOS
             ' VAT type 1 adds VAT on top of the line totals, so the rounding and both subtotals
             ' include TotalVAT.
             Case 1
-                TotalFirstBase = Convert.ToDouble(InvoiceDetailList.Sum(Function(x) x.lineTotal))
+                TotalFirstBase = Convert.ToDouble(InvoiceDetailList.Where(Function(x) x.Deleted = False).Sum(Function(x) x.lineTotal))
                 If FilteredList.Count > 0 Then
-                    TotalVAT = Convert.ToDouble(FilteredList.Sum(Function(x) x.lineTotal) / CDec(clsSetting.VAT))
+                    TotalVAT = Convert.ToDouble(FilteredList.Sum(Function(x) x.lineTotal) * CDec(clsSetting.VAT) / 100)
                 Else
                     TotalVAT = 0
 
@@ -272,15 +272,15 @@ Partial Public Class UCPOS
                 Else
                     Round = calculateRounding(TotalFirstBase + TotalVAT)
                 End If
-                SubTotalFirstBase = Convert.ToDouble(InvoiceDetailList.Sum(Function(x) x.lineTotal)) + Round + TotalVAT
+                SubTotalFirstBase = Convert.ToDouble(InvoiceDetailList.Where(Function(x) x.Deleted = False).Sum(Function(x) x.lineTotal)) + Round + TotalVAT
                 ' inv_rate is first-base units per second-base unit. A subtotal of 30000 at rate
                 ' 1500 shows as 20 in the second base.
-                SubTotalSecondBase = (Convert.ToDouble(InvoiceDetailList.Sum(Function(x) x.lineTotal)) + Round + TotalVAT) / Invoice.inv_rate
+                SubTotalSecondBase = (Convert.ToDouble(InvoiceDetailList.Where(Function(x) x.Deleted = False).Sum(Function(x) x.lineTotal)) + Round + TotalVAT) / Invoice.inv_rate
             ' VAT type 2 treats prices as VAT-inclusive, so VAT is taken out of the line totals
             ' and not added to the subtotal. With VAT 11 and a line total of 111, VAT is 111 * (1
             ' - 1/1.11) = 11.
             Case 2
-                TotalFirstBase = Convert.ToDouble(InvoiceDetailList.Sum(Function(x) x.lineTotal))
+                TotalFirstBase = Convert.ToDouble(InvoiceDetailList.Where(Function(x) x.Deleted = False).Sum(Function(x) x.lineTotal))
                 If FilteredList.Count > 0 Then
                     TotalVAT = Convert.ToDouble(FilteredList.Sum(Function(x) x.lineTotal) * (1 - (1 / (CDec(clsSetting.VAT) / 100 + 1))))
                 Else
@@ -292,18 +292,18 @@ Partial Public Class UCPOS
                 Else
                     Round = calculateRounding(TotalFirstBase)
                 End If
-                SubTotalFirstBase = Convert.ToDouble(InvoiceDetailList.Sum(Function(x) x.lineTotal)) + Round
-                SubTotalSecondBase = (Convert.ToDouble(InvoiceDetailList.Sum(Function(x) x.lineTotal)) + Round) / Invoice.inv_rate
+                SubTotalFirstBase = Convert.ToDouble(InvoiceDetailList.Where(Function(x) x.Deleted = False).Sum(Function(x) x.lineTotal)) + Round
+                SubTotalSecondBase = (Convert.ToDouble(InvoiceDetailList.Where(Function(x) x.Deleted = False).Sum(Function(x) x.lineTotal)) + Round) / Invoice.inv_rate
             Case 3
-                TotalFirstBase = Convert.ToDouble(InvoiceDetailList.Sum(Function(x) x.lineTotal))
+                TotalFirstBase = Convert.ToDouble(InvoiceDetailList.Where(Function(x) x.Deleted = False).Sum(Function(x) x.lineTotal))
                 TotalVAT = 0
-                If clsSetting.RoundingType = "3" AndAlso clsSetting.RoundindValue > 0 Then
+                If clsSetting.RoundingType = "3" Then
                     Round = 0.0
                 Else
                     Round = calculateRounding(TotalFirstBase)
                 End If
-                SubTotalFirstBase = Convert.ToDouble(InvoiceDetailList.Sum(Function(x) x.lineTotal)) + Round
-                SubTotalSecondBase = (Convert.ToDouble(InvoiceDetailList.Sum(Function(x) x.lineTotal)) + Round) / Invoice.inv_rate
+                SubTotalFirstBase = Convert.ToDouble(InvoiceDetailList.Where(Function(x) x.Deleted = False).Sum(Function(x) x.lineTotal)) + Round
+                SubTotalSecondBase = (Convert.ToDouble(InvoiceDetailList.Where(Function(x) x.Deleted = False).Sum(Function(x) x.lineTotal)) + Round) / Invoice.inv_rate
 
         End Select
 
