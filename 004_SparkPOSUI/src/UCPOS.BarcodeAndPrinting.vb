@@ -198,7 +198,7 @@ Partial Public Class UCPOS
         Else
             ' The length test runs first, and AndAlso stops there, so the prefix is only parsed
             ' from text of the configured scale barcode length.
-            If clsSetting.UsePOSBalance AndAlso txtBarcode.Text.Trim.Length = clsSetting.BalanceBarcodeLength AndAlso CInt(txtBarcode.Text.Substring(0, 2).ToString) = clsSetting.BalanceBarcodePrefix Then
+            If clsSetting.UsePOSBalance AndAlso txtBarcode.Text.Trim.Length = clsSetting.BalanceBarcodeLength AndAlso IsNumeric(txtBarcode.Text.Substring(0, 2)) AndAlso CInt(txtBarcode.Text.Substring(0, 2).ToString) = clsSetting.BalanceBarcodePrefix Then
                 ' Scale barcode layout: prefix, then the item code, then a price or quantity
                 ' field. With prefix 21, item length 5 and field length 5, "211234500250" gives
                 ' item "12345".
@@ -338,6 +338,8 @@ Partial Public Class UCPOS
                 PrintTool.Print()
             Next
         End If
+        PrintTool.Dispose()
+        rpt.Dispose()
         txtBarcode.Focus()
 
     End Sub
