@@ -158,6 +158,7 @@ Partial Public Class UCPurchase
     Private Sub grdViewItems_CustomDrawCardFieldValue(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs) Handles grdViewItems.CustomDrawCardFieldValue
         If blnLoading Then Exit Sub
         If blnStopMemuItemGrid Then Exit Sub
+        If Not grdViewCategory.IsValidRowHandle(grdViewCategory.FocusedRowHandle) Then Exit Sub
 
         Try
             Dim strcolor As String
@@ -193,20 +194,20 @@ Partial Public Class UCPurchase
 
 
     Private Sub CalculateTotals()
-        ' The item count leaves out deleted lines, but the sums below use every line in the list.
+        ' The item count and the sums below leave out deleted lines.
         TotalItems = InvoiceDetailList.LongCount(Function(x) Not x.Deleted)
 
         Dim listVatInvoiceItems As List(Of InvoiceDetail) = InvoiceDetailList.Where(Function(x) x.VAT <> 0 AndAlso x.Deleted = False).Select(Function(x) x).ToList
         Dim base As String = clsSetting.VATType
 
         Select Case base
-            ' VAT is added on top of the lines. The VAT setting is used as a divisor, so VAT lines
-            ' totalling 1000 with a setting of 10 give 100. Rounding is then worked on the total
+            ' VAT is added on top of the lines. The VAT setting is a percentage, so VAT lines
+            ' totalling 1000 with a setting of 11 give 110. Rounding is then worked on the total
             ' including VAT.
             Case "1" 'VAT 1
-                TotalFirstBase = InvoiceDetailList.Sum(Function(x) x.lineTotal)
+                TotalFirstBase = InvoiceDetailList.Where(Function(x) Not x.Deleted).Sum(Function(x) x.lineTotal)
                 If listVatInvoiceItems.Count > 0 Then
-                    TotalVAT = listVatInvoiceItems.Sum(Function(x) x.lineTotal) / CDec(clsSetting.VAT)
+                    TotalVAT = listVatInvoiceItems.Sum(Function(x) x.lineTotal) * CDec(clsSetting.VAT) / 100
                 Else
                     TotalVAT = 0
                 End If
@@ -217,16 +218,16 @@ Partial Public Class UCPurchase
                 Else : Round = calculateRounding(TotalFirstBase + TotalVAT)
                 End If
 
-                SubTotalFirstBase = InvoiceDetailList.Sum(Function(x) x.lineTotal) + Round + TotalVAT
+                SubTotalFirstBase = InvoiceDetailList.Where(Function(x) Not x.Deleted).Sum(Function(x) x.lineTotal) + Round + TotalVAT
 
                 'Calculate Second Total Base
-                SubTotalSecondBase = (InvoiceDetailList.Sum(Function(x) x.lineTotal) + Round + TotalVAT) / Invoice.inv_rate
+                SubTotalSecondBase = (InvoiceDetailList.Where(Function(x) Not x.Deleted).Sum(Function(x) x.lineTotal) + Round + TotalVAT) / Invoice.inv_rate
             ' Prices already include VAT, so VAT is only extracted for display and not added to
             ' the sub total. With a 10 percent rate, 1100 gives 1100 * (1 - 1/1.1) = 100.
             Case "2" 'VAT 2
-                TotalFirstBase = InvoiceDetailList.Sum(Function(x) x.lineTotal)
+                TotalFirstBase = InvoiceDetailList.Where(Function(x) Not x.Deleted).Sum(Function(x) x.lineTotal)
                 If listVatInvoiceItems.Count > 0 Then
-                    TotalVAT = InvoiceDetailList.Sum(Function(x) x.lineTotal) * (1 - (1 / ((CDec(clsSetting.VAT) / 100) + 1)))
+                    TotalVAT = listVatInvoiceItems.Sum(Function(x) x.lineTotal) * (1 - (1 / ((CDec(clsSetting.VAT) / 100) + 1)))
                 Else
                     TotalVAT = 0
                 End If
@@ -234,22 +235,21 @@ Partial Public Class UCPurchase
                     Round = 0
                 Else : Round = calculateRounding(TotalFirstBase)
                 End If
-                SubTotalFirstBase = InvoiceDetailList.Sum(Function(x) x.lineTotal) + Round
+                SubTotalFirstBase = InvoiceDetailList.Where(Function(x) Not x.Deleted).Sum(Function(x) x.lineTotal) + Round
                 'Calculate Second Total Base
-                SubTotalSecondBase = (InvoiceDetailList.Sum(Function(x) x.lineTotal) + Round) / Invoice.inv_rate
+                SubTotalSecondBase = (InvoiceDetailList.Where(Function(x) Not x.Deleted).Sum(Function(x) x.lineTotal) + Round) / Invoice.inv_rate
 
             Case "3" 'VAT 3
-                TotalFirstBase = InvoiceDetailList.Sum(Function(x) x.lineTotal)
+                TotalFirstBase = InvoiceDetailList.Where(Function(x) Not x.Deleted).Sum(Function(x) x.lineTotal)
                 TotalVAT = 0
-                ' With no VAT, rounding is skipped only when type 3 also has a positive rounding
-                ' value.
-                If clsSetting.RoundingType = "3" AndAlso clsSetting.RoundindValue > 0 Then
+                ' With no VAT, rounding type 3 also turns rounding off.
+                If clsSetting.RoundingType = "3" Then
                     Round = 0
                 Else : Round = calculateRounding(TotalFirstBase)
                 End If
-                SubTotalFirstBase = InvoiceDetailList.Sum(Function(x) x.lineTotal) + Round
+                SubTotalFirstBase = InvoiceDetailList.Where(Function(x) Not x.Deleted).Sum(Function(x) x.lineTotal) + Round
                 'Calculate Second Total Base   
-                SubTotalSecondBase = (InvoiceDetailList.Sum(Function(x) x.lineTotal) + Round) / Invoice.inv_rate
+                SubTotalSecondBase = (InvoiceDetailList.Where(Function(x) Not x.Deleted).Sum(Function(x) x.lineTotal) + Round) / Invoice.inv_rate
 
         End Select
 
