@@ -164,6 +164,8 @@ Partial Public Class UCPurchase
                 PT.Print()
             Next
         End If
+        PT.Dispose()
+        InvReport.Dispose()
         Me.txtBarcode.Focus()
     End Sub
 
@@ -189,8 +191,8 @@ Partial Public Class UCPurchase
         Dim JVDetailList As New List(Of JVDetail)
         Dim JVType As New JvType
         JVType = ListRespond.JvType("PU")
+        Dim DW As New DevExpress.Utils.WaitDialogForm("Posting Data Please Wait")
         Try
-            Dim DW As New DevExpress.Utils.WaitDialogForm("Posting Data Please Wait")
 
             Dim TotalAmount As Decimal = Inv.inv_gtotal
             Dim VatAmount As Decimal = Inv.inv_vat
@@ -278,6 +280,7 @@ Partial Public Class UCPurchase
             End If
             DW.Close()
         Catch ex As Exception
+            DW.Close()
             Throw ex
         End Try
     End Sub
