@@ -59,6 +59,22 @@ Partial Public Class UCReports
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If
+        If disposing Then
+            printToolZReport.Dispose()
+            printToolInvoiceList.Dispose()
+            printToolWorkPeriod.Dispose()
+            printToolItemSales.Dispose()
+            printToolAccountList.Dispose()
+            printToolCostReport.Dispose()
+            printToolItemStatistics.Dispose()
+            XtraZReport.Dispose()
+            XtraInvoiceList.Dispose()
+            XtraWorkPeriod.Dispose()
+            XtraItemSales.Dispose()
+            XtraAccountList.Dispose()
+            XtraCostReport.Dispose()
+            XtraItemStatistics.Dispose()
+        End If
         MyBase.Dispose(disposing)
     End Sub
 End Class
