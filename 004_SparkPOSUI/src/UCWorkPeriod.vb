@@ -101,10 +101,10 @@ Public Class UCWorkPeriod
                 ' negated back.
                 ts = dtStartTime.Subtract(curr) ' ts: A time interval that represents a specified time, where the specification is in units of ticks.
 
-                ' Worked example: for a start 26.5 hours ago, TotalDays is about 1.10 and CInt
-                ' gives 1. Hours are 26 Mod 24 = 2 and minutes are 1590 Mod 60 = 30, so the label
+                ' Worked example: for a start 26.5 hours ago, TotalDays is about -1.10, whose ceiling
+                ' negated gives 1. Hours are 26 Mod 24 = 2 and minutes are 1590 Mod 60 = 30, so the label
                 ' reads "1 Days 2 Hours 30 Minuts".
-                Me.lblTotalWork.Text = CInt(-ts.TotalDays.ToString) & " Days " & CInt(-Math.Ceiling(ts.TotalHours) Mod 24) & " " & _
+                Me.lblTotalWork.Text = CInt(-Math.Ceiling(ts.TotalDays)) & " Days " & CInt(-Math.Ceiling(ts.TotalHours) Mod 24) & " " & _
                     "Hours " & CInt(-Math.Ceiling(ts.TotalMinutes) Mod 60) & " Minuts"
             Else
                 Me.lblDate.Text = ""
@@ -264,9 +264,8 @@ Public Class UCWorkPeriod
         ' missing account blocks the whole run. With no matching types this passes, nothing is
         ' posted and the count shown is 0.
         If IsValid(InvTypeList) Then
+            Dim Wait As WaitDialogForm = New WaitDialogForm("Posting Data Please Wait")
             Try
-
-                Dim Wait As WaitDialogForm = New WaitDialogForm("Posting Data Please Wait")
 
                 For Each wp As WorkPeriod In WorkPeriods
                     For Each itp As InvoiceType In InvTypeList
@@ -397,6 +396,7 @@ Public Class UCWorkPeriod
                 Helper.MsgBox.Display("(" & Count & ") End of Day Posted has been Posted", frmMsg.ImagesType.Info)
                 Helper.MsgBox.ShowDialog()
             Catch ex As Exception
+                Wait.Close()
                 Throw ex
             End Try
         Else
