@@ -186,6 +186,8 @@ Public Class frmCashAndReturnPOS
         ' paid gives 10. ExchangeRate must be nonzero.
         spnPaysb.EditValue = spnPayfb.EditValue / Helper.clsSetting.ExchangeRate
         spnReturnsb.EditValue = (spnPaysb.EditValue - Me.dbAmountsb)
+        lblForeign.Text = Helper.clsSetting.SecondBaseSymbol.ToString
+        spnAmountsb.EditValue = dbAmountsb
 
     End Sub
 
@@ -204,6 +206,8 @@ Public Class frmCashAndReturnPOS
 
         spnPaysb.EditValue = spnPayfb.EditValue / Helper.clsSetting.ExchangeRate
         spnReturnsb.EditValue = (spnPaysb.EditValue - Me.dbAmountsb)
+        lblForeign.Text = Helper.clsSetting.SecondBaseSymbol.ToString
+        spnAmountsb.EditValue = dbAmountsb
 
     End Sub
 
@@ -219,6 +223,8 @@ Public Class frmCashAndReturnPOS
 
         spnPaysb.EditValue = spnPayfb.EditValue / Helper.clsSetting.ExchangeRate
         spnReturnsb.EditValue = (spnPaysb.EditValue - Me.dbAmountsb)
+        lblForeign.Text = Helper.clsSetting.SecondBaseSymbol.ToString
+        spnAmountsb.EditValue = dbAmountsb
 
     End Sub
 
@@ -234,6 +240,8 @@ Public Class frmCashAndReturnPOS
 
         spnPaysb.EditValue = spnPayfb.EditValue / Helper.clsSetting.ExchangeRate
         spnReturnsb.EditValue = (spnPaysb.EditValue - Me.dbAmountsb)
+        lblForeign.Text = Helper.clsSetting.SecondBaseSymbol.ToString
+        spnAmountsb.EditValue = dbAmountsb
 
     End Sub
 
@@ -249,6 +257,8 @@ Public Class frmCashAndReturnPOS
 
         spnPaysb.EditValue = spnPayfb.EditValue / Helper.clsSetting.ExchangeRate
         spnReturnsb.EditValue = (spnPaysb.EditValue - Me.dbAmountsb)
+        lblForeign.Text = Helper.clsSetting.SecondBaseSymbol.ToString
+        spnAmountsb.EditValue = dbAmountsb
 
     End Sub
 
