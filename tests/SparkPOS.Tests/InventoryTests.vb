@@ -267,7 +267,9 @@ Public Class InventoryTests
         Assert.True(CBool(Unit("IsBalance")))
         Assert.Equal("admin", Unit("CreateBy"))
 
-        ' A listed unit edited in its cells (its UOM chosen in the lookup cell) is saved when another row takes the focus.
+        ' A listed unit edited in its cells (its UOM chosen in the lookup cell) is saved when another row takes the focus,
+        ' and keeps its stock and other prices.
+        Spark.Core.DL.Settings.RunCommand("UPDATE tblStockDetail SET QtyOnHand = 7, Price2 = 3 WHERE Barcode = '111'")
         Dim Grid As DataGridView = Rows(Inv.grdViewProductDetail)
         Focus(Inv.grdViewProductDetail, "Barcode", "111")
         Dim Row As Integer = Grid.CurrentRow.Index
@@ -275,6 +277,7 @@ Public Class InventoryTests
         Grid.CurrentCell = Grid.Rows(1 - Row).Cells(0)
         Unit = Query("SELECT * FROM tblStockDetail WHERE Barcode = '111'").Rows(0)
         Assert.Equal(New Object() {Box.uom_id, 4.5D, "admin"}, New Object() {Unit("uom_id"), CDec(Unit("Price1")), Unit("EditedBy")})
+        Assert.Equal({7D, 3D}, {CDec(Unit("QtyOnHand")), CDec(Unit("Price2"))})
 
         Focus(Inv.grdViewProductDetail, "Barcode", "111")
         Raise(Rows(Inv.grdViewProductDetail), "OnKeyDown", New KeyEventArgs(Keys.Delete))

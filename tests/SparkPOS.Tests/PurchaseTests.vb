@@ -214,6 +214,11 @@ Public Class PurchaseTests
         Assert.Equal({"2", "19.50", "1.20", "4.30", "25.00", "12.50"},
                      {Screen.lblTotalItems.Text, Screen.lblTotalFirstBase.Text, Screen.lblTotalTAX.Text, Screen.lblRoundValue.Text, Screen.lblSubTotalFirstBase.Text, Screen.lblSubTotalSecondBase.Text})
         Assert.True(Screen.lblRoundValue.Visible)
+        ' The VAT setting is a percentage of the taxed lines (12.00 of Nails).
+        Helper.clsSetting.VAT = 20
+        Helper.clsSetting.RoundingType = 3
+        Keypad(Screen, 1, "3", Screen.btnSetQty)
+        Assert.Equal({"2.40", "21.90"}, {Screen.lblTotalTAX.Text, Screen.lblSubTotalFirstBase.Text})
     End Sub
 
     <Fact>

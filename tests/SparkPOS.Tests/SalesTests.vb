@@ -241,11 +241,14 @@ Public Class SalesTests
     <InlineData(2, 2, "0.5", "0.23", "-0.25", "3.50", "1.75")>
     <InlineData(3, 3, "0.5", "0.00", "0.00", "3.75", "1.88")>
     <InlineData(3, 2, "1", "0.00", "-0.75", "3.00", "1.50")>
+    <InlineData(3, 3, "0", "0.00", "0.00", "3.75", "1.88")>
+    <InlineData(1, 3, "0", "0.75", "0.00", "4.50", "2.25", 30)>
     Public Sub Totals_follow_the_VAT_type_the_rounding_and_the_second_currency_rate(ByVal VATType As Integer, ByVal RoundingType As Integer, ByVal RoundingValue As String,
-                                                                                    ByVal VAT As String, ByVal Round As String, ByVal SubTotal As String, ByVal SubTotalSecond As String)
+                                                                                    ByVal VAT As String, ByVal Round As String, ByVal SubTotal As String, ByVal SubTotalSecond As String,
+                                                                                    Optional ByVal VATRate As Integer = 10)
         NewShop()
         With Helper.clsSetting
-            .VAT = 10 : .VATType = VATType : .RoundingType = RoundingType : .RoundindValue = CDec(RoundingValue) : .ExchangeRate = 2
+            .VAT = VATRate : .VATType = VATType : .RoundingType = RoundingType : .RoundindValue = CDec(RoundingValue) : .ExchangeRate = 2
         End With
         Dim Till As UCPOS = OpenTill()
         Scan(Till, "1001")
@@ -442,6 +445,8 @@ Public Class SalesTests
             Assert.Equal("1666.67/1", Change())
             Cash.btnfob4.PerformClick()
             Assert.Equal("-5000/-10", Change())
+            Cash.btnfb5.PerformClick()
+            Assert.Equal(New Object() {Helper.clsSetting.SecondBaseSymbol, 10D}, New Object() {Cash.lblForeign.Text, CDec(Cash.spnAmountsb.EditValue)})
             Cash.btnClear1.PerformClick()
             Assert.Equal("0/0", Change())
         End Using
