@@ -163,8 +163,6 @@ Public Class GeneralHelp
         If Obj.GetType().ToString().ToLower() = "system.guid" Then Return False
         If Obj.GetType().ToString().ToLower() = "system.string" Then
             If Obj.ToString() = "" Then Return True
-        Else
-            Return False
         End If
         Return False
     End Function
