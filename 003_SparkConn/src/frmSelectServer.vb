@@ -48,7 +48,8 @@ Public Class frmSelectServer
         XMLobj.WriteElementString("Name", servername)
         XMLobj.WriteElementString("DbName", DatabaseName)
         XMLobj.WriteElementString("UserName", UserName)
-        XMLobj.WriteElementString("Password", Password)
+        ' The password is stored protected for the current Windows user; CheckConnection reads it back.
+        XMLobj.WriteElementString("Password", Convert.ToBase64String(System.Security.Cryptography.ProtectedData.Protect(System.Text.Encoding.Unicode.GetBytes(Password), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser)))
     End Sub
     Private Sub WriteWindowAuthenticationXML(ByVal servername As String, ByVal DatabaseName As String)
         XMLobj.WriteElementString("ConnectionType", "WinAuthentication")

@@ -40,7 +40,8 @@ Public Module modMain
                 gStrServerName = gxmldt.Tables(0).Rows(0)(1)                    ' 1 = Server Name
                 gStrDataBaseName = gxmldt.Tables(0).Rows(0)(2)                  ' 2 = DataBase Name
                 gStrUserName = gxmldt.Tables(0).Rows(0)(3)                      ' 3 = UserName
-                gStrPassWord = gxmldt.Tables(0).Rows(0)(4)                      ' 4 = Password
+                gStrPassWord = System.Text.Encoding.Unicode.GetString(System.Security.Cryptography.ProtectedData.Unprotect(
+                    Convert.FromBase64String(gxmldt.Tables(0).Rows(0)(4)), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser)) ' 4 = Password, as the wizard protected it
                 conSql = New SqlConnection
                 conSql.ConnectionString = "Data Source = " & gStrServerName & _
                     " ; User id = " & gStrUserName & _

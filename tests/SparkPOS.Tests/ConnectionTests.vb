@@ -23,6 +23,7 @@ Public Class ConnectionTests
             frm.WizardControl1.Next()
         End Using
         Assert.NotNull(returned)
+        Assert.DoesNotContain(TestDb.Password, IO.File.ReadAllText(File))
         Dim con = SparkConn.modMain.CheckConnection(File)
         Assert.NotNull(con)
         con.Open()
