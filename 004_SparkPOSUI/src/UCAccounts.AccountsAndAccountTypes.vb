@@ -307,8 +307,8 @@ Partial Public Class UCAccounts
 
                 Try
                     ' The account row goes first, then every address whose ID is this account. A
-                    ' failure in either step only closes the wait dialog: no message is shown, and
-                    ' a failed address delete leaves the account already gone.
+                    ' failure in either step closes the wait dialog and shows the error, and a
+                    ' failed address delete leaves the account already gone.
                     Fuctions.Delete(Account.Account_id.ToString, "[tblAccount]", "Account_id")
                     Fuctions.DeletePermanently(Account.Account_id.ToString, "[tblAddress]", "ID")
                     bsAccount.RemoveCurrent()
@@ -318,6 +318,7 @@ Partial Public Class UCAccounts
                     MsgBox.ShowDialog()
                 Catch ex As Exception
                     dxWaitprog.Close()
+                    MsgBox.Display("Delete failed: " & ex.Message, frmMsg.ImagesType.Forbidden) : MsgBox.ShowDialog()
                 End Try
             End If
         End If
@@ -378,7 +379,7 @@ Partial Public Class UCAccounts
         With frm
             .ScreenName = "Account"
             .AddressScreenMode = frmAddress.AddressScreenType.Edit
-            .Index = grdViewAccountAddress.FocusedRowHandle
+            .Index = grdViewAccountAddress.GetDataSourceRowIndex(grdViewAccountAddress.FocusedRowHandle)
             .ShowDialog()
 
             If .DialogResult = DialogResult.OK Then
@@ -406,6 +407,7 @@ Partial Public Class UCAccounts
                 MsgBox.ShowDialog()
             Catch ex As Exception
                 dxWaitprog.Close()
+                MsgBox.Display("Delete failed: " & ex.Message, frmMsg.ImagesType.Forbidden) : MsgBox.ShowDialog()
             End Try
         End If
     End Sub

@@ -38,7 +38,7 @@ Partial Public Class UCAccounts
                 Dim wait As New WaitDialogForm("Deleting Data ..please wait")
                 Try
                     ' If Delete throws, RemoveCurrent is skipped, so the row stays in the grid and
-                    ' only the wait dialog is closed.
+                    ' the error is shown.
                     Fuctions.Delete(AccountType.AccountType_id.ToString, "[tblAccountType]", "AccountType_id")
 
                     bsAccountType.RemoveCurrent()
@@ -48,6 +48,7 @@ Partial Public Class UCAccounts
                     MsgBox.ShowDialog()
                 Catch ex As Exception
                     wait.Close()
+                    MsgBox.Display("Delete failed: " & ex.Message, frmMsg.ImagesType.Forbidden) : MsgBox.ShowDialog()
                 End Try
             End If
         End If
@@ -214,6 +215,7 @@ Partial Public Class UCAccounts
                     MsgBox.ShowDialog()
                 Catch ex As Exception
                     wait.Close()
+                    MsgBox.Display("Delete failed: " & ex.Message, frmMsg.ImagesType.Forbidden) : MsgBox.ShowDialog()
                 End Try
             End If
         End If
@@ -355,6 +357,7 @@ Partial Public Class UCAccounts
                     MsgBox.ShowDialog()
                 Catch ex As Exception
                     wait.Close()
+                    MsgBox.Display("Delete failed: " & ex.Message, frmMsg.ImagesType.Forbidden) : MsgBox.ShowDialog()
                 End Try
             End If
         End If
@@ -403,9 +406,8 @@ Partial Public Class UCAccounts
         With f
             .ScreenName = "Contact"
             .AddressScreenMode = frmAddress.AddressScreenType.Edit
-            ' The focused row handle is passed as the position of the address in
-            ' ContactAddressList.
-            .Index = grdViewContactAddress.FocusedRowHandle
+            ' The focused row's position in ContactAddressList is passed, whatever the grid's sort.
+            .Index = grdViewContactAddress.GetDataSourceRowIndex(grdViewContactAddress.FocusedRowHandle)
             .ShowDialog()
             If f.DialogResult = Windows.Forms.DialogResult.OK Then
                 bsContactAddress = New BindingSource
@@ -431,7 +433,7 @@ Partial Public Class UCAccounts
                 MsgBox.ShowDialog()
             Catch ex As Exception
                 wait.Close()
-
+                MsgBox.Display("Delete failed: " & ex.Message, frmMsg.ImagesType.Forbidden) : MsgBox.ShowDialog()
             End Try
 
         End If
@@ -546,8 +548,7 @@ Partial Public Class UCAccounts
             ' Each row's balance is the previous row's balance plus its debit minus its credit.
             ' Example: 100 + 50 - 0 = 150, then 150 + 0 - 200 = -50.
             balance = dtSOA.Rows(i - 1)("Balance") + dtSOA.Rows(i)("Debit") - dtSOA.Rows(i)("Credit")
-            ' The sign is dropped when stored, so -50 is kept as 50 and the next row builds on 50.
-            dtSOA.Rows(i)("Balance") = Math.Abs(balance)
+            dtSOA.Rows(i)("Balance") = balance
             dtSOA.AcceptChanges()
 
         Next
@@ -600,14 +601,15 @@ Partial Public Class UCAccounts
     End Sub
 
     ''' <summary>
-    ''' Only the first row of dtBBF is used. Debit, credit and balance are all stored without sign.
+    ''' Only the first row of dtBBF is used. Debit and credit are stored without sign; the balance
+    ''' keeps its sign.
     ''' </summary>
     Private Sub AddRowBBF(dt As DataTable, dtBBF As DataTable)
         Dim dtRow As DataRow = dt.NewRow
         dtRow("Description") = "Balance Brought Forward"
         dtRow("Debit") = Math.Abs(dtBBF.Rows(0)("Debit"))
         dtRow("Credit") = Math.Abs(dtBBF.Rows(0)("Credit"))
-        dtRow("Balance") = Math.Abs(dtBBF.Rows(0)("Balance"))
+        dtRow("Balance") = dtBBF.Rows(0)("Balance")
 
         ' Inserting at index 0 makes this the seed row that the running-balance loop starts from.
         dt.Rows.InsertAt(dtRow, 0)
@@ -616,7 +618,7 @@ Partial Public Class UCAccounts
     End Sub
 
     ''' <summary>
-    ''' Unlike AddRowBBF, the balance here keeps its sign. Example: OpeningDB 300 and OpeningCR 500
+    ''' As in AddRowBBF, the balance keeps its sign. Example: OpeningDB 300 and OpeningCR 500
     ''' give -200. Only the first account in the list is read.
     ''' </summary>
     Private Sub AddRowBBFOpening(dt As DataTable, OpAccount As List(Of Account))

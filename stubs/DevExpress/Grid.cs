@@ -803,6 +803,8 @@ namespace DevExpress.XtraGrid.Views.Base
             if (m != null && IsValidRowHandle(rowHandle)) { m.RemoveAt(ListIndex(rowHandle)); OnDataChanged(); }
         }
         public void DeleteSelectedRows() { DeleteRow(FocusedRowHandle); }
+        /// <summary>The position in the bound list of the row at rowHandle.</summary>
+        public int GetDataSourceRowIndex(int rowHandle) { return ListIndex(rowHandle); }
 
         public void MoveFirst() { if (RowCount > 0) FocusedRowHandle = 0; }
         public void MoveLast() { if (RowCount > 0) FocusedRowHandle = RowCount - 1; }

@@ -390,11 +390,17 @@ Public Class AccountsTests
         Click(uc.btnRefreshAccountBalances)
         Dim d As DevExpress.XtraGrid.Views.Grid.GridView = uc.grdviewAccountDetails
         Assert.Equal({"Balance Brought Forward", "February sales", "Bank deposit"}, Enumerable.Range(0, d.RowCount).Select(Function(h) d.GetRowCellValue(h, "Description")))
-        Assert.Equal({150D, 180D, 20D}, Enumerable.Range(0, d.RowCount).Select(Function(h) CDec(d.GetRowCellValue(h, "Balance"))))
-        Assert.Equal("20.00", uc.lblAccountBalance.Text)
+        Assert.Equal({150D, 180D, -20D}, Enumerable.Range(0, d.RowCount).Select(Function(h) CDec(d.GetRowCellValue(h, "Balance"))))
+        Assert.Equal("-20.00", uc.lblAccountBalance.Text)
         uc.dteFromBalanceDetails.EditValue = #1/1/2026#
         Click(uc.btnRefreshAccountBalances)
-        Assert.Equal({100D, 150D, 180D, 20D}, Enumerable.Range(0, d.RowCount).Select(Function(h) CDec(d.GetRowCellValue(h, "Balance"))))
+        Assert.Equal({100D, 150D, 180D, -20D}, Enumerable.Range(0, d.RowCount).Select(Function(h) CDec(d.GetRowCellValue(h, "Balance"))))
+        ' A negative balance is brought forward with its sign.
+        JournalLine(CashAccount, #3/5/2026#, "D", 5, "Refund")
+        uc.dteFromBalanceDetails.EditValue = #3/1/2026#
+        uc.dteTillAccountDetails.EditValue = #3/31/2026#
+        Click(uc.btnRefreshAccountBalances)
+        Assert.Equal({-20D, -15D}, Enumerable.Range(0, d.RowCount).Select(Function(h) CDec(d.GetRowCellValue(h, "Balance"))))
         Click(uc.btnCloseBalanceDetails)
         Assert.Same(uc.pgAccountBalances, uc.NavigationFrameAccountBalances.SelectedPage)
     End Sub
