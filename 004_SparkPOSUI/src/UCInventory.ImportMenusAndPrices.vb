@@ -32,8 +32,8 @@ Partial Public Class UCInventory
         Dim CategoryList As New List(Of Category)
         Dim ProductList As New List(Of Stock)
         Dim ProductDetailList As New List(Of StockDetail)
-        ' All four lists are read once before the loop and are not updated as rows are inserted,
-        ' so every lookup below only sees records that existed before the import started.
+        ' All four lists are read once before the loop, and each record the loop inserts is added
+        ' to its list, so a later row finds what an earlier row created.
         UOMList = ListRespond.UOMList()
         CategoryList = ListRespond.CategoryList()
         ProductList = ListRespond.ProductList()
@@ -99,6 +99,7 @@ Partial Public Class UCInventory
                                 ' The new unit row is written before the detail row that refers to
                                 ' its uom_id.
                                 Fuctions.UpdateInsert(htUOM, "tblUOM", "uom_id", uom_id.ToString)
+                                UOMList.Add(New UOM With {.uom_id = New Guid(uom_id), .uom_Symbol = dr("Unit").ToString.Trim})
                                 .Add("uom_id", uom_id.ToString)
                             End If
                             ' A new detail starts with zero stock, reorder point, cost and
@@ -118,6 +119,7 @@ Partial Public Class UCInventory
                             .Add("Deleted", 0)
                         End With
                         Fuctions.UpdateInsert(htSDetail, "tblStockDetail", "StockDetail_id", SDetailId.ToString)
+                        ProductDetailList.Add(New StockDetail With {.StockDetail_id = New Guid(SDetailId), .Barcode = dr("Barcode").ToString.Trim})
                         SuccessCount += 1
 
                     Else
@@ -167,12 +169,14 @@ Partial Public Class UCInventory
                             ' The new category is written before the stock row that refers to its
                             ' Cat_id.
                             Fuctions.UpdateInsert(htcat, "tblCategory", "Cat_id", Cat_id.ToString)
+                            CategoryList.Add(New Category With {.Cat_id = New Guid(Cat_id), .Cat_name = dr("Category").ToString.Trim})
                             .Add("Cat_id", Cat_id.ToString)
                         End If
 
                     End With
                     ' The stock row is saved before its detail row, which refers to this Stock_id.
                     Fuctions.UpdateInsert(ht, "tblStock", "Stock_id", StockId.ToString)
+                    ProductList.Add(New Stock With {.Stock_id = New Guid(StockId), .StockCode = dr("StockCode").ToString.Trim})
 
                     If Product Is Nothing Then
                         With htSDetail
@@ -197,6 +201,7 @@ Partial Public Class UCInventory
                                     .Add("ComputerName", Helper.ComputerName.ToString)
                                 End With
                                 Fuctions.UpdateInsert(htUOM, "tblUOM", "uom_id", uomid.ToString)
+                                UOMList.Add(New UOM With {.uom_id = New Guid(uomid), .uom_Symbol = dr("Unit").ToString.Trim})
                                 .Add("uom_id", uomid.ToString)
                             End If
                             .Add("QtyOnHand", 0)
@@ -214,6 +219,7 @@ Partial Public Class UCInventory
                             .Add("Deleted", 0)
                         End With
                         Fuctions.UpdateInsert(htSDetail, "tblStockDetail", "StockDetail_id", SDetailId.ToString)
+                        ProductDetailList.Add(New StockDetail With {.StockDetail_id = New Guid(SDetailId), .Barcode = dr("Barcode").ToString.Trim})
 
                     End If
                     SuccessCount += 1
@@ -335,7 +341,7 @@ NextRow:
                 Helper.MsgBox.ShowDialog()
             Catch ex As Exception
                 wf.Close()
-
+                MsgBox.Display("Delete failed: " & ex.Message, frmMsg.ImagesType.Forbidden) : MsgBox.ShowDialog()
             End Try
         End If
     End Sub

@@ -301,21 +301,26 @@ Public Class InventoryTests
                                        {"T1", "Tea", "111", "Drinks", "Pcs", 1, 10, 0, 0},
                                        {"T1", "Tea", "112", "Drinks", "Box", 1, 50, 0, 0},
                                        {"F1", "Fries", "300", "Food", "Pcs", 0, 5, 1, 0},
+                                       {"F1", "Fries", "301", "Food", "Box", 0, 7, 0, 0},
+                                       {"C1", "Cake", "400", "Food", "Box", 0, 3, 0, 0},
                                        {"X1", "Bad", Nothing, "Food", "Pcs", 0, 5, 0, 0})
         Open("Product List")
         PickFile(Sheet)
         Inv.btnImportFromExcel.PerformClick()
-        Assert.Contains(TestDb.Messages, Function(m) m.Contains("2 Imported") AndAlso m.Contains("1 Failed") AndAlso m.Contains("1 Exists"))
+        Assert.Contains(TestDb.Messages, Function(m) m.Contains("4 Imported") AndAlso m.Contains("1 Failed") AndAlso m.Contains("1 Exists"))
         Dim Shown As DevExpress.XtraEditors.LabelControl = Helper.MsgBox.lblMessage
         Assert.True(Shown.Height >= TextRenderer.MeasureText(Shown.Text, Shown.Font, New Drawing.Size(Shown.Width, 0), TextFormatFlags.WordBreak).Height)
         Dim Box As DataRow = Query("SELECT * FROM tblStockDetail d JOIN tblUOM u ON u.uom_id = d.uom_id WHERE d.Barcode = '112'").Rows(0)
         Assert.Equal({Tea.Stock_id, "Box", 50D}, {Box("Stock_id"), Box("uom_Symbol"), CDec(Box("Price1"))})
-        Dim Fries As DataRow = Query("SELECT s.StockName, c.Cat_name, d.Price1, d.IsBalance, d.uom_id FROM tblStock s JOIN tblCategory c ON c.Cat_id = s.Cat_id JOIN tblStockDetail d ON d.Stock_id = s.Stock_id WHERE s.StockCode = 'F1'").Rows(0)
+        Dim Fries As DataRow = Query("SELECT s.StockName, c.Cat_name, d.Price1, d.IsBalance, d.uom_id FROM tblStock s JOIN tblCategory c ON c.Cat_id = s.Cat_id JOIN tblStockDetail d ON d.Stock_id = s.Stock_id WHERE d.Barcode = '300'").Rows(0)
         Assert.Equal({"Fries", "Food", 5D, Pcs.uom_id}, {Fries("StockName"), Fries("Cat_name"), CDec(Fries("Price1")), Fries("uom_id")})
         Assert.True(CBool(Fries("IsBalance")))
         Assert.Equal(0, Count("SELECT COUNT(*) FROM tblStock WHERE StockCode = 'X1'"))
         Assert.Equal(1, Count("SELECT COUNT(*) FROM tblStock WHERE StockCode = 'T1'"))
-        Assert.Equal(2, Inv.grdViewProductList.RowCount)
+        ' What a row creates, a later row of the sheet uses: one F1 with two units, one Food, one Box.
+        Assert.Equal({1, 2, 1, 1}, {Count("SELECT COUNT(*) FROM tblStock WHERE StockCode = 'F1'"), Count("SELECT COUNT(*) FROM tblStockDetail d JOIN tblStock s ON s.Stock_id = d.Stock_id WHERE s.StockCode = 'F1'"),
+                                    Count("SELECT COUNT(*) FROM tblCategory WHERE Cat_name = 'Food'"), Count("SELECT COUNT(*) FROM tblUOM WHERE uom_Symbol = 'Box'")})
+        Assert.Equal(3, Inv.grdViewProductList.RowCount)
     End Sub
 
     ''' <summary>
