@@ -77,7 +77,8 @@ Partial Public Class UCVoucher
     Private Sub btnJV_Click(sender As Object, e As EventArgs) Handles btnJV.Click
         Try
             ScreenMode = ScreenType.AddNew
-
+            ' Saved with the receipt's sides, as btnEdit_Click edits every type but "PV".
+            ScreenNameJV = Helper.ScreenJVName.Receipt
             ResetErrors()
             bsJV.AddNew()
             ' Me.JV is the object SetDefaults just created, so the type is set on the new row.
@@ -306,8 +307,8 @@ Partial Public Class UCVoucher
                 Helper.MsgBox.ShowDialog()
             Catch ex As Exception
                 wait.Close()
-
-
+                Helper.MsgBox.Display("Delete failed: " & ex.Message, frmMsg.ImagesType.Forbidden)
+                Helper.MsgBox.ShowDialog()
             End Try
 
         End If

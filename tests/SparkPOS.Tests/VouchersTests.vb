@@ -204,8 +204,19 @@ Public Class VouchersTests
             uc.btnCancel.Focus()
             uc.btnCancel.PerformClick()
             Assert.Same(uc.pgList, uc.NavigationFrame1.SelectedPage)
+
+            ' The hidden journal voucher button saves with the receipt's sides, not the payment's.
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(uc.btnJV, {EventArgs.Empty})
+            Enter(uc.spnRate, 1D)
+            Enter(uc.LookUpAccount, Cash)
+            Enter(uc.LookUpThirdParty, Client)
+            Enter(uc.spnAmount, 9D)
+            uc.btnSave.Focus()
+            uc.btnSave.PerformClick()
         End Using
-        Dim JV As DataRow = Rows("SELECT * FROM tblJV WHERE Amount <> 10").Rows.Cast(Of DataRow).Single
+        Dim Journal As DataTable = Rows("SELECT d.DC, d.IsThirdParty FROM tblJVDetail d JOIN tblJV j ON j.Jv_id = d.Jv_id WHERE j.Amount = 9 ORDER BY d.DC DESC")
+        Assert.Equal({"D", False, "C", True}, {Journal.Rows(0)!DC, Journal.Rows(0)!IsThirdParty, Journal.Rows(1)!DC, Journal.Rows(1)!IsThirdParty})
+        Dim JV As DataRow = Rows("SELECT * FROM tblJV WHERE Amount NOT IN (10, 9)").Rows.Cast(Of DataRow).Single
         Assert.Equal({PV, 5, USD, 150D}, {JV!JvType_id, JV!SysRef, JV!Curr_id, JV!Amount})
         Dim Lines As DataTable = Rows("SELECT * FROM tblJVDetail WHERE Jv_id = @id ORDER BY DC DESC", New SqlParameter("@id", JV!Jv_id))
         Assert.Equal({"D", Client, True, 150D, 150D, 100D}, {Lines.Rows(0)!DC, Lines.Rows(0)!Account_id, Lines.Rows(0)!IsThirdParty, Lines.Rows(0)!Amount, Lines.Rows(0)!AmountFirstBase, Lines.Rows(0)!AmountSecondBase})
