@@ -92,12 +92,12 @@ Public Class frmReduction
         ' Style 112 gives yyyymmdd, so the string BETWEEN compares whole days and includes the
         ' entire till date whatever the time of day. The bounds must use the same form.
         SqlQuery = "(CONVERT(VARCHAR(8), CreateDate, 112) between '" & MyHelper.SQLdate(dteFromDate.DateTime) & "' And '" & MyHelper.SQLdate(dteTillDate.DateTime) & "')"
-        ' SqlQuery2 gets only the date, user and computer filters, so the invoice list used for
-        ' deletion is not narrowed by station, category or item type, while the totals in SqlQuery
-        ' are.
+        ' SqlQuery2 gets only the date, station, user and computer filters, so the invoice list used
+        ' for deletion is not narrowed by category or item type, while the totals in SqlQuery are.
         SqlQuery2 = "(CONVERT(VARCHAR(8), CreateDate, 112) between '" & MyHelper.SQLdate(dteFromDate.DateTime) & "' And '" & MyHelper.SQLdate(dteTillDate.DateTime) & "')"
         If Not Helper.IsDBNullOrEmptyString(LookupPOSStation.EditValue) Then
             SqlQuery &= " And POSStation = " & CInt(LookupPOSStation.EditValue) & " "
+            SqlQuery2 &= " And POSStation = " & CInt(LookupPOSStation.EditValue) & " "
         Else
             Helper.MsgBox.Display("Please Select a POS Station !", frmMsg.ImagesType.Forbidden)
             Helper.MsgBox.ShowDialog()
@@ -206,9 +206,11 @@ Public Class frmReduction
                             Helper.MsgBox.Display("Deleting Sales Invoices Done", frmMsg.ImagesType.Info)
                             Helper.MsgBox.ShowDialog()
                         Catch ex As Exception
-                            ' On failure only the wait dialog closes; no message is shown and the
+                            ' On failure the wait dialog closes, the error is shown and the
                             ' invoice list is kept.
                             otr.Close()
+                            Helper.MsgBox.Display("Deleting Sales Invoices failed: " & ex.Message, frmMsg.ImagesType.Forbidden)
+                            Helper.MsgBox.ShowDialog()
                         End Try
 
 

@@ -188,6 +188,10 @@ Public Class WorkPeriodTests
     Public Sub Reduce_Data_totals_the_sales_then_deletes_them_renumbers_and_recounts()
         TestDb.SignedIn()
         AddSalesToReduce()
+        ' A sale of station 2 in the same days, in its own period, is left alone.
+        Dim Other As Guid = AddInvoice(AddPeriod(Helper.User.User_id, Now.AddDays(-10), Now), Helper.InvStatus.Cash, 20, 0, 1, Now.AddDays(-10))
+        Spark.Core.DL.Settings.RunCommand("UPDATE tblWorkPeriods SET POSStation = 2 WHERE WorkPeriod_Id = (SELECT WorkPeriod_Id FROM tblInvoice WHERE Inv_id = @id); " &
+                                          "UPDATE tblInvoice SET POSStation = 2 WHERE Inv_id = @id", New SqlParameter("@id", Other))
         Dim Totals As Decimal() = Nothing, Failure As Exception = Nothing
         Dim Timer As New Timer With {.Interval = 50}
         AddHandler Timer.Tick, Sub()
@@ -213,11 +217,12 @@ Public Class WorkPeriodTests
         Assert.Null(Failure)
         Assert.Equal({100D, 40D, 140D}, Totals)
         Assert.Equal({"Are you sure you want to DELETE INVOICES under this options ?", "Deleting Sales Invoices Done"}, TestDb.Messages)
-        Dim Left As DataRow = Rows("SELECT * FROM tblInvoice").Cast(Of DataRow).Single
+        Dim Left As DataRow = Rows("SELECT * FROM tblInvoice WHERE POSStation = 1").Cast(Of DataRow).Single
         Assert.Equal(1, Left("inv_sysref"))
         Assert.Equal(30D, CDec(Left("inv_gtotal")))
-        Assert.Equal(1, Rows("SELECT COUNT(*) FROM tblInvoiceDetail")(0)(0))
-        Assert.Equal(1, Rows("SELECT InvoiceCount FROM tblWorkPeriods")(0)(0))
+        Assert.Equal(Other, Rows("SELECT Inv_id FROM tblInvoice WHERE POSStation = 2 AND Deleted = 0").Cast(Of DataRow).Single()(0))
+        Assert.Equal(2, Rows("SELECT COUNT(*) FROM tblInvoiceDetail")(0)(0))
+        Assert.Equal(1, Rows("SELECT InvoiceCount FROM tblWorkPeriods WHERE POSStation = 1")(0)(0))
     End Sub
 
     <Fact>
