@@ -382,6 +382,8 @@ Partial Public Class UCPOS
             Dim InvHoldId As String = LayoutViewHold.GetFocusedRowCellValue(GridColumn4).ToString
             ' The header and all its detail rows are reloaded from the held invoice id.
             Invoice = ListRespond.Invoice(InvHoldId)
+            ' SAVE writes ContactId to the invoice, so it takes the held invoice's contact.
+            ContactId = Invoice.Contact_id.GetValueOrDefault
 
             InvoiceDetailList = New List(Of InvoiceDetail)
             InvoiceDetailList = ListRespond.InvoiceDetailList(InvHoldId)
