@@ -37,6 +37,8 @@ namespace Spark.Core
                     var TheProperties = Obj_return.GetType().GetProperties();
                     foreach (var pro in TheProperties)
                     {
+                        // A property with no column keeps its default, as in DataTableToList.
+                        if (!table.Columns.Contains(pro.Name)) continue;
                         PropertyInfo Obj_pro = obj_Type.GetProperty(pro.Name);
                         object Obj_value = c[pro.Name];
                         var t = Nullable.GetUnderlyingType(Obj_pro.PropertyType) ?? Obj_pro.PropertyType;

@@ -36,7 +36,11 @@ Public Class GeneralHelp
     Function GetDataTable(ByVal StrDatabase As String, ByVal StrSQL As String) As DataTable
         Dim DA As New DAHelper(StrDatabase, 20, False, False)
         Try
-            Return Spark.Core.DL.Settings.LoadDatatable(StrSQL, 0)
+            ' The query runs on a connection to StrDatabase, with the login of the program's connection.
+            Dim Builder As New SqlClient.SqlConnectionStringBuilder(Spark.Core.DL.Settings.Connection.ConnectionString) With {.InitialCatalog = StrDatabase}
+            Dim Table As New DataTable
+            Call New SqlClient.SqlDataAdapter(StrSQL, Builder.ConnectionString).Fill(Table)
+            Return Table
         Catch ex As Exception
             Throw
         End Try

@@ -26,6 +26,25 @@ Public Class CoreTests
     End Sub
 
     <Fact>
+    Public Sub DataBind_fills_the_properties_that_have_a_column()
+        Dim dt As New DataTable
+        dt.Columns.Add("Name", GetType(String))
+        dt.Rows.Add("Tea")
+        Dim Item As Row = Spark.Core.Helper.DataBind(Of Row)(dt)
+        Assert.Equal("Tea", Item.Name)
+        Assert.Null(Item.Id)
+    End Sub
+
+    <Fact>
+    Public Sub GetDataTable_queries_the_database_it_names()
+        Dim First As String = TestDb.NewDatabase()
+        Spark.Core.DL.Settings.RunCommand("INSERT INTO tblCategory (Cat_id, Cat_name) VALUES (NEWID(), N'First only')")
+        TestDb.NewDatabase()
+        Dim Names = New SparkPOSUI.GeneralHelp().GetDataTable(First, "SELECT Cat_name FROM tblCategory").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString)
+        Assert.Contains("First only", Names)
+    End Sub
+
+    <Fact>
     Public Sub IsDBNullOrEmptyString_tells_empty_values_from_set_ones()
         Assert.True(Spark.Core.Helper.IsDBNullOrEmptyString(DBNull.Value))
         Assert.True(Spark.Core.Helper.IsDBNullOrEmptyString(Nothing))
