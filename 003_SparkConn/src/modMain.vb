@@ -40,8 +40,15 @@ Public Module modMain
                 gStrServerName = gxmldt.Tables(0).Rows(0)(1)                    ' 1 = Server Name
                 gStrDataBaseName = gxmldt.Tables(0).Rows(0)(2)                  ' 2 = DataBase Name
                 gStrUserName = gxmldt.Tables(0).Rows(0)(3)                      ' 3 = UserName
-                gStrPassWord = System.Text.Encoding.Unicode.GetString(System.Security.Cryptography.ProtectedData.Unprotect(
-                    Convert.FromBase64String(gxmldt.Tables(0).Rows(0)(4)), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser)) ' 4 = Password, as the wizard protected it
+                gStrPassWord = gxmldt.Tables(0).Rows(0)(4)                      ' 4 = Password
+                ' The wizard stores the password protected for the current Windows user; a file
+                ' written before that holds it plain and is read as it is.
+                Try
+                    gStrPassWord = System.Text.Encoding.Unicode.GetString(System.Security.Cryptography.ProtectedData.Unprotect(
+                        Convert.FromBase64String(gStrPassWord), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser))
+                Catch ex As FormatException
+                Catch ex As System.Security.Cryptography.CryptographicException
+                End Try
                 conSql = New SqlConnection
                 conSql.ConnectionString = "Data Source = " & gStrServerName & _
                     " ; User id = " & gStrUserName & _

@@ -29,6 +29,10 @@ Public Class ConnectionTests
         con.Open()
         Assert.Equal(Name, con.Database)
         con.Close()
+        ' A file written before the password was protected still connects.
+        IO.File.WriteAllText(File, "<NewDataSet><Server><ConnectionType>SqlAuthentication</ConnectionType><Name>" & TestDb.Server & "</Name><DbName>" & Name &
+                             "</DbName><UserName>" & TestDb.UserName & "</UserName><Password>" & TestDb.Password & "</Password></Server></NewDataSet>")
+        Assert.NotNull(SparkConn.modMain.CheckConnection(File))
     End Sub
 
     <Fact>
